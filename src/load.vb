@@ -1,0 +1,242 @@
+Imports System.Data.SqlClient
+Imports System.Data.OleDb
+Imports System.Data.SqlServerCe
+Module load
+    Public BDEXP As New SqlConnection
+    Public DBACC1 As New OleDbConnection
+    Public DBACC As New OleDbConnection
+    Public TIPCON As String
+    Public bdexpfail As String
+    Public conectstring As String
+    Public Usuario As String
+    Public DBfecha As Date
+    Public wp As String
+    Public loginfail As String
+    Public MAQUINA As String
+
+    Sub NodoInicial()
+        Dim ruta As String = ""
+        Try
+            ruta = Application.StartupPath
+            Dim conexion As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & ruta & "\DB.mdb;Jet OLEDB:Database Password= <DB_PASSWORD>"
+            DBACC1 = New OleDbConnection(conexion)
+            DBACC1.Open()
+        Catch ex As Exception
+            MessageBox.Show("Excepcion: " + ex.Message, "... Base Principal No Encontrada")
+            Application.Exit()
+        Finally
+        End Try
+
+        Dim mdcmd As New OleDbCommand, mddp As New OleDbDataAdapter, dt As New DataTable
+        mdcmd.CommandText = "SELECT * from t_path where ID = '1'"
+        mdcmd.Connection = DBACC1
+
+        mddp = New OleDbDataAdapter(mdcmd)
+        Try
+            mddp.Fill(dt)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+        TIPCON = dt.Rows(0)("conexion").ToString
+        If TIPCON = 1 Then
+            For Each row As DataRow In dt.Rows
+                wp = row("Direccion").ToString()
+                MAQUINA = row("Maquina").ToString()
+                Dim dtstr As String = row("Fecha").ToString()
+                If dtstr = "" Then
+                Else
+                    DBfecha = row("Fecha").ToString()
+                End If
+            Next
+            If wp = "" Then
+                wp = "" + Application.StartupPath + "\Inventario.mdb"
+                DBfecha = Date.Today
+                mdcmd.CommandText = "UPDATE t_path SET Direccion = ?, Fecha = ? where ID = '1'"
+                mdcmd.Parameters.AddWithValue("@Direccion", wp)
+                mdcmd.Parameters.AddWithValue("@Fecha", CStr(DBfecha))
+                mdcmd.ExecuteNonQuery()
+            End If
+
+            Call ConnAcc()
+        ElseIf TIPCON = 2 Then
+            Dim ipadd As String = ""
+            Dim port As String = ""
+            Dim bd As String = ""
+            Dim us1 As String = ""
+            Dim pass As String = ""
+            For Each row As DataRow In dt.Rows
+                MAQUINA = row("Maquina").ToString()
+                ipadd = row("ip").ToString()
+                port = row("port").ToString()
+                bd = row("base").ToString
+                us1 = row("use1").ToString()
+                pass = row("pass").ToString()
+
+                If ipadd = "" Or port = "" Or bd = "" Or us1 = "" Or pass = "" Then
+                    MsgBox("Hay campos vacios en la conexion SQL, favor de verificar su conexion", MsgBoxStyle.Information)
+                    RED.Show()
+                    Exit Sub
+                End If
+                Dim dtstr As String = row("Fecha").ToString()
+                If dtstr = "" Then
+                Else
+                    DBfecha = row("Fecha").ToString()
+                End If
+            Next
+            conectstring = "Data Source=" & ipadd & "," & port & ";Initial Catalog=" & bd & ";Persist Security Info=True;User ID=" & us1 & "; Password=" & pass & ""
+            Call LOADSQL()
+        End If
+
+
+    End Sub
+    Sub ConnAcc()
+        Try
+            Dim acces As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & wp & ";Jet OLEDB:Database Password= <DB_PASSWORD>"
+            DBACC = New OleDbConnection(acces)
+            DBACC.Open()
+        Catch ex As Exception
+            MessageBox.Show("" + ex.Message, " Error de Conexion")
+            getaccesspath()
+            RED.Show()
+            RED.Button3.Visible = True
+            bdexpfail = "1"
+        Finally
+        End Try
+    End Sub
+    Sub LOADSQL()
+        bdexpfail = 0
+        Try
+            BDEXP.ConnectionString = conectstring
+            BDEXP.Open()
+        Catch ex As Exception
+            MessageBox.Show("" + ex.Message, " Error de Conexion")
+            getaccesspath()
+            RED.Show()
+            RED.Button3.Visible = True
+            bdexpfail = 1
+        End Try
+
+    End Sub
+    Sub loadlogin()
+        Dim sqlInc As Integer
+
+        If TIPCON = 1 Then
+            Dim mdcmd As New OleDbCommand, mddp As New OleDbDataAdapter, dt As New DataTable
+            mdcmd.CommandText = "SELECT * from t_user"
+            mdcmd.Connection = DBACC
+
+            mddp = New OleDbDataAdapter(mdcmd)
+            mddp.Fill(dt)
+            If dt.Rows.Count = 0 Then
+            Else
+                Dim User As String
+                Dim indice As Integer = 0
+                inicio.ComboBox1.Items.Clear()
+                For Each row As DataRow In dt.Rows
+                    User = row("Usuario").ToString()
+                    inicio.ComboBox1.Items.Add("" & User & "")
+
+                Next
+                inicio.ComboBox1.Text = dt.Rows(indice)("Usuario").ToString
+            End If
+        Else
+            Dim mdcmd As New SqlCommand, mddp As New SqlDataAdapter, dt As New DataTable
+            mdcmd.CommandText = "SELECT * from t_user"
+            mdcmd.Connection = BDEXP
+
+            mddp = New SqlDataAdapter(mdcmd)
+            mddp.Fill(dt)
+            If dt.Rows.Count = 0 Then
+            Else
+                Dim User As String
+                sqlInc = 0
+                inicio.ComboBox1.Items.Clear()
+                For Each row As DataRow In dt.Rows
+                    User = row("Usuario").ToString()
+                    inicio.ComboBox1.Items.Add("" & User & "")
+                Next
+                inicio.ComboBox1.Text = dt.Rows(sqlInc)("Usuario").ToString
+            End If
+        End If
+    End Sub
+    Sub Salir()
+        Dim res As Integer = MsgBox("Deseas Cerrar la Aplicacion?", MsgBoxStyle.OkCancel, "Cerrar Sistema")
+        If res = MsgBoxResult.Ok Then
+            If TIPCON = 1 Then
+                DBACC1.Close()
+                DBACC.Close()
+            Else
+                DBACC1.Close()
+                BDEXP.Close()
+            End If
+            Application.Exit()
+        End If
+    End Sub
+    Sub login()
+        Dim User As String
+        Dim Pass As String
+        User = inicio.ComboBox1.Text
+        Pass = inicio.TextBox1.Text
+        triallimit()
+        If TIPCON = 1 Then
+            Dim mdcmd As New OleDbCommand, mddp As New OleDbDataAdapter, dt As New DataTable
+            mdcmd.CommandText = "SELECT * from t_user where Usuario= ?"
+            mdcmd.Parameters.AddWithValue("@Usuario", User)
+
+            mdcmd.Connection = DBACC
+
+
+            mddp = New OleDbDataAdapter(mdcmd)
+            mddp.Fill(dt)
+
+            If dt.Rows.Count > 0 AndAlso Pass = dt.Rows(0)("Contra").ToString Then
+                Usuario = User
+                empresab = dt.Rows(0)("c1").ToString()
+                articulosb = dt.Rows(0)("c2").ToString()
+                clientesb = dt.Rows(0)("c3").ToString()
+                proveedoresb = dt.Rows(0)("c4").ToString()
+                inventariob = dt.Rows(0)("c5").ToString()
+                embarquesb = dt.Rows(0)("c6").ToString()
+                adminb = dt.Rows(0)("c7").ToString()
+                cargarsist()
+
+            Else
+                MsgBox("Contraseña Incorrecta", MsgBoxStyle.Critical, "Falla al Ingresar al Sistema")
+                inicio.TextBox1.Text = ""
+                inicio.TextBox1.Focus()
+                Exit Sub
+
+            End If
+        Else
+            Dim mdcmd As New SqlCommand, mddp As New SqlDataAdapter, dt As New DataTable
+            mdcmd.CommandText = "SELECT * from t_user where Usuario= @Usuario"
+            mdcmd.Parameters.AddWithValue("@Usuario", User)
+
+            mdcmd.Connection = BDEXP
+
+
+            mddp = New SqlDataAdapter(mdcmd)
+            mddp.Fill(dt)
+
+            If dt.Rows.Count > 0 AndAlso Pass = dt.Rows(0)("Contra").ToString Then
+                Usuario = User
+                empresab = dt.Rows(0)("c1").ToString()
+                articulosb = dt.Rows(0)("c2").ToString()
+                clientesb = dt.Rows(0)("c3").ToString()
+                proveedoresb = dt.Rows(0)("c4").ToString()
+                inventariob = dt.Rows(0)("c5").ToString()
+                embarquesb = dt.Rows(0)("c6").ToString()
+                adminb = dt.Rows(0)("c7").ToString()
+                cargarsist()
+            Else
+                MsgBox("Contraseña Incorrecta", MsgBoxStyle.Critical, "Falla al Ingresar al Sistema")
+                inicio.TextBox1.Text = ""
+                inicio.TextBox1.Focus()
+                Exit Sub
+
+            End If
+        End If
+    End Sub
+
+
+End Module
