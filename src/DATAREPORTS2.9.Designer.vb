@@ -26,7 +26,6 @@ Partial Public Class DATAREPORTS2
     
     Public Delegate Sub t_ProductosRowChangeEventHandler(ByVal sender As Object, ByVal e As t_ProductosRowChangeEvent)
     
-    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
     Partial Public Class T_RecepcionDATARow
         Inherits Global.System.Data.DataRow
         

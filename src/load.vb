@@ -117,6 +117,8 @@ Module load
         End Try
 
     End Sub
+    Public Sub getaccesspath()
+    End Sub
     Sub loadlogin()
         Dim sqlInc As Integer
 

@@ -1,0 +1,3 @@
+Public Class Mainmenu
+
+End Class

@@ -1,0 +1,3 @@
+Public Class RED
+
+End Class

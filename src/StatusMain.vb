@@ -1,0 +1,3 @@
+Public Class StatusMain
+
+End Class

@@ -1,0 +1,3 @@
+Public Class categorias
+
+End Class

@@ -1,0 +1,3 @@
+Public Class clientes
+
+End Class

@@ -1,0 +1,3 @@
+Public Class clientesalta
+
+End Class

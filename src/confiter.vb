@@ -1,0 +1,3 @@
+Public Class confiter
+
+End Class

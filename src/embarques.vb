@@ -1,0 +1,3 @@
+Public Class embarques
+
+End Class

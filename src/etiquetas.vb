@@ -1,0 +1,3 @@
+Public Class etiquetas
+
+End Class

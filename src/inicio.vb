@@ -1,0 +1,3 @@
+Public Class inicio
+
+End Class

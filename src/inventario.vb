@@ -1,0 +1,3 @@
+Public Class inventario
+
+End Class

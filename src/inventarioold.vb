@@ -1,0 +1,3 @@
+Public Class inventarioold
+
+End Class

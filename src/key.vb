@@ -1,0 +1,3 @@
+Public Class key
+
+End Class

@@ -1,0 +1,3 @@
+Public Class popstock
+
+End Class

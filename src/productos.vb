@@ -1,0 +1,3 @@
+Public Class productos
+
+End Class

@@ -1,0 +1,3 @@
+Public Class productosalta
+
+End Class

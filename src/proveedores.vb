@@ -1,0 +1,3 @@
+Public Class proveedores
+
+End Class

@@ -1,0 +1,3 @@
+Public Class proveedoresalta
+
+End Class

@@ -1,0 +1,3 @@
+Public Class recepcion
+
+End Class

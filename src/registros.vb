@@ -1,0 +1,3 @@
+Public Class registros
+
+End Class

@@ -1,0 +1,3 @@
+Public Class stock
+
+End Class

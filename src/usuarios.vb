@@ -1,0 +1,3 @@
+Public Class usuarios
+
+End Class

@@ -1,0 +1,3 @@
+Public Class usuariosalta
+
+End Class
