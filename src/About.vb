@@ -1,3 +1,16 @@
 Public Class About
 
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Hide()
+    End Sub
+
+    ''' <summary>
+    ''' Label2 is set once by verifikey on this instance, so the form is hidden, not closed.
+    ''' </summary>
+    Private Sub About_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        If e.CloseReason = CloseReason.UserClosing Then
+            e.Cancel = True
+            Hide()
+        End If
+    End Sub
 End Class

@@ -117,7 +117,49 @@ Module load
         End Try
 
     End Sub
+    ''' <summary>
+    ''' Fills the connection settings form (RED) from row 1 of t_path, read through DBACC1.
+    ''' </summary>
     Public Sub getaccesspath()
+        Dim mdcmd As New OleDbCommand, mddp As New OleDbDataAdapter, dt As New DataTable
+        mdcmd.CommandText = "SELECT * from t_path where ID = '1'"
+        mdcmd.Connection = DBACC1
+        mddp = New OleDbDataAdapter(mdcmd)
+        Try
+            mddp.Fill(dt)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+            Exit Sub
+        End Try
+        If dt.Rows.Count = 0 Then Exit Sub
+        Dim row As DataRow = dt.Rows(0)
+        RED.RadioButton2.Checked = row("conexion").ToString = "2"
+        RED.RadioButton1.Checked = Not RED.RadioButton2.Checked
+        RED.TextBox1.Text = row("Direccion").ToString
+        RED.TextBox2.Text = row("ip").ToString
+        RED.TextBox3.Text = row("port").ToString
+        RED.TextBox4.Text = row("base").ToString
+        RED.TextBox5.Text = row("use1").ToString
+        RED.TextBox6.Text = row("pass").ToString
+    End Sub
+
+    ''' <summary>
+    ''' Writes RED's settings to row 1 of t_path; they take effect on the next start.
+    ''' </summary>
+    Public Sub saveaccesspath()
+        Dim mdcmd As New OleDbCommand
+        mdcmd.CommandText = "UPDATE t_path SET conexion = ?, Direccion = ?, ip = ?, port = ?, base = ?, use1 = ?, pass = ? where ID = '1'"
+        mdcmd.Connection = DBACC1
+        mdcmd.Parameters.AddWithValue("@conexion", If(RED.RadioButton2.Checked, "2", "1"))
+        mdcmd.Parameters.AddWithValue("@Direccion", RED.TextBox1.Text)
+        mdcmd.Parameters.AddWithValue("@ip", RED.TextBox2.Text)
+        mdcmd.Parameters.AddWithValue("@port", RED.TextBox3.Text)
+        mdcmd.Parameters.AddWithValue("@base", RED.TextBox4.Text)
+        mdcmd.Parameters.AddWithValue("@use1", RED.TextBox5.Text)
+        mdcmd.Parameters.AddWithValue("@pass", RED.TextBox6.Text)
+        mdcmd.ExecuteNonQuery()
+        MsgBox("Conexion guardada, el sistema se cerrara favor de volver a iniciarlo", MsgBoxStyle.Information)
+        Application.Exit()
     End Sub
     Sub loadlogin()
         Dim sqlInc As Integer
