@@ -1,6 +1,6 @@
 Imports System.Threading
-<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 Imports Mono.Data.Sqlite
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
 ''' Runs the program's code as a user would: on a UI thread of its own (so the forms' default
