@@ -166,10 +166,12 @@ Namespace Global.System.Data.OleDb
         End Sub
 
         Public Function Fill(ByVal dataTable As DataTable) As Integer
+            If ExcelReader.IsExcel(SelectCommand.Connection) Then Return ExcelReader.Fill(SelectCommand, dataTable)
             Return Run(Function(a) a.Fill(dataTable))
         End Function
 
         Public Function Fill(ByVal dataSet As DataSet) As Integer
+            If ExcelReader.IsExcel(SelectCommand.Connection) Then Return ExcelReader.Fill(SelectCommand, dataSet)
             Return Run(Function(a) a.Fill(dataSet))
         End Function
 
