@@ -23,4 +23,9 @@ Public Class importarexcel
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         altaprodex()
     End Sub
+
+    ' Closing disposes the form; the next use builds it anew, as altaprodex does.
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+        Me.Close()
+    End Sub
 End Class
