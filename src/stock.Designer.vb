@@ -2,6 +2,7 @@
 Partial Class stock
     Inherits System.Windows.Forms.Form
 
+    'Form reemplaza a Dispose para limpiar la lista de componentes.
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
         Try
@@ -13,46 +14,126 @@ Partial Class stock
         End Try
     End Sub
 
+    'Requerido por el Diseñador de Windows Forms
     Private components As System.ComponentModel.IContainer
 
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.TextBox7 = New System.Windows.Forms.TextBox()
+        Me.RadioButton1 = New System.Windows.Forms.RadioButton()
+        Me.RadioButton2 = New System.Windows.Forms.RadioButton()
+        Me.Label2 = New System.Windows.Forms.Label()
         Me.ComboBox1 = New System.Windows.Forms.ComboBox()
-        Me.ComboBox1.Name = "ComboBox1"
-        Me.ComboBox1.Location = New System.Drawing.Point(10, 10)
+        Me.Label3 = New System.Windows.Forms.Label()
         Me.ComboBox2 = New System.Windows.Forms.ComboBox()
-        Me.ComboBox2.Name = "ComboBox2"
-        Me.ComboBox2.Location = New System.Drawing.Point(10, 40)
         Me.ListView1 = New System.Windows.Forms.ListView()
-        Me.ListView1.Name = "ListView1"
-        Me.ListView1.Location = New System.Drawing.Point(10, 70)
+        Me.SuspendLayout()
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.Location = New System.Drawing.Point(12, 15)
+        Me.Label1.Text = "Buscar descripcion:"
+        Me.Label1.Name = "Label1"
+        Me.Label1.TabIndex = 0
+        '
+        'TextBox7
+        '
+        Me.TextBox7.Location = New System.Drawing.Point(120, 12)
+        Me.TextBox7.Size = New System.Drawing.Size(230, 20)
+        Me.TextBox7.Name = "TextBox7"
+        Me.TextBox7.TabIndex = 1
+        '
+        'RadioButton1
+        '
+        Me.RadioButton1.AutoSize = True
+        Me.RadioButton1.Location = New System.Drawing.Point(362, 13)
+        Me.RadioButton1.Text = "Empieza con"
+        Me.RadioButton1.Name = "RadioButton1"
+        Me.RadioButton1.TabIndex = 2
+        '
+        'RadioButton2
+        '
+        Me.RadioButton2.AutoSize = True
+        Me.RadioButton2.Location = New System.Drawing.Point(460, 13)
+        Me.RadioButton2.Text = "Contiene"
+        Me.RadioButton2.Checked = True
+        Me.RadioButton2.Name = "RadioButton2"
+        Me.RadioButton2.TabIndex = 3
+        '
+        'Label2
+        '
+        Me.Label2.AutoSize = True
+        Me.Label2.Location = New System.Drawing.Point(12, 47)
+        Me.Label2.Text = "Categoria:"
+        Me.Label2.Name = "Label2"
+        Me.Label2.TabIndex = 4
+        '
+        'ComboBox1
+        '
+        Me.ComboBox1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.ComboBox1.Location = New System.Drawing.Point(120, 44)
+        Me.ComboBox1.Size = New System.Drawing.Size(170, 21)
+        Me.ComboBox1.Name = "ComboBox1"
+        Me.ComboBox1.TabIndex = 5
+        '
+        'Label3
+        '
+        Me.Label3.AutoSize = True
+        Me.Label3.Location = New System.Drawing.Point(302, 47)
+        Me.Label3.Text = "Proveedor:"
+        Me.Label3.Name = "Label3"
+        Me.Label3.TabIndex = 6
+        '
+        'ComboBox2
+        '
+        Me.ComboBox2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.ComboBox2.Location = New System.Drawing.Point(370, 44)
+        Me.ComboBox2.Size = New System.Drawing.Size(190, 21)
+        Me.ComboBox2.Name = "ComboBox2"
+        Me.ComboBox2.TabIndex = 7
+        '
+        'ListView1
+        '
         Me.ListView1.View = System.Windows.Forms.View.Details
         Me.ListView1.FullRowSelect = True
         Me.ListView1.MultiSelect = False
-        Me.ListView1.Size = New System.Drawing.Size(300, 120)
-        Me.RadioButton1 = New System.Windows.Forms.RadioButton()
-        Me.RadioButton1.Name = "RadioButton1"
-        Me.RadioButton1.Location = New System.Drawing.Point(10, 200)
-        Me.RadioButton1.Text = "RadioButton1"
-        Me.TextBox7 = New System.Windows.Forms.TextBox()
-        Me.TextBox7.Name = "TextBox7"
-        Me.TextBox7.Location = New System.Drawing.Point(10, 230)
-        Me.SuspendLayout()
-        Me.Controls.Add(Me.ComboBox1)
-        Me.Controls.Add(Me.ComboBox2)
+        Me.ListView1.HideSelection = False
+        Me.ListView1.Location = New System.Drawing.Point(12, 76)
+        Me.ListView1.Size = New System.Drawing.Size(836, 392)
+        Me.ListView1.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) Or System.Windows.Forms.AnchorStyles.Left) Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.ListView1.Name = "ListView1"
+        Me.ListView1.TabIndex = 8
+        '
+        'stock
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(860, 480)
         Me.Controls.Add(Me.ListView1)
+        Me.Controls.Add(Me.ComboBox2)
+        Me.Controls.Add(Me.Label3)
+        Me.Controls.Add(Me.ComboBox1)
+        Me.Controls.Add(Me.Label2)
+        Me.Controls.Add(Me.RadioButton2)
         Me.Controls.Add(Me.RadioButton1)
         Me.Controls.Add(Me.TextBox7)
-        Me.ClientSize = New System.Drawing.Size(800, 560)
+        Me.Controls.Add(Me.Label1)
         Me.Name = "stock"
-        Me.Text = "stock"
+        Me.Text = "Stock"
         Me.ResumeLayout(False)
         Me.PerformLayout()
+
     End Sub
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents TextBox7 As System.Windows.Forms.TextBox
+    Friend WithEvents RadioButton1 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton2 As System.Windows.Forms.RadioButton
+    Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents ComboBox2 As System.Windows.Forms.ComboBox
     Friend WithEvents ListView1 As System.Windows.Forms.ListView
-    Friend WithEvents RadioButton1 As System.Windows.Forms.RadioButton
-    Friend WithEvents TextBox7 As System.Windows.Forms.TextBox
 End Class
