@@ -84,7 +84,6 @@ Partial Class inicio
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.MaximizeBox = False
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.AcceptButton = Me.Button1
         Me.Controls.Add(Me.Button2)
         Me.Controls.Add(Me.Button1)
         Me.Controls.Add(Me.TextBox1)
