@@ -317,8 +317,10 @@ Module ModInventario
         End If
 
 
-        inventario.TextBox4.Text = desc
-        inventario.TextBox5.Text = cantidad
+        If dtcod.Rows.Count() > 0 Then
+            inventario.TextBox4.Text = desc
+            inventario.TextBox5.Text = cantidad
+        End If
         inventario.TextBox3.Text = ""
 
         inventario.TextBox3.Focus()
