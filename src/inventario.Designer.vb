@@ -197,7 +197,7 @@ Partial Class inventario
         'ListView1
         '
         Me.ListView1.Location = New System.Drawing.Point(12, 112)
-        Me.ListView1.Size = New System.Drawing.Size(796, 370)
+        Me.ListView1.Size = New System.Drawing.Size(796, 280)
         Me.ListView1.View = System.Windows.Forms.View.Details
         Me.ListView1.FullRowSelect = True
         Me.ListView1.MultiSelect = False
@@ -207,7 +207,7 @@ Partial Class inventario
         '
         'GroupBox1
         '
-        Me.GroupBox1.Location = New System.Drawing.Point(12, 488)
+        Me.GroupBox1.Location = New System.Drawing.Point(12, 398)
         Me.GroupBox1.Size = New System.Drawing.Size(300, 60)
         Me.GroupBox1.Text = "Articulo seleccionado"
         Me.GroupBox1.Name = "GroupBox1"
@@ -231,7 +231,7 @@ Partial Class inventario
         '
         'GroupBox2
         '
-        Me.GroupBox2.Location = New System.Drawing.Point(608, 488)
+        Me.GroupBox2.Location = New System.Drawing.Point(608, 398)
         Me.GroupBox2.Size = New System.Drawing.Size(200, 60)
         Me.GroupBox2.Text = "Inventario"
         Me.GroupBox2.Name = "GroupBox2"
@@ -249,7 +249,7 @@ Partial Class inventario
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(820, 560)
+        Me.ClientSize = New System.Drawing.Size(820, 466)
         Me.Controls.Add(Me.GroupBox2)
         Me.Controls.Add(Me.GroupBox1)
         Me.Controls.Add(Me.ListView1)

@@ -96,7 +96,7 @@ Partial Class inventarioold
         'ListView1
         '
         Me.ListView1.Location = New System.Drawing.Point(12, 44)
-        Me.ListView1.Size = New System.Drawing.Size(836, 400)
+        Me.ListView1.Size = New System.Drawing.Size(836, 300)
         Me.ListView1.View = System.Windows.Forms.View.Details
         Me.ListView1.FullRowSelect = True
         Me.ListView1.MultiSelect = False
@@ -106,7 +106,7 @@ Partial Class inventarioold
         '
         'Button1
         '
-        Me.Button1.Location = New System.Drawing.Point(12, 452)
+        Me.Button1.Location = New System.Drawing.Point(12, 360)
         Me.Button1.Size = New System.Drawing.Size(150, 30)
         Me.Button1.Text = "Actualizar Stock"
         Me.Button1.Name = "Button1"
@@ -114,8 +114,8 @@ Partial Class inventarioold
         '
         'GroupBox3
         '
-        Me.GroupBox3.Location = New System.Drawing.Point(300, 452)
-        Me.GroupBox3.Size = New System.Drawing.Size(548, 80)
+        Me.GroupBox3.Location = New System.Drawing.Point(328, 352)
+        Me.GroupBox3.Size = New System.Drawing.Size(520, 80)
         Me.GroupBox3.Text = "Como desea aplicar el inventario al stock?"
         Me.GroupBox3.Visible = False
         Me.GroupBox3.Name = "GroupBox3"
@@ -123,24 +123,24 @@ Partial Class inventarioold
         '
         'Button3
         '
-        Me.Button3.Location = New System.Drawing.Point(10, 22)
-        Me.Button3.Size = New System.Drawing.Size(190, 45)
+        Me.Button3.Location = New System.Drawing.Point(10, 24)
+        Me.Button3.Size = New System.Drawing.Size(160, 44)
         Me.Button3.Text = "Solo los articulos contados"
         Me.Button3.Name = "Button3"
         Me.Button3.TabIndex = 0
         '
         'Button4
         '
-        Me.Button4.Location = New System.Drawing.Point(210, 22)
-        Me.Button4.Size = New System.Drawing.Size(220, 45)
-        Me.Button4.Text = "Todos los articulos (los no contados quedan en 0)"
+        Me.Button4.Location = New System.Drawing.Point(178, 24)
+        Me.Button4.Size = New System.Drawing.Size(240, 44)
+        Me.Button4.Text = "Todos (los no contados quedan en 0)"
         Me.Button4.Name = "Button4"
         Me.Button4.TabIndex = 1
         '
         'Button5
         '
-        Me.Button5.Location = New System.Drawing.Point(440, 22)
-        Me.Button5.Size = New System.Drawing.Size(98, 45)
+        Me.Button5.Location = New System.Drawing.Point(426, 24)
+        Me.Button5.Size = New System.Drawing.Size(84, 44)
         Me.Button5.Text = "Cancelar"
         Me.Button5.Name = "Button5"
         Me.Button5.TabIndex = 2
@@ -149,7 +149,7 @@ Partial Class inventarioold
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(860, 540)
+        Me.ClientSize = New System.Drawing.Size(860, 440)
         Me.Controls.Add(Me.GroupBox3)
         Me.Controls.Add(Me.Button1)
         Me.Controls.Add(Me.ListView1)
