@@ -76,7 +76,7 @@ Partial Class registros
         'GroupBox1
         '
         Me.GroupBox1.Location = New System.Drawing.Point(8, 8)
-        Me.GroupBox1.Size = New System.Drawing.Size(984, 300)
+        Me.GroupBox1.Size = New System.Drawing.Size(984, 266)
         Me.GroupBox1.Text = "Embarques"
         Me.GroupBox1.Name = "GroupBox1"
         Me.GroupBox1.TabIndex = 0
@@ -88,14 +88,14 @@ Partial Class registros
         Me.ListView1.MultiSelect = False
         Me.ListView1.HideSelection = False
         Me.ListView1.Location = New System.Drawing.Point(10, 20)
-        Me.ListView1.Size = New System.Drawing.Size(600, 240)
+        Me.ListView1.Size = New System.Drawing.Size(600, 200)
         Me.ListView1.Name = "ListView1"
         Me.ListView1.TabIndex = 0
         '
         'CheckBox1
         '
         Me.CheckBox1.AutoSize = True
-        Me.CheckBox1.Location = New System.Drawing.Point(10, 268)
+        Me.CheckBox1.Location = New System.Drawing.Point(10, 232)
         Me.CheckBox1.Text = "Solo embarques de terminal"
         Me.CheckBox1.Name = "CheckBox1"
         Me.CheckBox1.TabIndex = 1
@@ -175,7 +175,7 @@ Partial Class registros
         'Label14
         '
         Me.Label14.AutoSize = True
-        Me.Label14.Location = New System.Drawing.Point(620, 137)
+        Me.Label14.Location = New System.Drawing.Point(620, 127)
         Me.Label14.Text = "Usuario:"
         Me.Label14.Name = "Label14"
         Me.Label14.TabIndex = 11
@@ -183,7 +183,7 @@ Partial Class registros
         'ComboBox1
         '
         Me.ComboBox1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.ComboBox1.Location = New System.Drawing.Point(700, 134)
+        Me.ComboBox1.Location = New System.Drawing.Point(700, 124)
         Me.ComboBox1.Size = New System.Drawing.Size(150, 21)
         Me.ComboBox1.Name = "ComboBox1"
         Me.ComboBox1.TabIndex = 12
@@ -191,14 +191,14 @@ Partial Class registros
         'Label15
         '
         Me.Label15.AutoSize = True
-        Me.Label15.Location = New System.Drawing.Point(620, 163)
+        Me.Label15.Location = New System.Drawing.Point(620, 153)
         Me.Label15.Text = "Del:"
         Me.Label15.Name = "Label15"
         Me.Label15.TabIndex = 13
         '
         'TextBox9
         '
-        Me.TextBox9.Location = New System.Drawing.Point(700, 160)
+        Me.TextBox9.Location = New System.Drawing.Point(700, 150)
         Me.TextBox9.Size = New System.Drawing.Size(90, 20)
         Me.TextBox9.Name = "TextBox9"
         Me.TextBox9.TabIndex = 14
@@ -206,14 +206,14 @@ Partial Class registros
         'Label16
         '
         Me.Label16.AutoSize = True
-        Me.Label16.Location = New System.Drawing.Point(796, 163)
+        Me.Label16.Location = New System.Drawing.Point(796, 153)
         Me.Label16.Text = "Al:"
         Me.Label16.Name = "Label16"
         Me.Label16.TabIndex = 15
         '
         'TextBox10
         '
-        Me.TextBox10.Location = New System.Drawing.Point(820, 160)
+        Me.TextBox10.Location = New System.Drawing.Point(820, 150)
         Me.TextBox10.Size = New System.Drawing.Size(90, 20)
         Me.TextBox10.Name = "TextBox10"
         Me.TextBox10.TabIndex = 16
@@ -221,7 +221,7 @@ Partial Class registros
         'Label17
         '
         Me.Label17.AutoSize = True
-        Me.Label17.Location = New System.Drawing.Point(912, 163)
+        Me.Label17.Location = New System.Drawing.Point(912, 153)
         Me.Label17.Text = "dd/mm/aaaa"
         Me.Label17.Name = "Label17"
         Me.Label17.TabIndex = 17
@@ -229,15 +229,15 @@ Partial Class registros
         'CheckBox3
         '
         Me.CheckBox3.AutoSize = True
-        Me.CheckBox3.Location = New System.Drawing.Point(700, 186)
+        Me.CheckBox3.Location = New System.Drawing.Point(700, 174)
         Me.CheckBox3.Text = "Reporte por usuario y fechas"
         Me.CheckBox3.Name = "CheckBox3"
         Me.CheckBox3.TabIndex = 18
         '
         'GroupBox2
         '
-        Me.GroupBox2.Location = New System.Drawing.Point(8, 314)
-        Me.GroupBox2.Size = New System.Drawing.Size(984, 300)
+        Me.GroupBox2.Location = New System.Drawing.Point(8, 278)
+        Me.GroupBox2.Size = New System.Drawing.Size(984, 266)
         Me.GroupBox2.Text = "Recepciones"
         Me.GroupBox2.Name = "GroupBox2"
         Me.GroupBox2.TabIndex = 1
@@ -249,14 +249,14 @@ Partial Class registros
         Me.ListView2.MultiSelect = False
         Me.ListView2.HideSelection = False
         Me.ListView2.Location = New System.Drawing.Point(10, 20)
-        Me.ListView2.Size = New System.Drawing.Size(600, 240)
+        Me.ListView2.Size = New System.Drawing.Size(600, 200)
         Me.ListView2.Name = "ListView2"
         Me.ListView2.TabIndex = 0
         '
         'CheckBox2
         '
         Me.CheckBox2.AutoSize = True
-        Me.CheckBox2.Location = New System.Drawing.Point(10, 268)
+        Me.CheckBox2.Location = New System.Drawing.Point(10, 232)
         Me.CheckBox2.Text = "Solo recepciones de terminal"
         Me.CheckBox2.Name = "CheckBox2"
         Me.CheckBox2.TabIndex = 1
@@ -336,7 +336,7 @@ Partial Class registros
         'Label54
         '
         Me.Label54.AutoSize = True
-        Me.Label54.Location = New System.Drawing.Point(620, 137)
+        Me.Label54.Location = New System.Drawing.Point(620, 127)
         Me.Label54.Text = "Usuario:"
         Me.Label54.Name = "Label54"
         Me.Label54.TabIndex = 11
@@ -344,7 +344,7 @@ Partial Class registros
         'ComboBox2
         '
         Me.ComboBox2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.ComboBox2.Location = New System.Drawing.Point(700, 134)
+        Me.ComboBox2.Location = New System.Drawing.Point(700, 124)
         Me.ComboBox2.Size = New System.Drawing.Size(150, 21)
         Me.ComboBox2.Name = "ComboBox2"
         Me.ComboBox2.TabIndex = 12
@@ -352,14 +352,14 @@ Partial Class registros
         'Label55
         '
         Me.Label55.AutoSize = True
-        Me.Label55.Location = New System.Drawing.Point(620, 163)
+        Me.Label55.Location = New System.Drawing.Point(620, 153)
         Me.Label55.Text = "Del:"
         Me.Label55.Name = "Label55"
         Me.Label55.TabIndex = 13
         '
         'TextBox11
         '
-        Me.TextBox11.Location = New System.Drawing.Point(700, 160)
+        Me.TextBox11.Location = New System.Drawing.Point(700, 150)
         Me.TextBox11.Size = New System.Drawing.Size(90, 20)
         Me.TextBox11.Name = "TextBox11"
         Me.TextBox11.TabIndex = 14
@@ -367,14 +367,14 @@ Partial Class registros
         'Label56
         '
         Me.Label56.AutoSize = True
-        Me.Label56.Location = New System.Drawing.Point(796, 163)
+        Me.Label56.Location = New System.Drawing.Point(796, 153)
         Me.Label56.Text = "Al:"
         Me.Label56.Name = "Label56"
         Me.Label56.TabIndex = 15
         '
         'TextBox12
         '
-        Me.TextBox12.Location = New System.Drawing.Point(820, 160)
+        Me.TextBox12.Location = New System.Drawing.Point(820, 150)
         Me.TextBox12.Size = New System.Drawing.Size(90, 20)
         Me.TextBox12.Name = "TextBox12"
         Me.TextBox12.TabIndex = 16
@@ -382,7 +382,7 @@ Partial Class registros
         'Label57
         '
         Me.Label57.AutoSize = True
-        Me.Label57.Location = New System.Drawing.Point(912, 163)
+        Me.Label57.Location = New System.Drawing.Point(912, 153)
         Me.Label57.Text = "dd/mm/aaaa"
         Me.Label57.Name = "Label57"
         Me.Label57.TabIndex = 17
@@ -390,14 +390,14 @@ Partial Class registros
         'CheckBox4
         '
         Me.CheckBox4.AutoSize = True
-        Me.CheckBox4.Location = New System.Drawing.Point(700, 186)
+        Me.CheckBox4.Location = New System.Drawing.Point(700, 174)
         Me.CheckBox4.Text = "Reporte por usuario y fechas"
         Me.CheckBox4.Name = "CheckBox4"
         Me.CheckBox4.TabIndex = 18
         '
         'Button5
         '
-        Me.Button5.Location = New System.Drawing.Point(892, 618)
+        Me.Button5.Location = New System.Drawing.Point(892, 552)
         Me.Button5.Size = New System.Drawing.Size(100, 26)
         Me.Button5.Text = "Cerrar"
         Me.Button5.Name = "Button5"
@@ -406,7 +406,7 @@ Partial Class registros
         'GroupBox3
         '
         Me.GroupBox3.Location = New System.Drawing.Point(8, 8)
-        Me.GroupBox3.Size = New System.Drawing.Size(984, 300)
+        Me.GroupBox3.Size = New System.Drawing.Size(984, 266)
         Me.GroupBox3.Text = "Detalle de Embarque"
         Me.GroupBox3.Visible = False
         Me.GroupBox3.Name = "GroupBox3"
@@ -419,13 +419,13 @@ Partial Class registros
         Me.ListView3.MultiSelect = False
         Me.ListView3.HideSelection = False
         Me.ListView3.Location = New System.Drawing.Point(10, 20)
-        Me.ListView3.Size = New System.Drawing.Size(964, 240)
+        Me.ListView3.Size = New System.Drawing.Size(964, 206)
         Me.ListView3.Name = "ListView3"
         Me.ListView3.TabIndex = 0
         '
         'Button3
         '
-        Me.Button3.Location = New System.Drawing.Point(854, 266)
+        Me.Button3.Location = New System.Drawing.Point(854, 232)
         Me.Button3.Size = New System.Drawing.Size(120, 26)
         Me.Button3.Text = "Ocultar Detalle"
         Me.Button3.Name = "Button3"
@@ -433,8 +433,8 @@ Partial Class registros
         '
         'GroupBox4
         '
-        Me.GroupBox4.Location = New System.Drawing.Point(8, 314)
-        Me.GroupBox4.Size = New System.Drawing.Size(984, 300)
+        Me.GroupBox4.Location = New System.Drawing.Point(8, 278)
+        Me.GroupBox4.Size = New System.Drawing.Size(984, 266)
         Me.GroupBox4.Text = "Detalle de Recepcion"
         Me.GroupBox4.Visible = False
         Me.GroupBox4.Name = "GroupBox4"
@@ -447,13 +447,13 @@ Partial Class registros
         Me.ListView4.MultiSelect = False
         Me.ListView4.HideSelection = False
         Me.ListView4.Location = New System.Drawing.Point(10, 20)
-        Me.ListView4.Size = New System.Drawing.Size(964, 240)
+        Me.ListView4.Size = New System.Drawing.Size(964, 206)
         Me.ListView4.Name = "ListView4"
         Me.ListView4.TabIndex = 0
         '
         'Button4
         '
-        Me.Button4.Location = New System.Drawing.Point(854, 266)
+        Me.Button4.Location = New System.Drawing.Point(854, 232)
         Me.Button4.Size = New System.Drawing.Size(120, 26)
         Me.Button4.Text = "Ocultar Detalle"
         Me.Button4.Name = "Button4"
@@ -463,7 +463,7 @@ Partial Class registros
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(1000, 650)
+        Me.ClientSize = New System.Drawing.Size(1000, 584)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.MaximizeBox = False
         Me.Controls.Add(Me.GroupBox4)
