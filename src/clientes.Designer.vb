@@ -2,6 +2,7 @@
 Partial Class clientes
     Inherits System.Windows.Forms.Form
 
+    'Form reemplaza a Dispose para limpiar la lista de componentes.
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
         Try
@@ -13,46 +14,105 @@ Partial Class clientes
         End Try
     End Sub
 
+    'Requerido por el Diseñador de Windows Forms
     Private components As System.ComponentModel.IContainer
 
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.TextBox7 = New System.Windows.Forms.TextBox()
+        Me.RadioButton1 = New System.Windows.Forms.RadioButton()
+        Me.RadioButton2 = New System.Windows.Forms.RadioButton()
         Me.ListView1 = New System.Windows.Forms.ListView()
-        Me.ListView1.Name = "ListView1"
-        Me.ListView1.Location = New System.Drawing.Point(10, 10)
+        Me.id = New System.Windows.Forms.TextBox()
+        Me.nombre = New System.Windows.Forms.TextBox()
+        Me.SuspendLayout()
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.Location = New System.Drawing.Point(12, 15)
+        Me.Label1.Text = "Buscar por nombre:"
+        Me.Label1.Name = "Label1"
+        Me.Label1.TabIndex = 0
+        '
+        'TextBox7
+        '
+        Me.TextBox7.Location = New System.Drawing.Point(120, 12)
+        Me.TextBox7.Size = New System.Drawing.Size(260, 20)
+        Me.TextBox7.Name = "TextBox7"
+        Me.TextBox7.TabIndex = 1
+        '
+        'RadioButton1
+        '
+        Me.RadioButton1.AutoSize = True
+        Me.RadioButton1.Location = New System.Drawing.Point(395, 13)
+        Me.RadioButton1.Text = "Empieza con"
+        Me.RadioButton1.Name = "RadioButton1"
+        Me.RadioButton1.TabIndex = 2
+        '
+        'RadioButton2
+        '
+        Me.RadioButton2.AutoSize = True
+        Me.RadioButton2.Location = New System.Drawing.Point(495, 13)
+        Me.RadioButton2.Text = "Contiene"
+        Me.RadioButton2.Checked = True
+        Me.RadioButton2.Name = "RadioButton2"
+        Me.RadioButton2.TabIndex = 3
+        '
+        'ListView1
+        '
         Me.ListView1.View = System.Windows.Forms.View.Details
         Me.ListView1.FullRowSelect = True
         Me.ListView1.MultiSelect = False
-        Me.ListView1.Size = New System.Drawing.Size(300, 120)
-        Me.RadioButton1 = New System.Windows.Forms.RadioButton()
-        Me.RadioButton1.Name = "RadioButton1"
-        Me.RadioButton1.Location = New System.Drawing.Point(10, 140)
-        Me.RadioButton1.Text = "RadioButton1"
-        Me.TextBox7 = New System.Windows.Forms.TextBox()
-        Me.TextBox7.Name = "TextBox7"
-        Me.TextBox7.Location = New System.Drawing.Point(10, 170)
-        Me.id = New System.Windows.Forms.TextBox()
+        Me.ListView1.HideSelection = False
+        Me.ListView1.GridLines = True
+        Me.ListView1.Location = New System.Drawing.Point(12, 42)
+        Me.ListView1.Size = New System.Drawing.Size(936, 426)
+        Me.ListView1.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) Or System.Windows.Forms.AnchorStyles.Left) Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.ListView1.Name = "ListView1"
+        Me.ListView1.TabIndex = 4
+        '
+        'id
+        '
+        Me.id.Location = New System.Drawing.Point(600, 12)
+        Me.id.Size = New System.Drawing.Size(40, 20)
+        Me.id.Visible = False
         Me.id.Name = "id"
-        Me.id.Location = New System.Drawing.Point(10, 200)
-        Me.nombre = New System.Windows.Forms.TextBox()
+        Me.id.TabIndex = 5
+        '
+        'nombre
+        '
+        Me.nombre.Location = New System.Drawing.Point(650, 12)
+        Me.nombre.Size = New System.Drawing.Size(40, 20)
+        Me.nombre.Visible = False
         Me.nombre.Name = "nombre"
-        Me.nombre.Location = New System.Drawing.Point(10, 230)
-        Me.SuspendLayout()
+        Me.nombre.TabIndex = 6
+        '
+        'clientes
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(960, 480)
+        Me.Controls.Add(Me.nombre)
+        Me.Controls.Add(Me.id)
         Me.Controls.Add(Me.ListView1)
+        Me.Controls.Add(Me.RadioButton2)
         Me.Controls.Add(Me.RadioButton1)
         Me.Controls.Add(Me.TextBox7)
-        Me.Controls.Add(Me.id)
-        Me.Controls.Add(Me.nombre)
-        Me.ClientSize = New System.Drawing.Size(800, 560)
+        Me.Controls.Add(Me.Label1)
         Me.Name = "clientes"
-        Me.Text = "clientes"
+        Me.Text = "Clientes"
         Me.ResumeLayout(False)
         Me.PerformLayout()
+
     End Sub
-    Friend WithEvents ListView1 As System.Windows.Forms.ListView
-    Friend WithEvents RadioButton1 As System.Windows.Forms.RadioButton
+    Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents TextBox7 As System.Windows.Forms.TextBox
+    Friend WithEvents RadioButton1 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton2 As System.Windows.Forms.RadioButton
+    Friend WithEvents ListView1 As System.Windows.Forms.ListView
     Friend WithEvents id As System.Windows.Forms.TextBox
     Friend WithEvents nombre As System.Windows.Forms.TextBox
 End Class

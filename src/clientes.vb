@@ -1,3 +1,33 @@
 Public Class clientes
 
+    Private Sub clientes_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Mainmenu.seccion("clientes")
+        clienteslist()
+    End Sub
+
+    Private Sub clientes_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
+        Mainmenu.seccion("clientes")
+    End Sub
+
+    Private Sub TextBox7_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox7.TextChanged
+        buscarcli()
+    End Sub
+
+    ''' <summary>
+    ''' The selected row's N_Cliente and Nombre, read by the toolbar's edit and delete.
+    ''' </summary>
+    Private Sub ListView1_ItemSelectionChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.ListViewItemSelectionChangedEventArgs) Handles ListView1.ItemSelectionChanged
+        If e.IsSelected Then
+            id.Text = e.Item.SubItems(0).Text
+            nombre.Text = e.Item.SubItems(1).Text
+        End If
+    End Sub
+
+    Private Sub clientes_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        If e.CloseReason = CloseReason.UserClosing Then
+            e.Cancel = True
+            Mainmenu.seccion("clientes")
+            salirclick()
+        End If
+    End Sub
 End Class

@@ -2,6 +2,7 @@
 Partial Class proveedores
     Inherits System.Windows.Forms.Form
 
+    'Form reemplaza a Dispose para limpiar la lista de componentes.
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
         Try
@@ -13,33 +14,59 @@ Partial Class proveedores
         End Try
     End Sub
 
+    'Requerido por el Diseñador de Windows Forms
     Private components As System.ComponentModel.IContainer
 
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
         Me.ListView1 = New System.Windows.Forms.ListView()
-        Me.ListView1.Name = "ListView1"
-        Me.ListView1.Location = New System.Drawing.Point(10, 10)
+        Me.id = New System.Windows.Forms.TextBox()
+        Me.nombre = New System.Windows.Forms.TextBox()
+        Me.SuspendLayout()
+        '
+        'ListView1
+        '
         Me.ListView1.View = System.Windows.Forms.View.Details
         Me.ListView1.FullRowSelect = True
         Me.ListView1.MultiSelect = False
-        Me.ListView1.Size = New System.Drawing.Size(300, 120)
-        Me.id = New System.Windows.Forms.TextBox()
+        Me.ListView1.HideSelection = False
+        Me.ListView1.GridLines = True
+        Me.ListView1.Location = New System.Drawing.Point(12, 12)
+        Me.ListView1.Size = New System.Drawing.Size(936, 456)
+        Me.ListView1.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) Or System.Windows.Forms.AnchorStyles.Left) Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.ListView1.Name = "ListView1"
+        Me.ListView1.TabIndex = 0
+        '
+        'id
+        '
+        Me.id.Location = New System.Drawing.Point(600, 12)
+        Me.id.Size = New System.Drawing.Size(40, 20)
+        Me.id.Visible = False
         Me.id.Name = "id"
-        Me.id.Location = New System.Drawing.Point(10, 140)
-        Me.nombre = New System.Windows.Forms.TextBox()
+        Me.id.TabIndex = 1
+        '
+        'nombre
+        '
+        Me.nombre.Location = New System.Drawing.Point(650, 12)
+        Me.nombre.Size = New System.Drawing.Size(40, 20)
+        Me.nombre.Visible = False
         Me.nombre.Name = "nombre"
-        Me.nombre.Location = New System.Drawing.Point(10, 170)
-        Me.SuspendLayout()
-        Me.Controls.Add(Me.ListView1)
-        Me.Controls.Add(Me.id)
+        Me.nombre.TabIndex = 2
+        '
+        'proveedores
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(960, 480)
         Me.Controls.Add(Me.nombre)
-        Me.ClientSize = New System.Drawing.Size(800, 560)
+        Me.Controls.Add(Me.id)
+        Me.Controls.Add(Me.ListView1)
         Me.Name = "proveedores"
-        Me.Text = "proveedores"
+        Me.Text = "Proveedores"
         Me.ResumeLayout(False)
         Me.PerformLayout()
+
     End Sub
     Friend WithEvents ListView1 As System.Windows.Forms.ListView
     Friend WithEvents id As System.Windows.Forms.TextBox

@@ -1,3 +1,29 @@
 Public Class proveedores
 
+    Private Sub proveedores_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Mainmenu.seccion("proveedores")
+        provelist()
+    End Sub
+
+    Private Sub proveedores_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
+        Mainmenu.seccion("proveedores")
+    End Sub
+
+    ''' <summary>
+    ''' The selected row's N_Proveedor and Nombre, read by the toolbar's edit and delete.
+    ''' </summary>
+    Private Sub ListView1_ItemSelectionChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.ListViewItemSelectionChangedEventArgs) Handles ListView1.ItemSelectionChanged
+        If e.IsSelected Then
+            id.Text = e.Item.SubItems(0).Text
+            nombre.Text = e.Item.SubItems(1).Text
+        End If
+    End Sub
+
+    Private Sub proveedores_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        If e.CloseReason = CloseReason.UserClosing Then
+            e.Cancel = True
+            Mainmenu.seccion("proveedores")
+            salirclick()
+        End If
+    End Sub
 End Class
