@@ -33,6 +33,7 @@ Module MODusuarios
             usuarios.ListView1.Columns.Add(header)
         Next
         usuarios.ListView1.Columns(0).Width = 150
+        usuarios.ListView1.Columns(7).Width = 100
         usuarios.ListView1.View = View.Details
 
         For Each row As DataRow In dt.Rows
