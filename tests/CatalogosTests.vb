@@ -37,7 +37,7 @@ Public Class CatalogosTests
     End Sub
 
     <Fact>
-    Public Sub EditedClientKeepsItsNumber()
+    Public Sub EditedClientKeepsItsNumberThenDeletes()
         Ui.Run(Sub()
                    Ui.SignIn()
                    Ui.Exec("INSERT INTO t_clientes (N_Cliente, Nombre, Direccion, RFC) VALUES (5, 'Viejo', 'Calle 2', 'VIE010101AAA')")
@@ -52,6 +52,11 @@ Public Class CatalogosTests
                    Assert.Equal("5", dt.Rows(0)("N_Cliente").ToString)
                    Assert.Equal("Nuevo Nombre", dt.Rows(0)("Nombre").ToString)
                    Assert.True(Has(Forms.clientes.ListView1, 1, "Nuevo Nombre"))
+                   Pick(Forms.clientes.ListView1, 0, "5")
+                   Ui.Answer(MsgBoxResult.Ok, MsgBoxResult.Ok)
+                   Forms.Mainmenu.Button3.PerformClick()
+                   Assert.Equal(0, Forms.clientes.ListView1.Items.Count)
+                   Assert.Equal(0, Ui.Sql("SELECT * FROM t_clientes").Rows.Count)
                End Sub)
     End Sub
 
