@@ -20,6 +20,7 @@ Partial Class clientes
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
+        Me.Button1 = New System.Windows.Forms.Button()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.TextBox7 = New System.Windows.Forms.TextBox()
         Me.RadioButton1 = New System.Windows.Forms.RadioButton()
@@ -90,11 +91,21 @@ Partial Class clientes
         Me.nombre.Name = "nombre"
         Me.nombre.TabIndex = 6
         '
+        'Button1
+        '
+        Me.Button1.Location = New System.Drawing.Point(812, 8)
+        Me.Button1.Size = New System.Drawing.Size(136, 26)
+        Me.Button1.Text = "Exportar a Excel"
+        Me.Button1.Anchor = System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right
+        Me.Button1.Name = "Button1"
+        Me.Button1.UseVisualStyleBackColor = True
+        '
         'clientes
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(960, 480)
+        Me.Controls.Add(Me.Button1)
         Me.Controls.Add(Me.nombre)
         Me.Controls.Add(Me.id)
         Me.Controls.Add(Me.ListView1)
@@ -115,4 +126,5 @@ Partial Class clientes
     Friend WithEvents ListView1 As System.Windows.Forms.ListView
     Friend WithEvents id As System.Windows.Forms.TextBox
     Friend WithEvents nombre As System.Windows.Forms.TextBox
+    Friend WithEvents Button1 As System.Windows.Forms.Button
 End Class

@@ -30,4 +30,8 @@ Public Class clientes
             salirclick()
         End If
     End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        exclientes()
+    End Sub
 End Class

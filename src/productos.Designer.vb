@@ -20,6 +20,8 @@ Partial Class productos
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
+        Me.Button3 = New System.Windows.Forms.Button()
+        Me.Button2 = New System.Windows.Forms.Button()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.TextBox7 = New System.Windows.Forms.TextBox()
         Me.RadioButton1 = New System.Windows.Forms.RadioButton()
@@ -126,11 +128,30 @@ Partial Class productos
         Me.id.Name = "id"
         Me.id.TabIndex = 10
         '
+        'Button2
+        '
+        Me.Button2.Location = New System.Drawing.Point(712, 42)
+        Me.Button2.Size = New System.Drawing.Size(136, 26)
+        Me.Button2.Text = "Exportar a Excel"
+        Me.Button2.Anchor = System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right
+        Me.Button2.Name = "Button2"
+        Me.Button2.UseVisualStyleBackColor = True
+        '
+        'Button3
+        '
+        Me.Button3.Location = New System.Drawing.Point(570, 10)
+        Me.Button3.Size = New System.Drawing.Size(136, 26)
+        Me.Button3.Text = "Importar de Excel"
+        Me.Button3.Name = "Button3"
+        Me.Button3.UseVisualStyleBackColor = True
+        '
         'productos
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(860, 480)
+        Me.Controls.Add(Me.Button3)
+        Me.Controls.Add(Me.Button2)
         Me.Controls.Add(Me.id)
         Me.Controls.Add(Me.ListView1)
         Me.Controls.Add(Me.Button1)
@@ -159,4 +180,6 @@ Partial Class productos
     Friend WithEvents Button1 As System.Windows.Forms.Button
     Friend WithEvents ListView1 As System.Windows.Forms.ListView
     Friend WithEvents id As System.Windows.Forms.TextBox
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents Button3 As System.Windows.Forms.Button
 End Class

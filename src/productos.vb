@@ -65,4 +65,12 @@ Public Class productos
             salirclick()
         End If
     End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        exarticulos()
+    End Sub
+
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        importarexcel.Show()
+    End Sub
 End Class

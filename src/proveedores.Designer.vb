@@ -20,6 +20,7 @@ Partial Class proveedores
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
+        Me.Button1 = New System.Windows.Forms.Button()
         Me.ListView1 = New System.Windows.Forms.ListView()
         Me.id = New System.Windows.Forms.TextBox()
         Me.nombre = New System.Windows.Forms.TextBox()
@@ -32,8 +33,8 @@ Partial Class proveedores
         Me.ListView1.MultiSelect = False
         Me.ListView1.HideSelection = False
         Me.ListView1.GridLines = True
-        Me.ListView1.Location = New System.Drawing.Point(12, 12)
-        Me.ListView1.Size = New System.Drawing.Size(936, 456)
+        Me.ListView1.Location = New System.Drawing.Point(12, 42)
+        Me.ListView1.Size = New System.Drawing.Size(936, 426)
         Me.ListView1.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) Or System.Windows.Forms.AnchorStyles.Left) Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.ListView1.Name = "ListView1"
         Me.ListView1.TabIndex = 0
@@ -54,11 +55,21 @@ Partial Class proveedores
         Me.nombre.Name = "nombre"
         Me.nombre.TabIndex = 2
         '
+        'Button1
+        '
+        Me.Button1.Location = New System.Drawing.Point(812, 8)
+        Me.Button1.Size = New System.Drawing.Size(136, 26)
+        Me.Button1.Text = "Exportar a Excel"
+        Me.Button1.Anchor = System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right
+        Me.Button1.Name = "Button1"
+        Me.Button1.UseVisualStyleBackColor = True
+        '
         'proveedores
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(960, 480)
+        Me.Controls.Add(Me.Button1)
         Me.Controls.Add(Me.nombre)
         Me.Controls.Add(Me.id)
         Me.Controls.Add(Me.ListView1)
@@ -71,4 +82,5 @@ Partial Class proveedores
     Friend WithEvents ListView1 As System.Windows.Forms.ListView
     Friend WithEvents id As System.Windows.Forms.TextBox
     Friend WithEvents nombre As System.Windows.Forms.TextBox
+    Friend WithEvents Button1 As System.Windows.Forms.Button
 End Class

@@ -26,4 +26,8 @@ Public Class proveedores
             salirclick()
         End If
     End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        exprov()
+    End Sub
 End Class

@@ -33,4 +33,8 @@ Public Class stock
             salirclick()
         End If
     End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        exstock()
+    End Sub
 End Class

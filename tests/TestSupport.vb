@@ -18,7 +18,7 @@ Friend Module Ui
     Public ReadOnly Messages As New List(Of String)
     Private ReadOnly answers As New Queue(Of Object)
 
-    ''' <summary>Answers for the next boxes: a MsgBoxResult for a message box, a String for an input box.</summary>
+    ''' <summary>Answers for the next boxes: a MsgBoxResult for a message box, a String for an input box or a file dialog (the file's path).</summary>
     Public Sub Answer(ByVal ParamArray values() As Object)
         SyncLock answers
             For Each v In values
@@ -60,7 +60,15 @@ Friend Module Ui
             SyncLock answers
                 If answers.Count > 0 Then answer = answers.Dequeue()
             End SyncLock
-            If f.GetType().Name = "MessageBoxForm" Then
+            If f.GetType().FullName = "System.Windows.Forms.CommonDialog+DialogForm" Then
+                ' Mono's file dialog: a queued String is typed as the file name and opened; with none, it is cancelled.
+                If TypeOf answer Is String Then
+                    f.Controls.OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = CStr(answer)
+                    CType(f.AcceptButton, Button).PerformClick()
+                Else
+                    f.DialogResult = DialogResult.Cancel
+                End If
+            ElseIf f.GetType().Name = "MessageBoxForm" Then
                 Dim text = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)
                 Messages.Add(CStr(text))
                 Dim result As DialogResult = DialogResult.OK
