@@ -259,12 +259,12 @@ Module MODreportes
         Dim STRUSUAR As String = registros.ComboBox2.Text
         Dim STRFEC1 As String = registros.TextBox11.Text
         Dim STRFEC2 As String = registros.TextBox12.Text
-        ' The CheckBox3 state decides whether the user is required and filtered, just as in
+        ' The CheckBox4 state decides whether the user is required and filtered, just as in
         ' embarquerep.
         If TIPCON = 1 Then
             Dim caccdbcmdfillemb As New System.Data.OleDb.OleDbCommand
             Dim caccdbadaprfillemp As New System.Data.OleDb.OleDbDataAdapter
-            If registros.CheckBox3.Checked = True Then
+            If registros.CheckBox4.Checked = True Then
                 If STRUSUAR = "" Then
                     MsgBox("Favor de seleccionar el Usuario", MsgBoxStyle.Information)
                     Exit Sub
@@ -285,7 +285,7 @@ Module MODreportes
         Else
             Dim caccdbcmdfillemb As New SqlClient.SqlCommand
             Dim caccdbadaprfillemp As New SqlClient.SqlDataAdapter
-            If registros.CheckBox3.Checked = True Then
+            If registros.CheckBox4.Checked = True Then
                 If STRUSUAR = "" Then
                     MsgBox("Favor de seleccionar el Usuario", MsgBoxStyle.Information)
                     Exit Sub

@@ -18,6 +18,7 @@ Partial Class Mainmenu
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
+        Me.StiReport2 = New Stimulsoft.Report.StiReport()
         Me.Button1 = New System.Windows.Forms.Button()
         Me.Button1.Name = "Button1"
         Me.Button1.Location = New System.Drawing.Point(10, 10)
@@ -54,4 +55,5 @@ Partial Class Mainmenu
     Friend WithEvents Button3 As System.Windows.Forms.Button
     Friend WithEvents Button4 As System.Windows.Forms.Button
     Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
+    Friend WithEvents StiReport2 As Stimulsoft.Report.StiReport
 End Class

@@ -1,3 +1,28 @@
 Public Class etiquetas
 
+    Private Sub etiquetas_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Mainmenu.seccion("etiquetas")
+        etilist()
+        cargarimpresora()
+    End Sub
+
+    Private Sub etiquetas_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
+        Mainmenu.seccion("etiquetas")
+    End Sub
+
+    Private Sub TextBox4_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox4.TextChanged
+        etilist()
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        SETPRINTETILIST()
+    End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        llenarimpresoras()
+    End Sub
+
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        modifietiquetas.Show()
+    End Sub
 End Class
