@@ -129,9 +129,7 @@ Namespace Global.Stimulsoft.Report
             If template Is Nothing Then Throw New InvalidOperationException("No hay plantilla cargada.")
             If PrinterSettings.ShowDialog Then
                 Using dlg As New PrintDialog
-                    dlg.PrinterSettings.PrinterName = PrinterSettings.PrinterName
                     PrinterSettings.PrintDialogResult = dlg.ShowDialog()
-                    PrinterSettings.PrinterName = dlg.PrinterSettings.PrinterName
                 End Using
             End If
             If PrinterSettings.PrintDialogResult <> DialogResult.OK Then Exit Sub
