@@ -88,13 +88,13 @@ Namespace Global.Stimulsoft.Report
             End Get
         End Property
 
-        ''' <summary>A plain preview: one list per registered table the dictionary knows, every row.</summary>
+        ''' <summary>A plain preview: one list per registered table the dictionary knows, every row (empty tables left out).</summary>
         Public Sub Show()
             Dim frm As New Form With {.Text = ReportName, .Width = 900, .Height = 600, .StartPosition = FormStartPosition.CenterScreen}
             Dim panel As New FlowLayoutPanel With {.Dock = DockStyle.Fill, .AutoScroll = True, .FlowDirection = FlowDirection.TopDown, .WrapContents = False}
             For Each reg As KeyValuePair(Of String, DataSet) In data
                 For Each table As DataTable In reg.Value.Tables
-                    If Not Dictionary.DataSources.Contains(reg.Key & "." & table.TableName) Then Continue For
+                    If table.Rows.Count = 0 OrElse Not Dictionary.DataSources.Contains(reg.Key & "." & table.TableName) Then Continue For
                     panel.Controls.Add(New Label With {.Text = reg.Key & "." & table.TableName & " (" & table.Rows.Count & ")", .AutoSize = True, .Font = New Font(frm.Font, FontStyle.Bold)})
                     Dim lv As New ListView With {.Name = table.TableName, .View = View.Details, .FullRowSelect = True, .GridLines = True, .Width = 850, .Height = 40 + 18 * Math.Min(table.Rows.Count, 12)}
                     For Each col As DataColumn In table.Columns
