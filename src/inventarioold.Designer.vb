@@ -20,6 +20,7 @@ Partial Class inventarioold
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
+        Me.ButtonReporte = New System.Windows.Forms.Button()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.ComboBox1 = New System.Windows.Forms.ComboBox()
         Me.Label2 = New System.Windows.Forms.Label()
@@ -145,11 +146,20 @@ Partial Class inventarioold
         Me.Button5.Name = "Button5"
         Me.Button5.TabIndex = 2
         '
+        'ButtonReporte
+        '
+        Me.ButtonReporte.Location = New System.Drawing.Point(170, 360)
+        Me.ButtonReporte.Size = New System.Drawing.Size(150, 30)
+        Me.ButtonReporte.Text = "Reporte"
+        Me.ButtonReporte.Name = "ButtonReporte"
+        Me.ButtonReporte.UseVisualStyleBackColor = True
+        '
         'inventarioold
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(860, 440)
+        Me.Controls.Add(Me.ButtonReporte)
         Me.Controls.Add(Me.GroupBox3)
         Me.Controls.Add(Me.Button1)
         Me.Controls.Add(Me.ListView1)
@@ -184,4 +194,5 @@ Partial Class inventarioold
     Friend WithEvents Button3 As System.Windows.Forms.Button
     Friend WithEvents Button4 As System.Windows.Forms.Button
     Friend WithEvents Button5 As System.Windows.Forms.Button
+    Friend WithEvents ButtonReporte As System.Windows.Forms.Button
 End Class

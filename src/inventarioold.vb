@@ -48,4 +48,8 @@ Public Class inventarioold
             salirclick()
         End If
     End Sub
+
+    Private Sub ButtonReporte_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonReporte.Click
+        repinvpasDAT()
+    End Sub
 End Class

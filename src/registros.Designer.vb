@@ -20,6 +20,14 @@ Partial Class registros
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
+        Me.ButtonRecDetalleImp = New System.Windows.Forms.Button()
+        Me.ButtonRecImprimir = New System.Windows.Forms.Button()
+        Me.ButtonRecUsuario = New System.Windows.Forms.Button()
+        Me.ButtonRecFechas = New System.Windows.Forms.Button()
+        Me.ButtonEmbDetalleImp = New System.Windows.Forms.Button()
+        Me.ButtonEmbImprimir = New System.Windows.Forms.Button()
+        Me.ButtonEmbUsuario = New System.Windows.Forms.Button()
+        Me.ButtonEmbFechas = New System.Windows.Forms.Button()
         Me.GroupBox1 = New System.Windows.Forms.GroupBox()
         Me.ListView1 = New System.Windows.Forms.ListView()
         Me.CheckBox1 = New System.Windows.Forms.CheckBox()
@@ -459,6 +467,70 @@ Partial Class registros
         Me.Button4.Name = "Button4"
         Me.Button4.TabIndex = 1
         '
+        'ButtonEmbFechas
+        '
+        Me.ButtonEmbFechas.Location = New System.Drawing.Point(620, 204)
+        Me.ButtonEmbFechas.Size = New System.Drawing.Size(110, 26)
+        Me.ButtonEmbFechas.Text = "Por fechas"
+        Me.ButtonEmbFechas.Name = "ButtonEmbFechas"
+        Me.ButtonEmbFechas.UseVisualStyleBackColor = True
+        '
+        'ButtonEmbUsuario
+        '
+        Me.ButtonEmbUsuario.Location = New System.Drawing.Point(740, 204)
+        Me.ButtonEmbUsuario.Size = New System.Drawing.Size(110, 26)
+        Me.ButtonEmbUsuario.Text = "Por usuario"
+        Me.ButtonEmbUsuario.Name = "ButtonEmbUsuario"
+        Me.ButtonEmbUsuario.UseVisualStyleBackColor = True
+        '
+        'ButtonEmbImprimir
+        '
+        Me.ButtonEmbImprimir.Location = New System.Drawing.Point(860, 204)
+        Me.ButtonEmbImprimir.Size = New System.Drawing.Size(110, 26)
+        Me.ButtonEmbImprimir.Text = "Imprimir lista"
+        Me.ButtonEmbImprimir.Name = "ButtonEmbImprimir"
+        Me.ButtonEmbImprimir.UseVisualStyleBackColor = True
+        '
+        'ButtonEmbDetalleImp
+        '
+        Me.ButtonEmbDetalleImp.Location = New System.Drawing.Point(734, 232)
+        Me.ButtonEmbDetalleImp.Size = New System.Drawing.Size(110, 26)
+        Me.ButtonEmbDetalleImp.Text = "Imprimir detalle"
+        Me.ButtonEmbDetalleImp.Name = "ButtonEmbDetalleImp"
+        Me.ButtonEmbDetalleImp.UseVisualStyleBackColor = True
+        '
+        'ButtonRecFechas
+        '
+        Me.ButtonRecFechas.Location = New System.Drawing.Point(620, 204)
+        Me.ButtonRecFechas.Size = New System.Drawing.Size(110, 26)
+        Me.ButtonRecFechas.Text = "Por fechas"
+        Me.ButtonRecFechas.Name = "ButtonRecFechas"
+        Me.ButtonRecFechas.UseVisualStyleBackColor = True
+        '
+        'ButtonRecUsuario
+        '
+        Me.ButtonRecUsuario.Location = New System.Drawing.Point(740, 204)
+        Me.ButtonRecUsuario.Size = New System.Drawing.Size(110, 26)
+        Me.ButtonRecUsuario.Text = "Por usuario"
+        Me.ButtonRecUsuario.Name = "ButtonRecUsuario"
+        Me.ButtonRecUsuario.UseVisualStyleBackColor = True
+        '
+        'ButtonRecImprimir
+        '
+        Me.ButtonRecImprimir.Location = New System.Drawing.Point(860, 204)
+        Me.ButtonRecImprimir.Size = New System.Drawing.Size(110, 26)
+        Me.ButtonRecImprimir.Text = "Imprimir lista"
+        Me.ButtonRecImprimir.Name = "ButtonRecImprimir"
+        Me.ButtonRecImprimir.UseVisualStyleBackColor = True
+        '
+        'ButtonRecDetalleImp
+        '
+        Me.ButtonRecDetalleImp.Location = New System.Drawing.Point(734, 232)
+        Me.ButtonRecDetalleImp.Size = New System.Drawing.Size(110, 26)
+        Me.ButtonRecDetalleImp.Text = "Imprimir detalle"
+        Me.ButtonRecDetalleImp.Name = "ButtonRecDetalleImp"
+        Me.ButtonRecDetalleImp.UseVisualStyleBackColor = True
+        '
         'registros
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
@@ -471,6 +543,9 @@ Partial Class registros
         Me.Controls.Add(Me.Button5)
         Me.Controls.Add(Me.GroupBox2)
         Me.Controls.Add(Me.GroupBox1)
+        Me.GroupBox1.Controls.Add(Me.ButtonEmbImprimir)
+        Me.GroupBox1.Controls.Add(Me.ButtonEmbUsuario)
+        Me.GroupBox1.Controls.Add(Me.ButtonEmbFechas)
         Me.GroupBox1.Controls.Add(Me.ListView1)
         Me.GroupBox1.Controls.Add(Me.CheckBox1)
         Me.GroupBox1.Controls.Add(Me.Label10)
@@ -490,6 +565,9 @@ Partial Class registros
         Me.GroupBox1.Controls.Add(Me.TextBox10)
         Me.GroupBox1.Controls.Add(Me.Label17)
         Me.GroupBox1.Controls.Add(Me.CheckBox3)
+        Me.GroupBox2.Controls.Add(Me.ButtonRecImprimir)
+        Me.GroupBox2.Controls.Add(Me.ButtonRecUsuario)
+        Me.GroupBox2.Controls.Add(Me.ButtonRecFechas)
         Me.GroupBox2.Controls.Add(Me.ListView2)
         Me.GroupBox2.Controls.Add(Me.CheckBox2)
         Me.GroupBox2.Controls.Add(Me.Label50)
@@ -509,8 +587,10 @@ Partial Class registros
         Me.GroupBox2.Controls.Add(Me.TextBox12)
         Me.GroupBox2.Controls.Add(Me.Label57)
         Me.GroupBox2.Controls.Add(Me.CheckBox4)
+        Me.GroupBox3.Controls.Add(Me.ButtonEmbDetalleImp)
         Me.GroupBox3.Controls.Add(Me.ListView3)
         Me.GroupBox3.Controls.Add(Me.Button3)
+        Me.GroupBox4.Controls.Add(Me.ButtonRecDetalleImp)
         Me.GroupBox4.Controls.Add(Me.ListView4)
         Me.GroupBox4.Controls.Add(Me.Button4)
         Me.Name = "registros"
@@ -574,4 +654,12 @@ Partial Class registros
     Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
     Friend WithEvents ListView4 As System.Windows.Forms.ListView
     Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents ButtonEmbFechas As System.Windows.Forms.Button
+    Friend WithEvents ButtonEmbUsuario As System.Windows.Forms.Button
+    Friend WithEvents ButtonEmbImprimir As System.Windows.Forms.Button
+    Friend WithEvents ButtonEmbDetalleImp As System.Windows.Forms.Button
+    Friend WithEvents ButtonRecFechas As System.Windows.Forms.Button
+    Friend WithEvents ButtonRecUsuario As System.Windows.Forms.Button
+    Friend WithEvents ButtonRecImprimir As System.Windows.Forms.Button
+    Friend WithEvents ButtonRecDetalleImp As System.Windows.Forms.Button
 End Class

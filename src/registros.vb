@@ -48,4 +48,36 @@ Public Class registros
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         Hide()
     End Sub
+
+    Private Sub ButtonEmbFechas_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonEmbFechas.Click
+        embarquerep()
+    End Sub
+
+    Private Sub ButtonEmbUsuario_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonEmbUsuario.Click
+        embarquerepuser()
+    End Sub
+
+    Private Sub ButtonEmbImprimir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonEmbImprimir.Click
+        reporteemb()
+    End Sub
+
+    Private Sub ButtonEmbDetalleImp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonEmbDetalleImp.Click
+        artiembrep()
+    End Sub
+
+    Private Sub ButtonRecFechas_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonRecFechas.Click
+        recepcionrep()
+    End Sub
+
+    Private Sub ButtonRecUsuario_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonRecUsuario.Click
+        recepcionrepuser()
+    End Sub
+
+    Private Sub ButtonRecImprimir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonRecImprimir.Click
+        reporterec()
+    End Sub
+
+    Private Sub ButtonRecDetalleImp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonRecDetalleImp.Click
+        artirecrep()
+    End Sub
 End Class
