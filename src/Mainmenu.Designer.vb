@@ -20,6 +20,7 @@ Partial Class Mainmenu
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
+        Me.StiReport2 = New Stimulsoft.Report.StiReport()
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
         Me.Panel1 = New System.Windows.Forms.Panel()
         Me.Button1 = New System.Windows.Forms.Button()
@@ -264,4 +265,5 @@ Partial Class Mainmenu
     Friend WithEvents AyudaMenu As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents StatusItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AboutItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents StiReport2 As Stimulsoft.Report.StiReport
 End Class
