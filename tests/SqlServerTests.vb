@@ -1,4 +1,6 @@
+Imports System.Reflection
 Imports Mono.Data.Sqlite
+Imports NPOI.HSSF.UserModel
 
 ''' <summary>The SQL Server stand-in (stubs/SqlServer) for one test class: user sa / secret, a free loopback port.</summary>
 Public Class SqlServerStandIn
@@ -55,15 +57,124 @@ Public Class SqlServerTests
         server.Sql("INSERT INTO t_maquinas (ID, Codigo, Nombre) VALUES (1, '" & strSN & "', 'Pruebas')")
     End Sub
 
+    Private Sub SignIn()
+        Prepare()
+        Ui.SignIn(fresh:=False)
+    End Sub
+
+    Private Function Rows(ByVal query As String) As String()
+        Return server.Sql(query).Rows.Cast(Of DataRow).Select(Function(r) String.Join("|", r.ItemArray)).ToArray()
+    End Function
+
+    ''' <summary>Raises a control's event as the user's action would (Enter key, double click).</summary>
+    Private Sub Raise(ByVal c As Control, ByVal method As String, ByVal e As EventArgs)
+        c.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(c, {e})
+    End Sub
+
+    Private Sub Choose(ByVal combo As ComboBox, ByVal text As String)
+        combo.SelectedIndex = combo.Items.IndexOf(text)
+    End Sub
+
     <Fact>
     Public Sub SignInThroughSqlServer()
         Ui.Run(Sub()
-                   Prepare()
-                   Ui.SignIn(fresh:=False)
+                   SignIn()
                    Assert.Equal("2", TIPCON)
                    Assert.Equal(ConnectionState.Open, BDEXP.State)
                    Assert.Equal("Pruebas", MAQUINA)
                    Assert.Equal("admin", Usuario)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ProductAddedAndEditedThroughSqlServer()
+        Ui.Run(Sub()
+                   SignIn()
+                   Forms.Mainmenu.ArticulosItem.PerformClick()
+                   Forms.Mainmenu.Button1.PerformClick()
+                   With Forms.productosalta
+                       .TextBox1.Text = "A1"
+                       .TextBox2.Text = "Martillo"
+                       Choose(.ComboBox1, "General")
+                       Choose(.ComboBox2, "Proveedor de Sistema")
+                       Choose(.ComboBox3, "Pieza")
+                       .TextBox3.Text = "10" : .TextBox4.Text = "15" : .TextBox5.Text = "2" : .TextBox6.Text = "3"
+                       .Button5.PerformClick()
+                   End With
+                   Assert.Contains("Registro Guardado Correctamente", Ui.Messages)
+                   Dim item = Forms.productos.ListView1.Items.Cast(Of ListViewItem).Single(Function(i) i.Text = "A1")
+                   item.Focused = True
+                   item.Selected = True
+                   Forms.Mainmenu.Button2.PerformClick()
+                   Assert.Equal("Martillo", Forms.productosalta.TextBox2.Text)
+                   Forms.productosalta.TextBox2.Text = "Martillo grande"
+                   Forms.productosalta.Button1.PerformClick()
+                   Assert.Contains("Producto Actualizado Correctamente", Ui.Messages)
+                   Assert.Equal({"A1|General|Martillo grande|Proveedor de Sistema|Pieza|10|15|2|3"}, Rows("SELECT * FROM q_productos"))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ClosedShipmentLowersStockThroughSqlServer()
+        Ui.Run(Sub()
+                   SignIn()
+                   server.Sql("INSERT INTO t_productos (Codigo, Categoria, Descripcion, Proveedor, Medida, Costo, Precio_Venta, Cantidad) VALUES ('A1', 1, 'Tornillo', 1, 1, 0, 0, 10), ('B1', 1, 'Tuerca', 1, 1, 0, 0, 5);" &
+                              "INSERT INTO t_clientes (N_Cliente, Nombre) VALUES (1, 'Comercial Norte')")
+                   Forms.Mainmenu.EmbarquesItem.PerformClick()
+                   Forms.Mainmenu.Button1.PerformClick()
+                   For Each code In {"A1", "A1", "B1"}
+                       Forms.embarques.TextBox1.Text = code
+                       Raise(Forms.embarques.TextBox1, "OnKeyDown", New KeyEventArgs(Keys.Enter))
+                   Next
+                   Forms.embarques.Button1.PerformClick()
+                   Forms.embarques.TextBox6.Text = "norte"
+                   Forms.embarques.ListView2.FocusedItem = Forms.embarques.ListView2.Items(0)
+                   Raise(Forms.embarques.ListView2, "OnDoubleClick", EventArgs.Empty)
+                   Forms.embarques.Button7.PerformClick()
+                   Assert.Contains("Embarque Guardado con Exito", Ui.Messages)
+                   Assert.Equal({"A1|8", "B1|4"}, Rows("SELECT Codigo, Cantidad FROM t_productos ORDER BY Codigo"))
+                   Assert.Equal({"1|Comercial Norte|1|Cerrado"}, Rows("SELECT ID, Cliente, Verificado, Maquina FROM t_emb_detalle"))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ShipmentHistoryListsThroughSqlServer()
+        Ui.Run(Sub()
+                   SignIn()
+                   server.Sql("INSERT INTO t_emb_detalle (ID, Embarco, Cliente, Fecha, Verificado, Maquina) VALUES " &
+                              "(1, 'admin', 'Uno', '10/05/2024', 1, 'Cerrado'), (2, 'admin', 'Dos', '20/06/2024', 1, 'Cerrado'), (3, 'admin', '', '21/06/2024', 0, 'PC')")
+                   Forms.Mainmenu.RegistrosItem.PerformClick()
+                   Dim ids = Function() Forms.registros.ListView1.Items.Cast(Of ListViewItem).Select(Function(i) i.Text).ToArray()
+                   Assert.Equal({"2", "1"}, ids())
+                   Forms.registros.TextBox9.Text = "01/05/2024"
+                   Forms.registros.TextBox10.Text = "15/05/2024"
+                   Forms.registros.ButtonEmbFechas.PerformClick()
+                   Assert.Equal({"1"}, ids())
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ExcelImportSavesThroughSqlServer()
+        Dim book As New HSSFWorkbook()
+        Dim sheet = book.CreateSheet("Hoja1")
+        For Each r In {({"Codigo", "Descripcion"}), ({"M-1", "Martillo"})}
+            Dim line = sheet.CreateRow(sheet.PhysicalNumberOfRows)
+            line.CreateCell(0).SetCellValue(r(0))
+            line.CreateCell(1).SetCellValue(r(1))
+        Next
+        Dim file = IO.Path.Combine(server.Folder, "importar.xls")
+        Using stream As New IO.FileStream(file, IO.FileMode.Create)
+            book.Write(stream)
+        End Using
+        Ui.Run(Sub()
+                   SignIn()
+                   Forms.importarexcel.Show()
+                   Forms.importarexcel.TextBox1.Text = "Hoja1"
+                   Ui.Answer(file)
+                   Forms.importarexcel.Button1.PerformClick()
+                   Forms.importarexcel.Button3.PerformClick()
+                   Assert.Contains("Proceso Finalizado....", Ui.Messages)
+                   Assert.Equal({"M-1|Martillo|1|1|1"}, Rows("SELECT Codigo, Descripcion, Categoria, Proveedor, Medida FROM t_productos"))
                End Sub)
     End Sub
 
