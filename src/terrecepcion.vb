@@ -1,0 +1,24 @@
+Public Class terrecepcion
+
+    Private Sub terrecepcion_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        reclistt()
+        emblistt()
+    End Sub
+
+    ''' <summary>
+    ''' actrec empties the terminal's receptions but does not refill the list.
+    ''' </summary>
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        actrec()
+        reclistt()
+    End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        actemb()
+        emblistt()
+    End Sub
+
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        Me.Hide()
+    End Sub
+End Class
