@@ -35,44 +35,10 @@ Public Class TerminalTests
         Return dt
     End Function
 
-    ''' <summary>
-    ''' Clicks a button that opens the program's .sdf file dialog and picks the file in it. Ui's timer
-    ''' cancels every modal box it sees, but does not tick again while one of its ticks runs; so the
-    ''' click runs from a box that Ui's timer is answering, and a timer of its own picks the file.
-    ''' The box disables the other windows while it is up; the click needs its own enabled.
-    ''' </summary>
-    Private Sub Choosing(ByVal file As String, ByVal button As Button)
-        Dim picker As New Timer With {.Interval = 20}
-        AddHandler picker.Tick, Sub()
-                                    For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                        If f.Modal AndAlso f.Visible AndAlso f.GetType().Name = "DialogForm" Then
-                                            picker.Stop()
-                                            f.Controls.OfType(Of ComboBox)().Last(Function(c) c.GetType() Is GetType(ComboBox)).Text = file
-                                            f.Controls.OfType(Of Button)().First(Function(b) b.Text = "Open").PerformClick()
-                                        End If
-                                    Next
-                                End Sub
-        Dim failure As Exception = Nothing
-        Dim host As New Form, box As New TextBox
-        host.Controls.Add(box)
-        AddHandler box.TextChanged, Sub()
-                                        Try
-                                            picker.Start()
-                                            Forms.Mainmenu.Enabled = True
-                                            button.FindForm().Enabled = True
-                                            button.PerformClick()
-                                        Catch ex As Exception
-                                            failure = ex
-                                        End Try
-                                    End Sub
-        Ui.Answer(file)
-        host.ShowDialog()
-        If failure IsNot Nothing Then Throw failure
-    End Sub
-
     Private Sub OpenTerminal(ByVal file As String)
         Forms.Mainmenu.abrir(Forms.wizter, "")
-        Choosing(file, Forms.wizter.Button1)
+        Ui.Answer(file)
+        Forms.wizter.Button1.PerformClick()
     End Sub
 
     <Fact>
@@ -155,7 +121,8 @@ Public Class TerminalTests
                    Ui.Exec("INSERT INTO t_productos (Codigo, Categoria, Descripcion, Proveedor, Medida, Costo, Precio_Venta, Inventario_Minimo, Cantidad) VALUES ('C3', 1, 'Sierra', 1, 1, 0, 0, 0, 0)")
                    Ui.Exec("INSERT INTO t_userter (ID, Usuario, Pass) VALUES (1, 'juan', '123')")
                    Forms.Mainmenu.abrir(Forms.confiter, "confiter")
-                   Choosing(file, Forms.confiter.Button3)
+                   Ui.Answer(file)
+                   Forms.confiter.Button3.PerformClick()
                    Assert.True(Forms.confiter.GroupBox1.Enabled)
                    Forms.confiter.Button5.PerformClick()
                    Assert.Equal("C3:Sierra", Term(file, "SELECT Codigo || ':' || Descripcion FROM t_articulos").Rows.Cast(Of DataRow).Single()(0))
