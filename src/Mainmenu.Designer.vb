@@ -47,6 +47,7 @@ Partial Class Mainmenu
         Me.RegistrosItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.EtiquetasItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.TerminalMenu = New System.Windows.Forms.ToolStripMenuItem()
+        Me.WizterItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ConfiterItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.AyudaMenu = New System.Windows.Forms.ToolStripMenuItem()
         Me.StatusItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -192,7 +193,11 @@ Partial Class Mainmenu
         'TerminalMenu
         '
         Me.TerminalMenu.Text = "&Terminal"
-        Me.TerminalMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ConfiterItem})
+        Me.TerminalMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.WizterItem, Me.ConfiterItem})
+        '
+        'WizterItem
+        '
+        Me.WizterItem.Text = "Importar de Terminal..."
         '
         'ConfiterItem
         '
@@ -261,6 +266,7 @@ Partial Class Mainmenu
     Friend WithEvents RegistrosItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents EtiquetasItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents TerminalMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WizterItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ConfiterItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AyudaMenu As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents StatusItem As System.Windows.Forms.ToolStripMenuItem

@@ -119,6 +119,10 @@ Public Class Mainmenu
         abrir(etiquetas, "etiquetas")
     End Sub
 
+    Private Sub WizterItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WizterItem.Click
+        abrir(wizter, "")
+    End Sub
+
     Private Sub ConfiterItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ConfiterItem.Click
         abrir(confiter, "confiter")
     End Sub

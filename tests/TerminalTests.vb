@@ -36,7 +36,7 @@ Public Class TerminalTests
     End Function
 
     Private Sub OpenTerminal(ByVal file As String)
-        Forms.Mainmenu.abrir(Forms.wizter, "")
+        Forms.Mainmenu.WizterItem.PerformClick()
         Ui.Answer(file)
         Forms.wizter.Button1.PerformClick()
     End Sub
@@ -139,7 +139,7 @@ Public Class TerminalTests
     Public Sub NoFileChosenOpensNoTerminal()
         Ui.Run(Sub()
                    Ui.SignIn()
-                   Forms.Mainmenu.abrir(Forms.wizter, "")
+                   Forms.Mainmenu.WizterItem.PerformClick()
                    Forms.wizter.Button1.PerformClick()
                    Assert.Contains("Selecciona una Base de Datos Valida.", Ui.Messages)
                    Assert.False(Forms.terminal.Visible)
