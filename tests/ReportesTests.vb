@@ -98,9 +98,14 @@ Public Class ReportesTests
     Public Sub SavedPrinterComesBackForTheSameUser()
         Ui.Run(Sub()
                    Ui.SignIn()
-                   Ui.Exec("INSERT INTO t_user (Usuario, Contra, Impresora) VALUES ('otro', 'x', 'Bodega'); UPDATE t_user SET Impresora = 'Oficina' WHERE Usuario = 'admin'")
+                   Ui.Exec("INSERT INTO t_user (Usuario, Contra, Impresora) VALUES ('otro', 'x', 'Bodega')")
                    Forms.Mainmenu.EtiquetasItem.PerformClick()
-                   Assert.Equal("Oficina", Forms.etiquetas.TextBox3.Text)
+                   Ui.Answer(MsgBoxResult.Ok)
+                   Forms.etiquetas.Button2.PerformClick()
+                   Assert.Equal("PDF", Forms.etiquetas.TextBox3.Text)
+                   Forms.etiquetas.TextBox3.Text = ""
+                   cargarimpresora()
+                   Assert.Equal("PDF", Forms.etiquetas.TextBox3.Text)
                End Sub)
     End Sub
 

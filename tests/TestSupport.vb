@@ -18,7 +18,7 @@ Friend Module Ui
     Public ReadOnly Messages As New List(Of String)
     Private ReadOnly answers As New Queue(Of Object)
 
-    ''' <summary>Answers for the next boxes: a MsgBoxResult for a message box, a String for an input box or a file dialog (the file's path).</summary>
+    ''' <summary>Answers for the next boxes: a MsgBoxResult for a message box, a String for an input box or a file dialog (the file's path), OK for a print dialog.</summary>
     Public Sub Answer(ByVal ParamArray values() As Object)
         SyncLock answers
             For Each v In values
@@ -61,9 +61,12 @@ Friend Module Ui
                 If answers.Count > 0 Then answer = answers.Dequeue()
             End SyncLock
             If f.GetType().FullName = "System.Windows.Forms.CommonDialog+DialogForm" Then
-                ' Mono's file dialog: a queued String is typed as the file name and opened; with none, it is cancelled.
+                ' Mono's file and print dialogs: a queued String is typed as the file name and opened, a
+                ' queued OK accepts the dialog as it stands; with none, it is cancelled.
                 If TypeOf answer Is String Then
                     f.Controls.OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = CStr(answer)
+                    CType(f.AcceptButton, Button).PerformClick()
+                ElseIf TypeOf answer Is MsgBoxResult AndAlso CType(answer, MsgBoxResult) = MsgBoxResult.Ok Then
                     CType(f.AcceptButton, Button).PerformClick()
                 Else
                     f.DialogResult = DialogResult.Cancel
