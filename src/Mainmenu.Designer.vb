@@ -65,16 +65,17 @@ Partial Class Mainmenu
         '
         'Panel1
         '
-        Me.Panel1.Dock = System.Windows.Forms.DockStyle.Top
-        Me.Panel1.Size = New System.Drawing.Size(1024, 64)
+        Me.Panel1.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Panel1.Location = New System.Drawing.Point(0, 24)
+        Me.Panel1.Size = New System.Drawing.Size(1024, 88)
         Me.Panel1.BackColor = System.Drawing.Color.Silver
         Me.Panel1.Name = "Panel1"
         Me.Panel1.TabIndex = 1
         '
         'Button1
         '
-        Me.Button1.Location = New System.Drawing.Point(8, 8)
-        Me.Button1.Size = New System.Drawing.Size(90, 48)
+        Me.Button1.Location = New System.Drawing.Point(8, 12)
+        Me.Button1.Size = New System.Drawing.Size(90, 64)
         Me.Button1.Text = "Nuevo"
         Me.Button1.Enabled = False
         Me.Button1.Name = "Button1"
@@ -82,8 +83,8 @@ Partial Class Mainmenu
         '
         'Button2
         '
-        Me.Button2.Location = New System.Drawing.Point(104, 8)
-        Me.Button2.Size = New System.Drawing.Size(90, 48)
+        Me.Button2.Location = New System.Drawing.Point(104, 12)
+        Me.Button2.Size = New System.Drawing.Size(90, 64)
         Me.Button2.Text = "Editar"
         Me.Button2.Enabled = False
         Me.Button2.Name = "Button2"
@@ -91,8 +92,8 @@ Partial Class Mainmenu
         '
         'Button3
         '
-        Me.Button3.Location = New System.Drawing.Point(200, 8)
-        Me.Button3.Size = New System.Drawing.Size(90, 48)
+        Me.Button3.Location = New System.Drawing.Point(200, 12)
+        Me.Button3.Size = New System.Drawing.Size(90, 64)
         Me.Button3.Text = "Borrar"
         Me.Button3.Enabled = False
         Me.Button3.Name = "Button3"
@@ -100,8 +101,8 @@ Partial Class Mainmenu
         '
         'Button4
         '
-        Me.Button4.Location = New System.Drawing.Point(296, 8)
-        Me.Button4.Size = New System.Drawing.Size(90, 48)
+        Me.Button4.Location = New System.Drawing.Point(296, 12)
+        Me.Button4.Size = New System.Drawing.Size(90, 64)
         Me.Button4.Text = "Cerrar"
         Me.Button4.Enabled = False
         Me.Button4.Name = "Button4"

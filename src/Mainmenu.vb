@@ -29,6 +29,8 @@ Public Class Mainmenu
     ''' The permissions stored by login (t_user.c1..c7) decide which entries this user may open.
     ''' </summary>
     Private Sub Mainmenu_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' The toolbar lies over the top 88 px of the MDI area, above the forms opened at Top 88.
+        Panel1.BringToFront()
         EmpresaItem.Enabled = empresab = "1"
         ArticulosItem.Enabled = articulosb = "1"
         CategoriasItem.Enabled = articulosb = "1"
