@@ -51,16 +51,9 @@ Module MODusuarios
     End Sub
 
     ''' <summary>
-    ''' Opens usuariosalta on the selected user. TextBox1 keeps the old name, which the update uses
-    ''' as its WHERE key.
+    ''' The t_user row named usu, if there is one.
     ''' </summary>
-    Public Sub userfill()
-        Dim usu As String = usuarios.id.Text
-        If usu = "" Then
-            MsgBox("Selecciona un usuario a editar", MsgBoxStyle.Information)
-            Exit Sub
-        End If
-
+    Private Function userrows(ByVal usu As String) As DataTable
         Dim dt As New DataTable()
         If TIPCON = 1 Then
             Dim cmd As New OleDbCommand()
@@ -79,6 +72,21 @@ Module MODusuarios
             ddr = New SqlDataAdapter(cmd)
             ddr.Fill(dt)
         End If
+        Return dt
+    End Function
+
+    ''' <summary>
+    ''' Opens usuariosalta on the selected user. TextBox1 keeps the old name, which the update uses
+    ''' as its WHERE key.
+    ''' </summary>
+    Public Sub userfill()
+        Dim usu As String = usuarios.id.Text
+        If usu = "" Then
+            MsgBox("Selecciona un usuario a editar", MsgBoxStyle.Information)
+            Exit Sub
+        End If
+
+        Dim dt As DataTable = userrows(usu)
 
         usuariosalta.TextBox1.Text = usu
         usuariosalta.TextBox2.Text = dt.Rows(0)("Usuario").ToString
@@ -131,24 +139,7 @@ Module MODusuarios
 
         ' A new name, or a renamed user, must not take a name already in t_user.
         If olduser = "NEW" Or usu <> olduser Then
-            Dim dt As New DataTable()
-            If TIPCON = 1 Then
-                Dim cmd As New OleDbCommand()
-                Dim ddr As New OleDbDataAdapter()
-                cmd.CommandText = "SELECT * from t_user where Usuario = ?"
-                cmd.Parameters.AddWithValue("@Usuario", usu)
-                cmd.Connection = DBACC
-                ddr = New OleDbDataAdapter(cmd)
-                ddr.Fill(dt)
-            Else
-                Dim cmd As New SqlCommand()
-                Dim ddr As New SqlDataAdapter()
-                cmd.CommandText = "SELECT * from t_user where Usuario = @Usuario"
-                cmd.Parameters.AddWithValue("@Usuario", usu)
-                cmd.Connection = BDEXP
-                ddr = New SqlDataAdapter(cmd)
-                ddr.Fill(dt)
-            End If
+            Dim dt As DataTable = userrows(usu)
             If dt.Rows.Count > 0 Then
                 MsgBox("El Usuario: " & usu & " Ya Existe en los Registros", MsgBoxStyle.Exclamation, "USUARIO EXISTENTE")
                 Exit Sub
