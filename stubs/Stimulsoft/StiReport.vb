@@ -5,7 +5,7 @@
 ' (labels) or <DataSource Name="..."><Table Name="..."/></DataSource> (reports); see
 ' src/Reportes/REPMOD. Show opens a plain window listing every row of the registered tables the
 ' dictionary knows (ImportXMLSchema, Synchronize); Design opens a window showing the template and its
-' variables; Print has no printer to go to, so it writes each copy into
+' variables; Print renders no label, so it writes each copy into
 ' StartupPath/Impresiones/<printer>.txt.
 Imports System.ComponentModel
 Imports System.IO
@@ -123,7 +123,7 @@ Namespace Global.Stimulsoft.Report
             frm.Show()
         End Sub
 
-        ''' <summary>No printer here: each copy is appended to Impresiones/&lt;printer&gt;.txt beside the
+        ''' <summary>Nothing is rendered: each copy is appended to Impresiones/&lt;printer&gt;.txt beside the
         ''' program. An empty printer name stands for the default printer.</summary>
         Public Sub Print()
             If template Is Nothing Then Throw New InvalidOperationException("No hay plantilla cargada.")
