@@ -97,6 +97,7 @@ Public Class ReportesTests
     <Fact>
     Public Sub SavedPrinterComesBackForTheSameUser()
         Ui.Run(Sub()
+                   Assert.Contains("PDF", System.Drawing.Printing.PrinterSettings.InstalledPrinters.Cast(Of String)())
                    Ui.SignIn()
                    Ui.Exec("INSERT INTO t_user (Usuario, Contra, Impresora) VALUES ('otro', 'x', 'Bodega')")
                    Forms.Mainmenu.EtiquetasItem.PerformClick()
