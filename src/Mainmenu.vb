@@ -26,6 +26,17 @@ Public Class Mainmenu
     End Sub
 
     ''' <summary>
+    ''' Under Mono a hidden child shown again becomes the active one but may stay drawn behind the
+    ''' others: sending it back and then to the front raises it.
+    ''' </summary>
+    Private Sub Mainmenu_MdiChildActivate(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.MdiChildActivate
+        Dim activo As Form = ActiveMdiChild
+        If activo Is Nothing Then Exit Sub
+        activo.SendToBack()
+        activo.BringToFront()
+    End Sub
+
+    ''' <summary>
     ''' The permissions stored by login (t_user.c1..c7) decide which entries this user may open.
     ''' </summary>
     Private Sub Mainmenu_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

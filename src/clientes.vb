@@ -1,8 +1,13 @@
 Public Class clientes
 
-    Private Sub clientes_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    ''' <summary>
+    ''' Hidden, not closed, when left: each time it is shown it lists what the database holds now.
+    ''' </summary>
+    Private Sub clientes_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
+        If Not Visible Then Exit Sub
         Mainmenu.seccion("clientes")
         clienteslist()
+        id.Text = ""
     End Sub
 
     Private Sub clientes_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
@@ -11,6 +16,7 @@ Public Class clientes
 
     Private Sub TextBox7_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox7.TextChanged
         buscarcli()
+        id.Text = ""
     End Sub
 
     ''' <summary>

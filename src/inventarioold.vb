@@ -1,8 +1,15 @@
 Public Class inventarioold
 
-    Private Sub inventarioold_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    ''' <summary>
+    ''' Hidden, not closed, when left: each time it is shown it lists the closed counts anew, and
+    ''' the count still chosen is shown again with the stock of now.
+    ''' </summary>
+    Private Sub inventarioold_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
+        If Not Visible Then Exit Sub
         Mainmenu.seccion("verifi")
+        Dim elegido As String = ComboBox1.Text
         comboinvold()
+        ComboBox1.SelectedIndex = ComboBox1.Items.IndexOf(elegido)
     End Sub
 
     Private Sub inventarioold_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated

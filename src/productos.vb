@@ -12,21 +12,20 @@ Public Class productos
         End If
     End Sub
 
-    Private Sub productos_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Mainmenu.seccion("articulos")
-        productolist()
-        combosstock()
-        prodcombos()
-        seleccion()
-    End Sub
-
     Private Sub productos_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         Mainmenu.seccion("articulos")
         seleccion()
     End Sub
 
-    ' prodalta and produpdate refill the list and then show this form again.
+    ''' <summary>
+    ''' Hidden, not closed, when left: each time it is shown it lists what the database holds now.
+    ''' </summary>
     Private Sub productos_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
+        If Not Visible Then Exit Sub
+        Mainmenu.seccion("articulos")
+        productolist()
+        combosstock()
+        prodcombos()
         seleccion()
     End Sub
 

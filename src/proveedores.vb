@@ -1,8 +1,13 @@
 Public Class proveedores
 
-    Private Sub proveedores_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    ''' <summary>
+    ''' Hidden, not closed, when left: each time it is shown it lists what the database holds now.
+    ''' </summary>
+    Private Sub proveedores_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
+        If Not Visible Then Exit Sub
         Mainmenu.seccion("proveedores")
         provelist()
+        id.Text = ""
     End Sub
 
     Private Sub proveedores_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated

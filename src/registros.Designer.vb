@@ -84,7 +84,7 @@ Partial Class registros
         'GroupBox1
         '
         Me.GroupBox1.Location = New System.Drawing.Point(8, 8)
-        Me.GroupBox1.Size = New System.Drawing.Size(984, 266)
+        Me.GroupBox1.Size = New System.Drawing.Size(984, 250)
         Me.GroupBox1.Text = "Embarques"
         Me.GroupBox1.Name = "GroupBox1"
         Me.GroupBox1.TabIndex = 0
@@ -96,14 +96,14 @@ Partial Class registros
         Me.ListView1.MultiSelect = False
         Me.ListView1.HideSelection = False
         Me.ListView1.Location = New System.Drawing.Point(10, 20)
-        Me.ListView1.Size = New System.Drawing.Size(600, 200)
+        Me.ListView1.Size = New System.Drawing.Size(600, 184)
         Me.ListView1.Name = "ListView1"
         Me.ListView1.TabIndex = 0
         '
         'CheckBox1
         '
         Me.CheckBox1.AutoSize = True
-        Me.CheckBox1.Location = New System.Drawing.Point(10, 232)
+        Me.CheckBox1.Location = New System.Drawing.Point(10, 216)
         Me.CheckBox1.Text = "Solo embarques de terminal"
         Me.CheckBox1.Name = "CheckBox1"
         Me.CheckBox1.TabIndex = 1
@@ -244,8 +244,8 @@ Partial Class registros
         '
         'GroupBox2
         '
-        Me.GroupBox2.Location = New System.Drawing.Point(8, 278)
-        Me.GroupBox2.Size = New System.Drawing.Size(984, 266)
+        Me.GroupBox2.Location = New System.Drawing.Point(8, 262)
+        Me.GroupBox2.Size = New System.Drawing.Size(984, 250)
         Me.GroupBox2.Text = "Recepciones"
         Me.GroupBox2.Name = "GroupBox2"
         Me.GroupBox2.TabIndex = 1
@@ -257,14 +257,14 @@ Partial Class registros
         Me.ListView2.MultiSelect = False
         Me.ListView2.HideSelection = False
         Me.ListView2.Location = New System.Drawing.Point(10, 20)
-        Me.ListView2.Size = New System.Drawing.Size(600, 200)
+        Me.ListView2.Size = New System.Drawing.Size(600, 184)
         Me.ListView2.Name = "ListView2"
         Me.ListView2.TabIndex = 0
         '
         'CheckBox2
         '
         Me.CheckBox2.AutoSize = True
-        Me.CheckBox2.Location = New System.Drawing.Point(10, 232)
+        Me.CheckBox2.Location = New System.Drawing.Point(10, 216)
         Me.CheckBox2.Text = "Solo recepciones de terminal"
         Me.CheckBox2.Name = "CheckBox2"
         Me.CheckBox2.TabIndex = 1
@@ -405,7 +405,7 @@ Partial Class registros
         '
         'Button5
         '
-        Me.Button5.Location = New System.Drawing.Point(892, 552)
+        Me.Button5.Location = New System.Drawing.Point(892, 520)
         Me.Button5.Size = New System.Drawing.Size(100, 26)
         Me.Button5.Text = "Cerrar"
         Me.Button5.Name = "Button5"
@@ -414,7 +414,7 @@ Partial Class registros
         'GroupBox3
         '
         Me.GroupBox3.Location = New System.Drawing.Point(8, 8)
-        Me.GroupBox3.Size = New System.Drawing.Size(984, 266)
+        Me.GroupBox3.Size = New System.Drawing.Size(984, 250)
         Me.GroupBox3.Text = "Detalle de Embarque"
         Me.GroupBox3.Visible = False
         Me.GroupBox3.Name = "GroupBox3"
@@ -427,13 +427,13 @@ Partial Class registros
         Me.ListView3.MultiSelect = False
         Me.ListView3.HideSelection = False
         Me.ListView3.Location = New System.Drawing.Point(10, 20)
-        Me.ListView3.Size = New System.Drawing.Size(964, 206)
+        Me.ListView3.Size = New System.Drawing.Size(964, 190)
         Me.ListView3.Name = "ListView3"
         Me.ListView3.TabIndex = 0
         '
         'Button3
         '
-        Me.Button3.Location = New System.Drawing.Point(854, 232)
+        Me.Button3.Location = New System.Drawing.Point(854, 216)
         Me.Button3.Size = New System.Drawing.Size(120, 26)
         Me.Button3.Text = "Ocultar Detalle"
         Me.Button3.Name = "Button3"
@@ -441,8 +441,8 @@ Partial Class registros
         '
         'GroupBox4
         '
-        Me.GroupBox4.Location = New System.Drawing.Point(8, 278)
-        Me.GroupBox4.Size = New System.Drawing.Size(984, 266)
+        Me.GroupBox4.Location = New System.Drawing.Point(8, 262)
+        Me.GroupBox4.Size = New System.Drawing.Size(984, 250)
         Me.GroupBox4.Text = "Detalle de Recepcion"
         Me.GroupBox4.Visible = False
         Me.GroupBox4.Name = "GroupBox4"
@@ -455,13 +455,13 @@ Partial Class registros
         Me.ListView4.MultiSelect = False
         Me.ListView4.HideSelection = False
         Me.ListView4.Location = New System.Drawing.Point(10, 20)
-        Me.ListView4.Size = New System.Drawing.Size(964, 206)
+        Me.ListView4.Size = New System.Drawing.Size(964, 190)
         Me.ListView4.Name = "ListView4"
         Me.ListView4.TabIndex = 0
         '
         'Button4
         '
-        Me.Button4.Location = New System.Drawing.Point(854, 232)
+        Me.Button4.Location = New System.Drawing.Point(854, 216)
         Me.Button4.Size = New System.Drawing.Size(120, 26)
         Me.Button4.Text = "Ocultar Detalle"
         Me.Button4.Name = "Button4"
@@ -493,7 +493,7 @@ Partial Class registros
         '
         'ButtonEmbDetalleImp
         '
-        Me.ButtonEmbDetalleImp.Location = New System.Drawing.Point(734, 232)
+        Me.ButtonEmbDetalleImp.Location = New System.Drawing.Point(734, 216)
         Me.ButtonEmbDetalleImp.Size = New System.Drawing.Size(110, 26)
         Me.ButtonEmbDetalleImp.Text = "Imprimir detalle"
         Me.ButtonEmbDetalleImp.Name = "ButtonEmbDetalleImp"
@@ -525,7 +525,7 @@ Partial Class registros
         '
         'ButtonRecDetalleImp
         '
-        Me.ButtonRecDetalleImp.Location = New System.Drawing.Point(734, 232)
+        Me.ButtonRecDetalleImp.Location = New System.Drawing.Point(734, 216)
         Me.ButtonRecDetalleImp.Size = New System.Drawing.Size(110, 26)
         Me.ButtonRecDetalleImp.Text = "Imprimir detalle"
         Me.ButtonRecDetalleImp.Name = "ButtonRecDetalleImp"
@@ -535,7 +535,7 @@ Partial Class registros
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(1000, 584)
+        Me.ClientSize = New System.Drawing.Size(1000, 552)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.MaximizeBox = False
         Me.Controls.Add(Me.GroupBox4)

@@ -1,6 +1,10 @@
 Public Class registros
 
-    Private Sub registros_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    ''' <summary>
+    ''' Hidden, not closed, when left: each time it is shown it lists what the database holds now.
+    ''' </summary>
+    Private Sub registros_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
+        If Not Visible Then Exit Sub
         embrecusers()
         embreg()
         recreg()

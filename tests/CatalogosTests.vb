@@ -61,6 +61,22 @@ Public Class CatalogosTests
     End Sub
 
     <Fact>
+    Public Sub ClientHiddenBySearchIsNeitherEditedNorDeleted()
+        Ui.Run(Sub()
+                   Ui.SignIn()
+                   Ui.Exec("INSERT INTO t_clientes (N_Cliente, Nombre, Direccion, RFC) VALUES (5, 'Viejo', 'Calle 2', 'VIE010101AAA')")
+                   Forms.Mainmenu.ClientesItem.PerformClick()
+                   Pick(Forms.clientes.ListView1, 1, "Viejo")
+                   Forms.clientes.TextBox7.Text = "zzz"
+                   Forms.Mainmenu.Button2.PerformClick()
+                   Forms.Mainmenu.Button3.PerformClick()
+                   Assert.Equal({"Selecciona un cliente a editar", "Selecciona un registro a eliminar"}, Ui.Messages)
+                   Assert.False(Forms.clientesalta.Visible)
+                   Assert.Equal(1, Ui.Sql("SELECT * FROM t_clientes").Rows.Count)
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub ClientWithoutRfcOrWithRepeatedRfcIsRefused()
         Ui.Run(Sub()
                    Ui.SignIn()

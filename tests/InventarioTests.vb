@@ -61,6 +61,21 @@ Public Class InventarioTests
     End Sub
 
     <Fact>
+    Public Sub ApplyFormOpenedAgainListsTheCountClosedMeanwhile()
+        Ui.Run(Sub()
+                   NewCount()
+                   Forms.Mainmenu.VerifiItem.PerformClick()
+                   Assert.Equal(0, Forms.inventarioold.ComboBox1.Items.Count)
+                   Forms.Mainmenu.Button4.PerformClick()
+                   Forms.Mainmenu.InventarioItem.PerformClick()
+                   Enter(Forms.inventario.TextBox3, "A")
+                   Forms.inventario.Button3.PerformClick()
+                   Forms.Mainmenu.VerifiItem.PerformClick()
+                   Assert.Equal({"1"}, Forms.inventarioold.ComboBox1.Items.Cast(Of String).ToArray())
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub FirstScanOfNewCodeShowsItsDescriptionAndOne()
         Ui.Run(Sub()
                    NewCount()

@@ -93,6 +93,23 @@ Public Class TerminalTests
     End Sub
 
     <Fact>
+    Public Sub ReceptionsFormOpenedAgainListsWhatTheTerminalHoldsNow()
+        Ui.Run(Sub()
+                   Ui.SignIn()
+                   Dim file = MakeTerminal()
+                   OpenTerminal(file)
+                   Forms.terminal.Button2.PerformClick()
+                   Forms.terrecepcion.Button3.PerformClick()
+                   Forms.terminal.Button3.PerformClick()
+                   TermExec(file, "INSERT INTO t_recDETAIL VALUES (2, 'ana', 'Proveedor de Sistema', '02/02/2024', 1)")
+                   OpenTerminal(file)
+                   Forms.terminal.Button2.PerformClick()
+                   Assert.Equal({"1", "2"}, Forms.terrecepcion.ListView1.Items.Cast(Of ListViewItem).Select(Function(i) i.Text).ToArray())
+                   Assert.Equal(1, Forms.terrecepcion.ListView2.Items.Count)
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub TerminalUsersAreAddedListedAndDeleted()
         Ui.Run(Sub()
                    Ui.SignIn()
