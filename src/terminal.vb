@@ -12,12 +12,7 @@ Public Class terminal
     ''' Receptions and shipments of the terminal opened by sqlCE (conCE stays open).
     ''' </summary>
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        terrecepcion.MdiParent = Mainmenu
-        terrecepcion.StartPosition = "0,0"
-        terrecepcion.Left = 0
-        terrecepcion.Top = 88
-        terrecepcion.Show()
-        terrecepcion.BringToFront()
+        Mainmenu.abrir(terrecepcion, "")
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
