@@ -2,13 +2,14 @@ Public Class Mainmenu
 
     ''' <summary>
     ''' Shows a form inside this window at (0,88) and, for a section form, makes it the current
-    ''' section of the toolbar.
+    ''' section of the toolbar. One still open is hidden first, so that a list form refills on being shown.
     ''' </summary>
     Public Sub abrir(ByVal frm As Form, ByVal nombre As String)
         frm.MdiParent = Me
         frm.StartPosition = "0,0"
         frm.Left = 0
         frm.Top = 88
+        If frm.Visible Then frm.Hide()
         frm.Show()
         frm.BringToFront()
         If nombre <> "" Then seccion(nombre)

@@ -72,6 +72,12 @@ Public Class InventarioTests
                    Forms.inventario.Button3.PerformClick()
                    Forms.Mainmenu.VerifiItem.PerformClick()
                    Assert.Equal({"1"}, Forms.inventarioold.ComboBox1.Items.Cast(Of String).ToArray())
+                   Forms.Mainmenu.InventarioItem.PerformClick()
+                   Forms.Mainmenu.Button1.PerformClick()
+                   Enter(Forms.inventario.TextBox3, "B")
+                   Forms.inventario.Button3.PerformClick()
+                   Forms.Mainmenu.VerifiItem.PerformClick()
+                   Assert.Equal({"2", "1"}, Forms.inventarioold.ComboBox1.Items.Cast(Of String).ToArray())
                End Sub)
     End Sub
 
