@@ -547,10 +547,9 @@ Module MODcategoria
                         Dim RDfile As New IO.FileStream(empresa.TextBox1.Text, IO.FileMode.Open, IO.FileAccess.Read)
                         Dim Br3 As New IO.BinaryReader(RDfile)
 
-                        ' In Visual Basic the bound is the upper index, so the array holds Length
-                        ' + 1 bytes. A 1000-byte file gives 1001 bytes, and the last one stays
-                        ' zero and is stored as well.
-                        Dim Buff3(RDfile.Length) As Byte
+                        ' In Visual Basic the bound is the upper index, so Length - 1 gives an
+                        ' array of exactly the file's bytes.
+                        Dim Buff3(RDfile.Length - 1) As Byte
                         Br3.Read(Buff3, 0, RDfile.Length)
                         Br3.Close()
                         RDfile.Close()
@@ -563,11 +562,9 @@ Module MODcategoria
                         conn3.Parameters.Add(p2)
 
                         Dim resultado3 As Integer
-                        ' A failed logo write is swallowed, so the success message below still
-                        ' appears.
                         resultado3 = conn3.ExecuteNonQuery
                     Catch ex As Exception
-
+                        MsgBox(ex.Message)
                     End Try
                 End If
             Else
@@ -586,9 +583,9 @@ Module MODcategoria
                         ' The SqlClient branch stores the image currently shown in the picture
                         ' box, re-encoded in its RawFormat, not the file bytes.
                         empresa.PictureBox1.BackgroundImage.Save(stmbase, empresa.PictureBox1.BackgroundImage.RawFormat)
-                        ' GetBuffer returns the stream's internal array, which can be longer than
-                        ' stmbase.Length. Any unused tail bytes are stored as well.
-                        Dim arrImagebase() As Byte = stmbase.GetBuffer
+                        ' ToArray gives the stream's bytes alone, without the unused tail of its
+                        ' internal buffer.
+                        Dim arrImagebase() As Byte = stmbase.ToArray
 
                         'Actualizamos la BD
 
@@ -601,8 +598,7 @@ Module MODcategoria
                 End If
             End If
 
-            ' This is shown once the text update succeeds. In the OleDb branch it appears whether
-            ' or not the logo was saved.
+            ' This is shown once the text update succeeds, after the logo's error if it had one.
             MsgBox("Actualizado Correctamente", MsgBoxStyle.Information)
 
         Catch ex As Exception

@@ -102,9 +102,9 @@ Module MODclientes
         Dim telefono As String = ""
         Dim email As String = ""
         Try
-            ' FocusedItem is Nothing when no row has focus. The exception is swallowed, the form
-            ' opens with empty fields, and Label7 is left blank. Indexes 0 to 6 follow the column
-            ' order in clienteslist: ID, Nombre, Direccion, RFC, Contacto, Telefono, E-mail.
+            ' FocusedItem is Nothing when no row has focus: a message is shown and no edit form
+            ' opens. Indexes 0 to 6 follow the column order in clienteslist: ID, Nombre,
+            ' Direccion, RFC, Contacto, Telefono, E-mail.
             idcliente = clientes.ListView1.Items(clientes.ListView1.FocusedItem.Index()).SubItems(0).Text
             nombre = clientes.ListView1.Items(clientes.ListView1.FocusedItem.Index()).SubItems(1).Text
             direccion = clientes.ListView1.Items(clientes.ListView1.FocusedItem.Index()).SubItems(2).Text
@@ -113,7 +113,8 @@ Module MODclientes
             telefono = clientes.ListView1.Items(clientes.ListView1.FocusedItem.Index()).SubItems(5).Text
             email = clientes.ListView1.Items(clientes.ListView1.FocusedItem.Index()).SubItems(6).Text
         Catch ex As Exception
-
+            MsgBox("Selecciona un cliente a editar", MsgBoxStyle.Information)
+            Exit Sub
         End Try
 
         clientesalta.TextBox1.Text = nombre

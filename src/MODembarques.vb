@@ -531,9 +531,10 @@ Module MODembarques
         If canti = "" Then
             Exit Sub
         Else
-            ' IsNumeric also accepts values such as "2.5" or "-3", and the text is passed
-            ' unchanged to the column. Zero keeps the line with quantity 0.
-            If IsNumeric(canti) Then
+            ' Only a whole quantity of zero or more is taken, as stock is kept in whole units.
+            ' Zero keeps the line with quantity 0.
+            Dim n As Integer
+            If Integer.TryParse(canti, n) AndAlso n >= 0 Then
                 idemb = embarques.TextBox4.Text
                 ''CAMBIO CODIGO
                 If TIPCON = 1 Then

@@ -392,7 +392,8 @@ Module MODexcel
                     ' An existing code is counted as discarded, not updated. This includes a code
                     ' inserted earlier in this same loop from a repeated sheet row.
                     If dtserial.Rows.Count = 0 Then
-                        code = importarexcel.DataGridView1.Rows.Item(i).Cells(1).Value.ToString()
+                        ' An empty description cell (Nothing from Excel's loader) gives "".
+                        code = Convert.ToString(importarexcel.DataGridView1.Rows.Item(i).Cells(1).Value)
                         ' OleDb binds ? placeholders by position and ignores the names, so
                         ' parameters must be added in Codigo, Descripcion order. The other columns
                         ' get fixed defaults: category, supplier and unit '1', cost and price
@@ -429,7 +430,7 @@ Module MODexcel
                     sqladapter2 = New SqlClient.SqlDataAdapter(command2)
                     sqladapter2.Fill(dtserial)
                     If dtserial.Rows.Count = 0 Then
-                        code = importarexcel.DataGridView1.Rows.Item(i).Cells(1).Value.ToString()
+                        code = Convert.ToString(importarexcel.DataGridView1.Rows.Item(i).Cells(1).Value)
                         ' SqlClient binds by name, so @Codigo and @Descripcion must match the
                         ' parameters added below.
                         command2.CommandText = " INSERT INTO t_productos ([Codigo],[Categoria], [Descripcion], [Proveedor], [Medida], [Costo], [Precio_Venta], [Inventario_Minimo], [Cantidad] ) Values (@Codigo,'1',@Descripcion,'1','1','0.00','0.00','0','0')"

@@ -236,23 +236,33 @@ Module MODinventarioold
             DBADAPTADOR = New OleDb.OleDbDataAdapter(DBCOMANDO)
             DBADAPTADOR.Fill(rs)
 
-            ' Must precede the per-product writes; zeroing afterwards would erase the counted
-            ' quantities.
-            DBCOMANDO.CommandText = "UPDATE t_productos SET Cantidad = '0'"
-            DBCOMANDO.ExecuteNonQuery()
-
-            For Each datos As DataRow In rs.Rows
-                cantidad = datos("Conteo").ToString
-                cod = datos("Codigo").ToString
-                DBCOMANDO.Parameters.Clear()
-                DBCOMANDO.CommandText = "UPDATE t_productos SET Cantidad = '" & cantidad & "'" + " WHERE Codigo = ?"
-                DBCOMANDO.Parameters.AddWithValue("?", cod)
+            ' The zeroing, the counted quantities and the Actualizado mark are one transaction:
+            ' if a write fails, none of them stays and stock is as it was.
+            DBCOMANDO.Transaction = DBACC.BeginTransaction()
+            Try
+                ' Must precede the per-product writes; zeroing afterwards would erase the counted
+                ' quantities.
+                DBCOMANDO.CommandText = "UPDATE t_productos SET Cantidad = '0'"
                 DBCOMANDO.ExecuteNonQuery()
-            Next datos
 
-            DBCOMANDO.Parameters.Clear()
-            DBCOMANDO.CommandText = "UPDATE t_inv_detalle SET Actualizado = '1'" + " WHERE Inv_numero = '" & idinvold & "'"
-            DBCOMANDO.ExecuteNonQuery()
+                For Each datos As DataRow In rs.Rows
+                    cantidad = datos("Conteo").ToString
+                    cod = datos("Codigo").ToString
+                    DBCOMANDO.Parameters.Clear()
+                    DBCOMANDO.CommandText = "UPDATE t_productos SET Cantidad = '" & cantidad & "'" + " WHERE Codigo = ?"
+                    DBCOMANDO.Parameters.AddWithValue("?", cod)
+                    DBCOMANDO.ExecuteNonQuery()
+                Next datos
+
+                DBCOMANDO.Parameters.Clear()
+                DBCOMANDO.CommandText = "UPDATE t_inv_detalle SET Actualizado = '1'" + " WHERE Inv_numero = '" & idinvold & "'"
+                DBCOMANDO.ExecuteNonQuery()
+                DBCOMANDO.Transaction.Commit()
+            Catch ex As Exception
+                DBCOMANDO.Transaction.Rollback()
+                MsgBox(ex.Message)
+                Exit Sub
+            End Try
         Else
             Dim DBCOMANDO As New SqlClient.SqlCommand
             Dim DBADAPTADOR As New SqlClient.SqlDataAdapter
@@ -263,21 +273,29 @@ Module MODinventarioold
             DBADAPTADOR = New SqlClient.SqlDataAdapter(DBCOMANDO)
             DBADAPTADOR.Fill(rs)
 
-            DBCOMANDO.CommandText = "UPDATE t_productos SET Cantidad = '0'"
-            DBCOMANDO.ExecuteNonQuery()
-
-            For Each datos As DataRow In rs.Rows
-                cantidad = datos("Conteo").ToString
-                cod = datos("Codigo").ToString
-                DBCOMANDO.Parameters.Clear()
-                DBCOMANDO.CommandText = "UPDATE t_productos SET Cantidad = '" & cantidad & "'" + " WHERE Codigo = @cod"
-                DBCOMANDO.Parameters.AddWithValue("@cod", cod)
+            DBCOMANDO.Transaction = BDEXP.BeginTransaction()
+            Try
+                DBCOMANDO.CommandText = "UPDATE t_productos SET Cantidad = '0'"
                 DBCOMANDO.ExecuteNonQuery()
-            Next datos
 
-            DBCOMANDO.Parameters.Clear()
-            DBCOMANDO.CommandText = "UPDATE t_inv_detalle SET Actualizado = '1'" + " WHERE Inv_numero = '" & idinvold & "'"
-            DBCOMANDO.ExecuteNonQuery()
+                For Each datos As DataRow In rs.Rows
+                    cantidad = datos("Conteo").ToString
+                    cod = datos("Codigo").ToString
+                    DBCOMANDO.Parameters.Clear()
+                    DBCOMANDO.CommandText = "UPDATE t_productos SET Cantidad = '" & cantidad & "'" + " WHERE Codigo = @cod"
+                    DBCOMANDO.Parameters.AddWithValue("@cod", cod)
+                    DBCOMANDO.ExecuteNonQuery()
+                Next datos
+
+                DBCOMANDO.Parameters.Clear()
+                DBCOMANDO.CommandText = "UPDATE t_inv_detalle SET Actualizado = '1'" + " WHERE Inv_numero = '" & idinvold & "'"
+                DBCOMANDO.ExecuteNonQuery()
+                DBCOMANDO.Transaction.Commit()
+            Catch ex As Exception
+                DBCOMANDO.Transaction.Rollback()
+                MsgBox(ex.Message)
+                Exit Sub
+            End Try
         End If
         MsgBox("Se ha Actualizado Correctamente el Inventario", MsgBoxStyle.Information)
         inventarioold.GroupBox3.Visible = False

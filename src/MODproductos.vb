@@ -115,8 +115,7 @@ Module MODproductos
         Try
             ' SubItems 0 to 8 follow the column order built in productolist, so changing that
             ' order there shifts every field read here. With no focused item, FocusedItem is
-            ' Nothing and the exception is swallowed. The edit form then still opens, with all
-            ' fields empty.
+            ' Nothing: a message is shown and no edit form opens.
             vcodigo = productos.ListView1.Items(productos.ListView1.FocusedItem.Index).SubItems(0).Text
             vcategoria = productos.ListView1.Items(productos.ListView1.FocusedItem.Index).SubItems(1).Text
             vdescripcion = productos.ListView1.Items(productos.ListView1.FocusedItem.Index).SubItems(2).Text
@@ -127,6 +126,8 @@ Module MODproductos
             vpuntoreorden = productos.ListView1.Items(productos.ListView1.FocusedItem.Index).SubItems(7).Text
             vstock = productos.ListView1.Items(productos.ListView1.FocusedItem.Index).SubItems(8).Text
         Catch ex As Exception
+            MsgBox("Selecciona un articulo a editar", MsgBoxStyle.Information)
+            Exit Sub
         End Try
 
         Try

@@ -68,8 +68,7 @@ Module MODproveedores
 
         Dim clv As String = "" : Dim nam As String = "" : Dim direc As String = "" : Dim cont As String = "" : Dim tel As String = "" : Dim ncta As String = "" : Dim mail As String = ""
         Try
-            ' With no focused row, FocusedItem is Nothing and the exception is swallowed, so the
-            ' edit form opens with empty fields.
+            ' With no focused row, FocusedItem is Nothing: a message is shown and no edit form opens.
             clv = proveedores.ListView1.Items(proveedores.ListView1.FocusedItem.Index).SubItems(0).Text
             nam = proveedores.ListView1.Items(proveedores.ListView1.FocusedItem.Index).SubItems(1).Text
             direc = proveedores.ListView1.Items(proveedores.ListView1.FocusedItem.Index).SubItems(2).Text
@@ -78,6 +77,8 @@ Module MODproveedores
             ncta = proveedores.ListView1.Items(proveedores.ListView1.FocusedItem.Index).SubItems(5).Text
             mail = proveedores.ListView1.Items(proveedores.ListView1.FocusedItem.Index).SubItems(6).Text
         Catch ex As Exception
+            MsgBox("Selecciona un proveedor a editar", MsgBoxStyle.Information)
+            Exit Sub
         End Try
         proveedoresalta.Label8.Text = clv
         proveedoresalta.TextBox1.Text = nam

@@ -537,8 +537,9 @@ Module MODrecepcion
         If datemp = "" Then
             Exit Sub
         End If
-        ' IsNumeric also accepts values like "2.5" or "-3". The text is stored exactly as typed.
-        If IsNumeric(datemp) Then
+        ' Only a whole quantity of zero or more is taken, as stock is kept in whole units.
+        Dim canti As Integer
+        If Integer.TryParse(datemp, canti) AndAlso canti >= 0 Then
             Dim codrecep As String = recepcion.TextBox1.Text
             If TIPCON = 1 Then
                 Dim cmd As New OleDb.OleDbCommand

@@ -134,8 +134,10 @@ Module MODusuarios
             usuariosalta.TextBox3.Focus()
             Exit Sub
         End If
-        ' The password is kept as typed, since login compares it unchanged.
         usu = usu.Replace("'", "-")
+        ' Contra is kept hashed (hashcontra). userfill shows the kept value, so an edit that leaves
+        ' the box as it was keeps the password.
+        If olduser = "NEW" OrElse contra <> userrows(olduser).Rows(0)("Contra").ToString Then contra = hashcontra(contra)
 
         ' A new name, or a renamed user, must not take a name already in t_user.
         If olduser = "NEW" Or usu <> olduser Then

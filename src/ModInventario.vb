@@ -820,14 +820,14 @@ Module ModInventario
 
             End Try
             newcanti = InputBox("Escribe la cantidad...")
+            Dim n As Integer
             ' InputBox returns an empty string both on Cancel and on empty input; either way the
             ' line is left unchanged.
             If newcanti = "" Then
                 Exit Sub
-            ElseIf IsNumeric(newcanti) = True Then
+            ElseIf Integer.TryParse(newcanti, n) AndAlso n >= 0 Then
 
-                ' IsNumeric also accepts decimal and signed text such as 2.5 or -3, which is
-                ' written as typed.
+                ' Only a whole count of zero or more is taken, as stock is kept in whole units.
                 If TIPCON = 1 Then
                     Dim cmddelinv As New OleDb.OleDbCommand
 

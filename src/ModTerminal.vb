@@ -47,6 +47,8 @@ Module ModTerminal
         If bdd = "" Then : MsgBox("Selecciona una Base de Datos Valida.", MsgBoxStyle.Information) : Exit Sub : End If
 
         Try
+            ' A terminal opened before in this session is closed first, so its file is let go.
+            If conCE IsNot Nothing Then conCE.Close()
             conCE = New SqlCeConnection("Data Source = " & bdd & "; Password ='YOUR_DB_PASSWORD'")
             conCE.Open()
             chkart()
@@ -440,11 +442,11 @@ Module ModTerminal
 
         Next
 
-        ' These deletes have no filter. They empty both terminal tables, including headers not
-        ' marked verified and therefore not imported above.
-        cmsqlce.CommandText = "DELETE FROM t_recDETAIL"
+        ' Only the receipts imported above leave the terminal: the verified headers, then the lines
+        ' left without a header. A receipt not yet verified stays for a later import.
+        cmsqlce.CommandText = "DELETE FROM t_recDETAIL where verificado='1'"
         cmsqlce.ExecuteNonQuery()
-        cmsqlce.CommandText = "DELETE FROM t_recepciones"
+        cmsqlce.CommandText = "DELETE FROM t_recepciones where ID NOT IN (SELECT ID FROM t_recDETAIL)"
         cmsqlce.ExecuteNonQuery()
 
     End Sub
@@ -593,8 +595,8 @@ Module ModTerminal
     End Sub
 
     ''' <summary>
-    ''' Same flow as actrec for shipments. Stock is reduced instead of increased, and both terminal
-    ''' shipment tables are emptied at the end.
+    ''' Same flow as actrec for shipments. Stock is reduced instead of increased, and the imported
+    ''' shipments are deleted from the terminal at the end.
     ''' </summary>
     Sub actemb()
         Dim cmsqlce As New SqlCeCommand
@@ -631,9 +633,9 @@ Module ModTerminal
 
         Next
 
-        cmsqlce.CommandText = "DELETE FROM t_embDETAIL"
+        cmsqlce.CommandText = "DELETE FROM t_embDETAIL where verificado='1'"
         cmsqlce.ExecuteNonQuery()
-        cmsqlce.CommandText = "DELETE FROM t_embarques"
+        cmsqlce.CommandText = "DELETE FROM t_embarques where ID NOT IN (SELECT ID FROM t_embDETAIL)"
         cmsqlce.ExecuteNonQuery()
     End Sub
 
@@ -791,6 +793,7 @@ Module ModTerminal
         If bdd = "" Then : MsgBox("Selecciona una Base de Datos Valida.", MsgBoxStyle.Information) : Exit Sub : End If
 
         Try
+            If conCEact IsNot Nothing Then conCEact.Close()
             conCEact = New SqlCeConnection("Data Source = " & bdd & "; Password ='YOUR_DB_PASSWORD'")
             conCEact.Open()
 
@@ -966,8 +969,7 @@ Module ModTerminal
         actuserter()
         actarticuloster()
 
-        ' actclientester and actuserter swallow their exceptions, so this message appears however
-        ' those steps ended.
+        ' Each step shows its own error, and this message appears however those steps ended.
         MsgBox("Se ha actualizado todo con exito.", MsgBoxStyle.Information)
 
     End Sub
@@ -1006,8 +1008,8 @@ Module ModTerminal
     End Sub
 
     ''' <summary>
-    ''' Copies every client to the terminal. The first failure stops the loop silently, and clients
-    ''' already inserted remain.
+    ''' Copies every client to the terminal. The first failure stops the loop with its message, and
+    ''' clients already inserted remain.
     ''' </summary>
     Sub actclientester()
 
@@ -1043,8 +1045,7 @@ Module ModTerminal
 
             Next
         Catch ex As Exception
-
-
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -1127,7 +1128,7 @@ Module ModTerminal
 
             Next
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
     End Sub

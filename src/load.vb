@@ -24,6 +24,7 @@ Module load
         Catch ex As Exception
             MessageBox.Show("Excepcion: " + ex.Message, "... Base Principal No Encontrada")
             Application.Exit()
+            Exit Sub
         Finally
         End Try
 
@@ -36,7 +37,12 @@ Module load
             mddp.Fill(dt)
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         End Try
+        If dt.Rows.Count = 0 Then
+            MsgBox("No se encontro la conexion en la Base Principal", MsgBoxStyle.Critical)
+            Exit Sub
+        End If
         TIPCON = dt.Rows(0)("conexion").ToString
         If TIPCON = 1 Then
             For Each row As DataRow In dt.Rows
@@ -233,7 +239,15 @@ Module load
             mddp = New OleDbDataAdapter(mdcmd)
             mddp.Fill(dt)
 
-            If dt.Rows.Count > 0 AndAlso Pass = dt.Rows(0)("Contra").ToString Then
+            If dt.Rows.Count > 0 AndAlso contraok(Pass, dt.Rows(0)("Contra").ToString) Then
+                ' A password still kept as plain text is kept hashed from now on.
+                If Pass = dt.Rows(0)("Contra").ToString Then
+                    mdcmd.CommandText = "UPDATE t_user SET Contra = ? where Usuario = ?"
+                    mdcmd.Parameters.Clear()
+                    mdcmd.Parameters.AddWithValue("@Contra", hashcontra(Pass))
+                    mdcmd.Parameters.AddWithValue("@Usuario", User)
+                    mdcmd.ExecuteNonQuery()
+                End If
                 Usuario = User
                 empresab = dt.Rows(0)("c1").ToString()
                 articulosb = dt.Rows(0)("c2").ToString()
@@ -262,7 +276,12 @@ Module load
             mddp = New SqlDataAdapter(mdcmd)
             mddp.Fill(dt)
 
-            If dt.Rows.Count > 0 AndAlso Pass = dt.Rows(0)("Contra").ToString Then
+            If dt.Rows.Count > 0 AndAlso contraok(Pass, dt.Rows(0)("Contra").ToString) Then
+                If Pass = dt.Rows(0)("Contra").ToString Then
+                    mdcmd.CommandText = "UPDATE t_user SET Contra = @Contra where Usuario = @Usuario"
+                    mdcmd.Parameters.AddWithValue("@Contra", hashcontra(Pass))
+                    mdcmd.ExecuteNonQuery()
+                End If
                 Usuario = User
                 empresab = dt.Rows(0)("c1").ToString()
                 articulosb = dt.Rows(0)("c2").ToString()
@@ -282,5 +301,26 @@ Module load
         End If
     End Sub
 
+    ''' <summary>
+    ''' t_user.Contra as it is kept: "$salt$hash" in Base64, 46 characters, the hash being PBKDF2
+    ''' of the password with a random salt of its own. A new salt is drawn unless one is given.
+    ''' </summary>
+    Function hashcontra(ByVal pass As String, Optional ByVal salt As Byte() = Nothing) As String
+        If salt Is Nothing Then
+            salt = New Byte(8) {}
+            Security.Cryptography.RandomNumberGenerator.Create().GetBytes(salt)
+        End If
+        Using kdf As New Security.Cryptography.Rfc2898DeriveBytes(pass, salt, 10000)
+            Return "$" & Convert.ToBase64String(salt) & "$" & Convert.ToBase64String(kdf.GetBytes(24))
+        End Using
+    End Function
 
+    ''' <summary>
+    ''' True when the typed password is the one Contra keeps. A Contra not in hashcontra's form is
+    ''' a plain-text one from before and is compared as it stands.
+    ''' </summary>
+    Function contraok(ByVal pass As String, ByVal contra As String) As Boolean
+        If Not contra.StartsWith("$") OrElse contra.Length <> 46 Then Return pass = contra
+        Return hashcontra(pass, Convert.FromBase64String(contra.Substring(1, 12))) = contra
+    End Function
 End Module

@@ -10,7 +10,7 @@ Public Class terrecepcion
     End Sub
 
     ''' <summary>
-    ''' actrec empties the terminal's receptions but does not refill the list.
+    ''' actrec deletes from the terminal the receptions it imported but does not refill the list.
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         actrec()

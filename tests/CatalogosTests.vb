@@ -114,6 +114,11 @@ Public Class CatalogosTests
                    Assert.Equal("xTextBox1", dt.Rows(0)("Nombre").ToString)
                    Assert.Equal("555-1234", dt.Rows(0)("Telefono").ToString)
                    Assert.True(Forms.proveedores.Visible)
+                   ' A row selected but not focused is not edited.
+                   Forms.proveedores.ListView1.Items(0).Selected = True
+                   Forms.Mainmenu.Button2.PerformClick()
+                   Assert.Contains("Selecciona un proveedor a editar", Ui.Messages)
+                   Assert.False(Forms.proveedoresalta.Visible)
                End Sub)
     End Sub
 
@@ -153,6 +158,13 @@ Public Class CatalogosTests
                    Forms.usuariosalta.CheckBox7.Checked = True
                    Forms.usuariosalta.Button1.PerformClick()
                    Assert.True(Forms.usuarios.Visible)
+                   Dim kept = Ui.Sql("SELECT Contra FROM t_user WHERE Usuario = 'pepe'").Rows(0)(0).ToString
+                   Assert.DoesNotContain("dos", kept)
+                   ' Saved again with the password box as it was shown, the password stays.
+                   Pick(Forms.usuarios.ListView1, 0, "pepe")
+                   Forms.Mainmenu.Button2.PerformClick()
+                   Forms.usuariosalta.Button1.PerformClick()
+                   Assert.Equal(kept, Ui.Sql("SELECT Contra FROM t_user WHERE Usuario = 'pepe'").Rows(0)(0).ToString)
                End Sub)
         Ui.Run(Sub()
                    Ui.SignIn("pepe", "dos", fresh:=False)
@@ -173,12 +185,13 @@ Public Class CatalogosTests
                    Assert.False(Has(Forms.usuarios.ListView1, 0, "temporal"))
                    Assert.Equal(0, Ui.Sql("SELECT * FROM t_user WHERE Usuario = 'temporal'").Rows.Count)
 
+                   Dim kept = Ui.Sql("SELECT Contra FROM t_user WHERE Usuario = 'admin'").Rows(0)(0).ToString
                    Forms.Mainmenu.Button1.PerformClick()
                    Forms.usuariosalta.TextBox2.Text = "admin"
                    Forms.usuariosalta.TextBox3.Text = "otra"
                    Forms.usuariosalta.Button2.PerformClick()
                    Assert.Contains("El Usuario: admin Ya Existe en los Registros", Ui.Messages)
-                   Assert.Equal("admin", Ui.Sql("SELECT Contra FROM t_user WHERE Usuario = 'admin'").Rows(0)(0).ToString)
+                   Assert.Equal(kept, Ui.Sql("SELECT Contra FROM t_user WHERE Usuario = 'admin'").Rows(0)(0).ToString)
                End Sub)
     End Sub
 

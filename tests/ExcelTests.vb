@@ -80,9 +80,9 @@ Public Class ExcelTests
     End Sub
 
     <Fact>
-    Public Sub ExistingCodeIsCountedNotAdded()
-        ' Excel's own loader reads from row 1, with no titles.
-        Dim file = Workbook({"M-1", "Martillo nuevo"}, {"C-2", "Clavos"})
+    Public Sub ExistingCodeIsCountedNotAddedAndMissingDescriptionIsBlank()
+        ' Excel's own loader reads from row 1, with no titles; T-3 has no description.
+        Dim file = Workbook({"M-1", "Martillo nuevo"}, {"C-2", "Clavos"}, {"T-3"})
         Ui.Run(Sub()
                    Ui.SignIn()
                    Ui.Exec("INSERT INTO t_productos (Codigo, Categoria, Descripcion, Proveedor, Medida) VALUES ('M-1', 1, 'Martillo', 1, 1)")
@@ -93,7 +93,7 @@ Public Class ExcelTests
                    Forms.importarexcel.Button3.PerformClick()
                    Assert.Contains("1 Articulos fueron descartados porque su codigo ya existia en la Base de Datos...", Ui.Messages)
                    Dim rows = Ui.Sql("SELECT Codigo, Descripcion FROM t_productos ORDER BY Codigo")
-                   Assert.Equal({"C-2|Clavos", "M-1|Martillo"}, rows.Rows.Cast(Of DataRow).Select(Function(r) String.Join("|", r.ItemArray)))
+                   Assert.Equal({"C-2|Clavos", "M-1|Martillo", "T-3|"}, rows.Rows.Cast(Of DataRow).Select(Function(r) String.Join("|", r.ItemArray)))
                End Sub)
         IO.File.Delete(file)
     End Sub

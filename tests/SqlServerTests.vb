@@ -138,6 +138,23 @@ Public Class SqlServerTests
     End Sub
 
     <Fact>
+    Public Sub CountAppliedToAllThroughSqlServer()
+        Ui.Run(Sub()
+                   SignIn()
+                   server.Sql("INSERT INTO t_productos (Codigo, Categoria, Descripcion, Proveedor, Medida, Costo, Precio_Venta, Cantidad) VALUES ('A', 1, 'A', 1, 1, 0, 0, 5), ('B', 1, 'B', 1, 1, 0, 0, 7), ('C', 1, 'C', 1, 1, 0, 0, 9);" &
+                              "INSERT INTO t_inv_detalle (Inv_Numero, Usuario, Fecha, Verificado) VALUES (1, 'admin', '01/02/2024', 1);" &
+                              "INSERT INTO t_inv_old (Inv_Numero, Codigo, Conteo) VALUES (1, 'A', 2), (1, 'B', 1)")
+                   Forms.Mainmenu.VerifiItem.PerformClick()
+                   Forms.inventarioold.ComboBox1.SelectedIndex = 0
+                   Forms.inventarioold.Button1.PerformClick()
+                   Forms.inventarioold.Button4.PerformClick()
+                   Assert.Contains("Se ha Actualizado Correctamente el Inventario", Ui.Messages)
+                   Assert.Equal({"A|2", "B|1", "C|0"}, Rows("SELECT Codigo, Cantidad FROM t_productos ORDER BY Codigo"))
+                   Assert.Equal({"1"}, Rows("SELECT Actualizado FROM t_inv_detalle"))
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub ShipmentHistoryListsThroughSqlServer()
         Ui.Run(Sub()
                    SignIn()
@@ -157,11 +174,10 @@ Public Class SqlServerTests
     Public Sub ExcelImportSavesThroughSqlServer()
         Dim book As New HSSFWorkbook()
         Dim sheet = book.CreateSheet("Hoja1")
-        For Each r In {({"Codigo", "Descripcion"}), ({"M-1", "Martillo"})}
-            Dim line = sheet.CreateRow(sheet.PhysicalNumberOfRows)
-            line.CreateCell(0).SetCellValue(r(0))
-            line.CreateCell(1).SetCellValue(r(1))
-        Next
+        ' Excel's own loader reads from row 1; T-3 has no description.
+        sheet.CreateRow(0).CreateCell(0).SetCellValue("M-1")
+        sheet.GetRow(0).CreateCell(1).SetCellValue("Martillo")
+        sheet.CreateRow(1).CreateCell(0).SetCellValue("T-3")
         Dim file = IO.Path.Combine(server.Folder, "importar.xls")
         Using stream As New IO.FileStream(file, IO.FileMode.Create)
             book.Write(stream)
@@ -171,10 +187,10 @@ Public Class SqlServerTests
                    Forms.importarexcel.Show()
                    Forms.importarexcel.TextBox1.Text = "Hoja1"
                    Ui.Answer(file)
-                   Forms.importarexcel.Button1.PerformClick()
+                   Forms.importarexcel.Button2.PerformClick()
                    Forms.importarexcel.Button3.PerformClick()
                    Assert.Contains("Proceso Finalizado....", Ui.Messages)
-                   Assert.Equal({"M-1|Martillo|1|1|1"}, Rows("SELECT Codigo, Descripcion, Categoria, Proveedor, Medida FROM t_productos"))
+                   Assert.Equal({"M-1|Martillo|1|1|1", "T-3||1|1|1"}, Rows("SELECT Codigo, Descripcion, Categoria, Proveedor, Medida FROM t_productos ORDER BY Codigo"))
                End Sub)
     End Sub
 

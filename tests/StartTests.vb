@@ -7,6 +7,10 @@ Public Class StartTests
                    Assert.Equal("admin", Usuario)
                    Assert.Equal("1", adminb)
                    Assert.True(Forms.Mainmenu.UsuariosItem.Enabled)
+                   ' The seeded plain-text password is kept hashed once it has been used.
+                   Dim kept = Ui.Sql("SELECT Contra FROM t_user WHERE Usuario = 'admin'").Rows(0)(0).ToString
+                   Assert.Equal(46, kept.Length)
+                   Assert.DoesNotContain("admin", kept)
                End Sub)
     End Sub
 
@@ -33,6 +37,25 @@ Public Class StartTests
                    Assert.Equal(ConnectionState.Open, DBACC.State)
                    Assert.Equal(expected, Ui.Sql("SELECT Direccion FROM t_path", "DB").Rows(0)(0))
                    Assert.False(Forms.key.Visible)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub MainDatabaseWithoutConnectionRowOrFileStopsWithItsMessage()
+        Ui.Run(Sub()
+                   Ui.FreshDatabases()
+                   Forms.key.Show()
+                   Ui.Exec("DELETE FROM t_path", "DB")
+                   Forms.key.Button4.PerformClick()
+                   Assert.Equal({"No se encontro la conexion en la Base Principal"}, Ui.Messages)
+               End Sub)
+        Ui.Run(Sub()
+                   Ui.FreshDatabases()
+                   Forms.key.Show()
+                   IO.File.Delete(IO.Path.Combine(Ui.Folder, "DB.mdb"))
+                   Forms.key.Button4.PerformClick()
+                   Assert.Equal(1, Ui.Messages.Count)
+                   Assert.StartsWith("Excepcion: Could not find file", Ui.Messages(0))
                End Sub)
     End Sub
 

@@ -77,18 +77,21 @@ Public Class TerminalTests
         Ui.Run(Sub()
                    Ui.SignIn()
                    Dim file = MakeTerminal()
+                   ' Reception 2 and shipment 2 are still open on the terminal.
+                   TermExec(file, "INSERT INTO t_recDETAIL VALUES (2, 'ana', 'Proveedor de Sistema', '02/02/2024', 0); INSERT INTO t_recepciones VALUES (2, 'A1', 7);" &
+                            "INSERT INTO t_embDETAIL VALUES (2, 'ana', 'Cliente Uno', '02/02/2024', 0); INSERT INTO t_embarques VALUES (2, 'B2', 3);")
                    OpenTerminal(file)
                    Ui.Exec("UPDATE t_productos SET Cantidad = 10")
                    Forms.terminal.Button2.PerformClick()
-                   Assert.Equal(1, Forms.terrecepcion.ListView1.Items.Count)
-                   Assert.Equal(1, Forms.terrecepcion.ListView2.Items.Count)
+                   Assert.Equal(2, Forms.terrecepcion.ListView1.Items.Count)
+                   Assert.Equal(2, Forms.terrecepcion.ListView2.Items.Count)
                    Forms.terrecepcion.Button1.PerformClick()
                    Forms.terrecepcion.Button2.PerformClick()
                    Assert.Equal({"A1:14", "B2:8"}, Ui.Sql("SELECT Codigo, Cantidad FROM t_productos ORDER BY Codigo").Rows.Cast(Of DataRow).Select(Function(r) r(0) & ":" & r(1)).ToArray())
                    Assert.Equal("TERMINAL", Ui.Sql("SELECT Maquina FROM t_rec_detalle WHERE ID = 1").Rows(0)(0))
                    Assert.Equal("TERMINAL", Ui.Sql("SELECT Maquina FROM t_emb_detalle WHERE ID = 1").Rows(0)(0))
-                   Assert.Equal(0, Forms.terrecepcion.ListView1.Items.Count + Forms.terrecepcion.ListView2.Items.Count)
-                   Assert.Equal(0, Term(file, "SELECT * FROM t_recepciones UNION ALL SELECT * FROM t_embarques").Rows.Count)
+                   Assert.Equal({"2", "2"}, {Forms.terrecepcion.ListView1.Items(0).Text, Forms.terrecepcion.ListView2.Items(0).Text})
+                   Assert.Equal({"2:A1:7", "2:B2:3"}, Term(file, "SELECT * FROM t_recepciones UNION ALL SELECT * FROM t_embarques").Rows.Cast(Of DataRow).Select(Function(r) r(0) & ":" & r(1) & ":" & r(2)).ToArray())
                End Sub)
     End Sub
 

@@ -64,8 +64,25 @@ Namespace Global.System.Data.OleDb
             If Inner IsNot Nothing Then Inner.Close()
         End Sub
 
+        Public Function BeginTransaction() As OleDbTransaction
+            Return New OleDbTransaction With {.Inner = Inner.BeginTransaction()}
+        End Function
+
         Public Sub Dispose() Implements IDisposable.Dispose
             Close()
+        End Sub
+    End Class
+
+    ''' <summary>A local transaction: the SQLite transaction of the connection's file.</summary>
+    Public Class OleDbTransaction
+        Friend Inner As SqliteTransaction
+
+        Public Sub Commit()
+            Inner.Commit()
+        End Sub
+
+        Public Sub Rollback()
+            Inner.Rollback()
         End Sub
     End Class
 
@@ -103,6 +120,7 @@ Namespace Global.System.Data.OleDb
 
         Public Property CommandText As String = ""
         Public Property Connection As OleDbConnection
+        Public Property Transaction As OleDbTransaction
         Public ReadOnly Property Parameters As New OleDbParameterCollection
 
         Public Sub New()
@@ -129,6 +147,7 @@ Namespace Global.System.Data.OleDb
             Next
             Dim text As String = Regex.Replace(sql.ToString(), "^\s*delete\s+\*\s+from\b", "DELETE FROM", RegexOptions.IgnoreCase)
             Dim cmd As New SqliteCommand(text, Connection.Inner)
+            If Transaction IsNot Nothing Then cmd.Transaction = Transaction.Inner
             For i As Integer = 0 To Math.Min(marker, Parameters.Count) - 1
                 Dim value As Object = Parameters(i).Value
                 cmd.Parameters.AddWithValue("@p" & i, If(value, DBNull.Value))

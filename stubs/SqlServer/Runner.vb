@@ -44,14 +44,15 @@ End Module
 Module Runner
     Private Const SelectCommand As Integer = &HC1
 
-    ''' <summary>Runs sql with its named values; the answer's tokens.</summary>
-    Public Function Execute(ByVal path As String, ByVal sql As String, ByVal values As List(Of KeyValuePair(Of String, Object)), ByVal rpc As Boolean) As Byte()
+    ''' <summary>Runs sql with its named values, on the open connection of a transaction if one is
+    ''' given, else on the file at path; the answer's tokens.</summary>
+    Public Function Execute(ByVal path As String, ByVal sql As String, ByVal values As List(Of KeyValuePair(Of String, Object)), ByVal rpc As Boolean, ByVal transaction As SqliteConnection) As Byte()
         Dim w As New TdsWriter
         Dim affected As Integer
         Try
             Using conn As New SqliteConnection("Data Source=" & path & ";Version=3")
-                conn.Open()
-                Using cmd As New SqliteCommand(BindNames(sql, values), conn)
+                If transaction Is Nothing Then conn.Open()
+                Using cmd As New SqliteCommand(BindNames(sql, values), If(transaction, conn))
                     For i As Integer = 0 To values.Count - 1
                         cmd.Parameters.AddWithValue("@p" & i, values(i).Value)
                     Next

@@ -4,8 +4,9 @@
 ' It listens on 127.0.0.1 and answers System.Data.SqlClient in the part of TDS that the program uses:
 ' pre-login without encryption, login with the one user and password it was started with (others are
 ' refused with "Login failed", as SQL Server does), SQL batches and sp_executesql calls (the
-' parameterised commands). Each database (Initial Catalog) is the SQLite file <folder>/<name>.db,
-' made from the project's schema script: sqlite3 <folder>/Inventario.db < src/db/Inventario.sql.
+' parameterised commands), and the begin, commit and rollback of a local transaction. Each database
+' (Initial Catalog) is the SQLite file <folder>/<name>.db, made from the project's schema script:
+' sqlite3 <folder>/Inventario.db < src/db/Inventario.sql.
 ' Statements run there through Mono.Data.Sqlite, @name parameters bound by name; the answer is the
 ' result set's columns and rows, the affected row count, or the error. With --port 0 a free port is
 ' taken. The first line written to standard output says where it listens.
@@ -13,6 +14,7 @@ Imports System.IO
 Imports System.Net
 Imports System.Net.Sockets
 Imports System.Threading
+Imports Mono.Data.Sqlite
 
 Module Program
     Public User As String = "sa"
@@ -57,6 +59,8 @@ Public Class Session
     Private ReadOnly stream As NetworkStream
     Private database As String = ""
     Private packetId As Integer
+    ''' <summary>While the client holds a transaction: the database's connection, in that transaction.</summary>
+    Private transaction As SqliteConnection
 
     Public Sub New(ByVal client As TcpClient)
         Me.client = client
@@ -75,6 +79,9 @@ Public Class Session
                     Case &H1, &H3
                         If database = "" Then Exit Do
                         Send(If(type = &H1, Batch(message), Rpc(message)))
+                    Case &HE
+                        If database = "" Then Exit Do
+                        Send(TransactionRequest(message))
                     Case &H6 ' attention (cancel): nothing is running, so acknowledge at once
                         Dim w As New TdsWriter
                         Tokens.Done(w, &HFD, Tokens.DoneAttention, 0, 0)
@@ -85,6 +92,8 @@ Public Class Session
         Catch ex As IOException
         Catch ex As SocketException
         Finally
+            ' A transaction still open when the client goes is rolled back, as SQL Server does.
+            If transaction IsNot Nothing Then transaction.Dispose()
             client.Close()
         End Try
     End Sub
@@ -216,7 +225,7 @@ Public Class Session
     Private Function Batch(ByVal message As Byte()) As Byte()
         Dim r As New TdsReader(message)
         r.Position = r.ReadInt() ' ALL_HEADERS: its total length comes first
-        Return Runner.Execute(DatabasePath(database), r.ReadChars(r.Remaining \ 2), New List(Of KeyValuePair(Of String, Object)), False)
+        Return Runner.Execute(DatabasePath(database), r.ReadChars(r.Remaining \ 2), New List(Of KeyValuePair(Of String, Object)), False, transaction)
     End Function
 
     ''' <summary>RPC: only sp_executesql (statement, declarations, then the named values).</summary>
@@ -245,6 +254,36 @@ Public Class Session
         If Not String.Equals(proc, "sp_executesql", StringComparison.OrdinalIgnoreCase) OrElse values.Count = 0 Then
             Return Tokens.Failure("Could not find stored procedure '" & proc & "'.", 2812, True)
         End If
-        Return Runner.Execute(DatabasePath(database), CStr(values(0).Value), values.Skip(2).ToList(), True)
+        Return Runner.Execute(DatabasePath(database), CStr(values(0).Value), values.Skip(2).ToList(), True, transaction)
+    End Function
+
+    ''' <summary>Transaction manager request: begin (5), commit (7) or rollback (8) of the one local
+    ''' transaction, answered with its ENVCHANGE (8, 9 or 10) carrying the transaction's descriptor.</summary>
+    Private Function TransactionRequest(ByVal message As Byte()) As Byte()
+        Dim r As New TdsReader(message)
+        r.Position = r.ReadInt()
+        Dim request As Integer = r.ReadUShort()
+        Dim env As New TdsWriter
+        If request = 5 Then
+            transaction = New SqliteConnection("Data Source=" & DatabasePath(database) & ";Version=3")
+            transaction.Open()
+            Using cmd As New SqliteCommand("BEGIN", transaction)
+                cmd.ExecuteNonQuery()
+            End Using
+            env.WriteByte(8) : env.WriteByte(8) : env.WriteLong(1) : env.WriteByte(0)
+        ElseIf (request = 7 OrElse request = 8) AndAlso transaction IsNot Nothing Then
+            Using cmd As New SqliteCommand(If(request = 7, "COMMIT", "ROLLBACK"), transaction)
+                cmd.ExecuteNonQuery()
+            End Using
+            transaction.Dispose()
+            transaction = Nothing
+            env.WriteByte(If(request = 7, 9, 10)) : env.WriteByte(0) : env.WriteByte(8) : env.WriteLong(1)
+        Else
+            Return Tokens.Failure("The transaction request " & request & " is not supported.", 50000, False)
+        End If
+        Dim w As New TdsWriter
+        w.WriteToken(&HE3, env)
+        Tokens.Done(w, &HFD, 0, 0, 0)
+        Return w.ToArray()
     End Function
 End Class
