@@ -103,9 +103,8 @@ Module ModInventario
         Dim nuevoinvnum As Integer = ultimoID + 1
 
         Dim dt As New DataTable
-        Dim d As Date = Date.Now()
         ' Stored as text in day/month/year order.
-        Dim fech = d.ToString("dd/MM/yyyy")
+        Dim fech = Date.Now().ToString("dd/MM/yyyy")
 
         If TIPCON = 1 Then
             Dim cmd As New OleDb.OleDbCommand
@@ -209,7 +208,6 @@ Module ModInventario
         Dim desc As New ColumnHeader()
         Dim conteo As New ColumnHeader()
         Dim medida As New ColumnHeader()
-        Dim planta As New ColumnHeader()
 
 
         Inv.Text = "N° de Inv"
@@ -603,9 +601,7 @@ Module ModInventario
         Dim dtcod As New DataTable
 
         Dim cantidad As Integer
-        Dim maq As Integer
-        Dim cantact As Integer
-        Dim desc As String
+        Dim cantmas As Integer
         Codinv = inventario.TextBox3.Text
         Codinv = Codinv.Replace("'", "-")
         If TIPCON = 1 Then
@@ -621,11 +617,10 @@ Module ModInventario
 
             ' The conversion from text to Integer is implicit. A blank or non-numeric entry throws
             ' InvalidCastException before anything is written.
-            maq = inventario.TextBox6.Text
-            desc = dtcod.Rows(0)("Descripcion").ToString()
+            cantmas = inventario.TextBox6.Text
             cantidad = dtcod.Rows(0)("Conteo").ToString()
 
-            cantidad = cantidad + maq
+            cantidad = cantidad + cantmas
             cmd.CommandText = "UPDATE t_inventario SET Conteo= '" & cantidad & "' where codigo= ?"
             cmd.Parameters.Clear()
             cmd.Parameters.AddWithValue("?", Codinv)
@@ -643,11 +638,10 @@ Module ModInventario
             adpt = New SqlClient.SqlDataAdapter(cmd)
             adpt.Fill(dtcod)
 
-            maq = inventario.TextBox6.Text
-            desc = dtcod.Rows(0)("Descripcion").ToString()
+            cantmas = inventario.TextBox6.Text
             cantidad = dtcod.Rows(0)("Conteo").ToString()
 
-            cantidad = cantidad + maq
+            cantidad = cantidad + cantmas
             cmd.CommandText = "UPDATE t_inventario SET Conteo= '" & cantidad & "' where codigo= @codigo"
             cmd.ExecuteNonQuery()
 
@@ -673,35 +667,35 @@ Module ModInventario
 
         Dim resp As Integer = MsgBox("Estas Seguro De Cerrar este Inventario?", MsgBoxStyle.OkCancel)
 
-        If resp = 1 Then
+        If resp = MsgBoxResult.Ok Then
 
             If TIPCON = 1 Then
 
-                Dim cmdgetautoid As New OleDb.OleDbCommand
-                Dim adptgetautoid As New OleDb.OleDbDataAdapter
-                Dim dgetautoid As New DataTable
+                Dim cmdcierre As New OleDb.OleDbCommand
+                Dim adptcierre As New OleDb.OleDbDataAdapter
+                Dim dtcierre As New DataTable
 
-                cmdgetautoid.CommandText = "SELECT * from t_inv_detalle where Inv_Numero = '" & ultimoID & "'"
-                cmdgetautoid.Connection = DBACC
+                cmdcierre.CommandText = "SELECT * from t_inv_detalle where Inv_Numero = '" & ultimoID & "'"
+                cmdcierre.Connection = DBACC
 
-                adptgetautoid = New OleDb.OleDbDataAdapter(cmdgetautoid)
-                adptgetautoid.Fill(dgetautoid)
-                If dgetautoid.Rows.Count() = 0 Then
+                adptcierre = New OleDb.OleDbDataAdapter(cmdcierre)
+                adptcierre.Fill(dtcierre)
+                If dtcierre.Rows.Count() = 0 Then
                     MsgBox("No Existen Inventarios Abiertos")
-                ElseIf dgetautoid.Rows(0)("Verificado").ToString() = "1" Then
+                ElseIf dtcierre.Rows(0)("Verificado").ToString() = "1" Then
                     MsgBox("No hay Inventarios Abiertos por el Momento", MsgBoxStyle.Exclamation)
                 Else
                     ' The archive copy must run before the delete, or the lines are lost. Both
                     ' statements act on every row of t_inventario, not only the rows of ultimoID.
-                    cmdgetautoid.CommandText = "INSERT INTO t_inv_old(Inv_Numero, Codigo, Usuario, Fecha, Conteo) SELECT Inv_Numero, Codigo, Usuario, Fecha, Conteo FROM t_inventario"
-                    cmdgetautoid.ExecuteNonQuery()
+                    cmdcierre.CommandText = "INSERT INTO t_inv_old(Inv_Numero, Codigo, Usuario, Fecha, Conteo) SELECT Inv_Numero, Codigo, Usuario, Fecha, Conteo FROM t_inventario"
+                    cmdcierre.ExecuteNonQuery()
 
-                    cmdgetautoid.CommandText = "DELETE FROM t_inventario"
-                    cmdgetautoid.ExecuteNonQuery()
+                    cmdcierre.CommandText = "DELETE FROM t_inventario"
+                    cmdcierre.ExecuteNonQuery()
 
                     ' Verificado 1 marks the header closed, and Actualizado goes back to 0.
-                    cmdgetautoid.CommandText = "UPDATE t_inv_detalle SET Verificado='1', Actualizado='0' where Inv_Numero= '" & ultimoID & "'"
-                    cmdgetautoid.ExecuteNonQuery()
+                    cmdcierre.CommandText = "UPDATE t_inv_detalle SET Verificado='1', Actualizado='0' where Inv_Numero= '" & ultimoID & "'"
+                    cmdcierre.ExecuteNonQuery()
 
                     MsgBox("Inventario Cerrado Correctamente", MsgBoxStyle.Information, "inventario Cerrado")
                     ' invcarg now sees the header as closed and locks the form; carglist then
@@ -715,27 +709,27 @@ Module ModInventario
 
             Else
 
-                Dim cmdgetautoid As New SqlClient.SqlCommand
-                Dim adptgetautoid As New SqlClient.SqlDataAdapter
-                Dim dgetautoid As New DataTable
+                Dim cmdcierre As New SqlClient.SqlCommand
+                Dim adptcierre As New SqlClient.SqlDataAdapter
+                Dim dtcierre As New DataTable
 
-                cmdgetautoid.CommandText = "SELECT * from t_inv_detalle where Inv_Numero = '" & ultimoID & "'"
-                cmdgetautoid.Connection = BDEXP
+                cmdcierre.CommandText = "SELECT * from t_inv_detalle where Inv_Numero = '" & ultimoID & "'"
+                cmdcierre.Connection = BDEXP
 
-                adptgetautoid = New SqlClient.SqlDataAdapter(cmdgetautoid)
-                adptgetautoid.Fill(dgetautoid)
-                If dgetautoid.Rows.Count() = 0 Then
+                adptcierre = New SqlClient.SqlDataAdapter(cmdcierre)
+                adptcierre.Fill(dtcierre)
+                If dtcierre.Rows.Count() = 0 Then
                     MsgBox("No Existen Inventarios Abiertos")
-                ElseIf dgetautoid.Rows(0)("Verificado").ToString() = "1" Then
+                ElseIf dtcierre.Rows(0)("Verificado").ToString() = "1" Then
                     MsgBox("No hay Inventarios Abiertos por el Momento", MsgBoxStyle.Exclamation)
                 Else
 
-                    cmdgetautoid.CommandText = "INSERT INTO t_inv_old(Inv_Numero, Codigo, Usuario, Fecha, Conteo) SELECT Inv_Numero, Codigo, Usuario, Fecha, Conteo FROM t_inventario"
-                    cmdgetautoid.ExecuteNonQuery()
-                    cmdgetautoid.CommandText = "DELETE FROM t_inventario"
-                    cmdgetautoid.ExecuteNonQuery()
-                    cmdgetautoid.CommandText = "UPDATE t_inv_detalle SET Verificado= '1', Actualizado= '0' where Inv_Numero= '" & ultimoID & "'"
-                    cmdgetautoid.ExecuteNonQuery()
+                    cmdcierre.CommandText = "INSERT INTO t_inv_old(Inv_Numero, Codigo, Usuario, Fecha, Conteo) SELECT Inv_Numero, Codigo, Usuario, Fecha, Conteo FROM t_inventario"
+                    cmdcierre.ExecuteNonQuery()
+                    cmdcierre.CommandText = "DELETE FROM t_inventario"
+                    cmdcierre.ExecuteNonQuery()
+                    cmdcierre.CommandText = "UPDATE t_inv_detalle SET Verificado= '1', Actualizado= '0' where Inv_Numero= '" & ultimoID & "'"
+                    cmdcierre.ExecuteNonQuery()
 
                     MsgBox("Inventario Cerrado Correctamente", MsgBoxStyle.Information, "inventario Cerrado")
                     invcarg()
@@ -774,7 +768,7 @@ Module ModInventario
             End Try
             resp = MsgBox("Estas Seguro de Eliminar este Articulo del Inventario?", MsgBoxStyle.OkCancel)
 
-            If resp = 1 Then
+            If resp = MsgBoxResult.Ok Then
                 If TIPCON = 1 Then
                     Dim cmddelinv As New OleDb.OleDbCommand
 
@@ -829,21 +823,21 @@ Module ModInventario
 
                 ' Only a whole count of zero or more is taken, as stock is kept in whole units.
                 If TIPCON = 1 Then
-                    Dim cmddelinv As New OleDb.OleDbCommand
+                    Dim cmdmodinv As New OleDb.OleDbCommand
 
-                    cmddelinv.Connection = DBACC
+                    cmdmodinv.Connection = DBACC
 
-                    cmddelinv.CommandText = "UPDATE t_inventario SET Conteo = '" & newcanti & "' where Codigo = ?"
-                    cmddelinv.Parameters.AddWithValue("?", codart)
-                    cmddelinv.ExecuteNonQuery()
+                    cmdmodinv.CommandText = "UPDATE t_inventario SET Conteo = '" & newcanti & "' where Codigo = ?"
+                    cmdmodinv.Parameters.AddWithValue("?", codart)
+                    cmdmodinv.ExecuteNonQuery()
                 Else
-                    Dim cmddelinv As New SqlClient.SqlCommand
+                    Dim cmdmodinv As New SqlClient.SqlCommand
 
-                    cmddelinv.Connection = BDEXP
+                    cmdmodinv.Connection = BDEXP
 
-                    cmddelinv.CommandText = "UPDATE t_inventario SET Conteo = '" & newcanti & "' where Codigo = @codigo"
-                    cmddelinv.Parameters.AddWithValue("@codigo", codart)
-                    cmddelinv.ExecuteNonQuery()
+                    cmdmodinv.CommandText = "UPDATE t_inventario SET Conteo = '" & newcanti & "' where Codigo = @codigo"
+                    cmdmodinv.Parameters.AddWithValue("@codigo", codart)
+                    cmdmodinv.ExecuteNonQuery()
                 End If
 
                 MsgBox("Registro Modificado Correctamente")
@@ -867,7 +861,7 @@ Module ModInventario
         Else
             resp = MsgBox("Estas seguro de eliminar este inventario?", MsgBoxStyle.OkCancel)
 
-            If resp = 1 Then
+            If resp = MsgBoxResult.Ok Then
             Else
                 Exit Sub
             End If
