@@ -43,34 +43,34 @@ Module MODinventarioold
         ' Clear removes columns as well as items, so the headers are rebuilt below on every call.
         inventarioold.ListView1.Clear()
 
-        Dim CB01 As ColumnHeader = New ColumnHeader()
-        Dim CB02 As ColumnHeader = New ColumnHeader()
-        Dim CB03 As ColumnHeader = New ColumnHeader()
-        Dim CB04 As ColumnHeader = New ColumnHeader()
-        Dim CB05 As ColumnHeader = New ColumnHeader()
-        Dim CB06 As ColumnHeader = New ColumnHeader()
+        Dim header1 As ColumnHeader = New ColumnHeader()
+        Dim header2 As ColumnHeader = New ColumnHeader()
+        Dim header3 As ColumnHeader = New ColumnHeader()
+        Dim header4 As ColumnHeader = New ColumnHeader()
+        Dim header5 As ColumnHeader = New ColumnHeader()
+        Dim header6 As ColumnHeader = New ColumnHeader()
 
-        CB01.Text = "N° de Inv"
-        CB01.Width = 80
-        CB02.Text = "Codigo"
-        CB02.Width = 150
-        CB03.Text = "Descripcion"
-        CB03.Width = 300
-        CB04.Text = "Conteo"
-        CB04.Width = 90
-        CB05.Text = "Stock Actual"
-        CB05.Width = 110
-        CB06.Text = "Medida"
-        CB06.Width = 90
+        header1.Text = "N° de Inv"
+        header1.Width = 80
+        header2.Text = "Codigo"
+        header2.Width = 150
+        header3.Text = "Descripcion"
+        header3.Width = 300
+        header4.Text = "Conteo"
+        header4.Width = 90
+        header5.Text = "Stock Actual"
+        header5.Width = 110
+        header6.Text = "Medida"
+        header6.Width = 90
 
         With inventarioold.ListView1
             .Columns.Clear()
-            .Columns.Add(CB01)
-            .Columns.Add(CB02)
-            .Columns.Add(CB03)
-            .Columns.Add(CB04)
-            .Columns.Add(CB05)
-            .Columns.Add(CB06)
+            .Columns.Add(header1)
+            .Columns.Add(header2)
+            .Columns.Add(header3)
+            .Columns.Add(header4)
+            .Columns.Add(header5)
+            .Columns.Add(header6)
             .View = View.Details
 
             For Each datos As DataRow In rs.Rows
@@ -147,7 +147,7 @@ Module MODinventarioold
         For Each datos As DataRow In rs.Rows
             invtodos = datos("Inv_Numero").ToString
             ' One entry per row, so a number found in several rows is listed several times.
-            inventarioold.ComboBox1.Items.Add("" & invtodos & "")
+            inventarioold.ComboBox1.Items.Add(invtodos)
         Next datos
     End Sub
 
