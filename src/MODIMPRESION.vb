@@ -48,20 +48,20 @@ Module MODIMPRESION
         ' Any error while building the list is swallowed, which can leave the list partly filled.
         Try
             etiquetas.ListView1.Clear()
-            Dim ch4, ch5, ch6 As System.Windows.Forms.ColumnHeader
-            ch4 = New System.Windows.Forms.ColumnHeader
-            ch5 = New System.Windows.Forms.ColumnHeader
-            ch6 = New System.Windows.Forms.ColumnHeader
-            ch4.Text = "Cantidad"
-            ch4.Width = 100
-            ch5.Text = "Codigo"
-            ch5.Width = 200
-            ch6.Text = "Descripcion"
-            ch6.Width = 540
+            Dim header1, header2, header3 As System.Windows.Forms.ColumnHeader
+            header1 = New System.Windows.Forms.ColumnHeader
+            header2 = New System.Windows.Forms.ColumnHeader
+            header3 = New System.Windows.Forms.ColumnHeader
+            header1.Text = "Cantidad"
+            header1.Width = 100
+            header2.Text = "Codigo"
+            header2.Width = 200
+            header3.Text = "Descripcion"
+            header3.Width = 540
             etiquetas.ListView1.Columns.Clear()
-            etiquetas.ListView1.Columns.Add(ch4)
-            etiquetas.ListView1.Columns.Add(ch5)
-            etiquetas.ListView1.Columns.Add(ch6)
+            etiquetas.ListView1.Columns.Add(header1)
+            etiquetas.ListView1.Columns.Add(header2)
+            etiquetas.ListView1.Columns.Add(header3)
 
             etiquetas.ListView1.View = View.Details
 
@@ -187,22 +187,20 @@ Module MODIMPRESION
             Exit Sub
         End Try
 
-        Dim cant4, cnct5 As Integer
-        cnct5 = 0
-        Dim cont As String = ""
-        cant4 = 0
+        Dim copias As Integer
+        copias = 0
         Dim imptipo As String
         ' "NOPASA" survives only when no item is checked. Any checked item clears it, and the
         ' check after the loop relies on that.
         imptipo = "NOPASA"
 
-        Dim lvIndex As ListViewItem
-        For Each lvIndex In etiquetas.ListView1.Items
-            If lvIndex.Checked = True Then
+        Dim lvitem As ListViewItem
+        For Each lvitem In etiquetas.ListView1.Items
+            If lvitem.Checked = True Then
                 imptipo = ""
                 ' Val reads the leading number of the quantity column. "3x" gives 3, and text with
                 ' no leading number gives 0.
-                cnct5 = Val(lvIndex.SubItems(0).Text)
+                copias = Val(lvitem.SubItems(0).Text)
 
                 ' The template is loaded again for every checked item, before it is compiled and
                 ' filled with that item's values.
@@ -229,7 +227,7 @@ Module MODIMPRESION
 
                 ' The print dialog is skipped, so each item goes straight to the printer named in
                 ' TextBox3 with its own copy count.
-                Mainmenu.StiReport2.PrinterSettings.Copies = cnct5
+                Mainmenu.StiReport2.PrinterSettings.Copies = copias
                 Mainmenu.StiReport2.PrinterSettings.Collate = False
                 Mainmenu.StiReport2.PrinterSettings.PrinterName = etiquetas.TextBox3.Text
                 Mainmenu.StiReport2.PrinterSettings.PrintDialogResult = System.Windows.Forms.DialogResult.OK
@@ -237,10 +235,10 @@ Module MODIMPRESION
                 Mainmenu.StiReport2.Collate = False
                 ' Item values are assigned after Compile, on the compiled report.
                 Mainmenu.StiReport2.Compile()
-                Mainmenu.StiReport2.Item("Codigo") = lvIndex.SubItems(1).Text
+                Mainmenu.StiReport2.Item("Codigo") = lvitem.SubItems(1).Text
                 ' Only the first 50 characters are passed. A 60-character description prints
                 ' characters 1 to 50, and shorter text prints whole.
-                Mainmenu.StiReport2.Item("Descripcion") = Mid(lvIndex.SubItems(2).Text, 1, 50)
+                Mainmenu.StiReport2.Item("Descripcion") = Mid(lvitem.SubItems(2).Text, 1, 50)
                 Mainmenu.StiReport2.Print()
             End If
 
@@ -248,7 +246,7 @@ Module MODIMPRESION
 
         If imptipo = "" Then
         Else
-            MsgBox("No se selecionaron registros a imprimir", 48)
+            MsgBox("No se selecionaron registros a imprimir", MsgBoxStyle.Exclamation)
             etiquetas.Button1.Enabled = True
             etiquetas.ListView1.Enabled = True
             Exit Sub
