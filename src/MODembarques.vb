@@ -51,23 +51,23 @@ Module MODembarques
         ' Clear drops both items and columns, so the headers are rebuilt on every refresh. With
         ' TextBox4 empty the query returns no rows and the list stays empty.
         embarques.ListView1.Clear()
-        Dim nombre As ColumnHeader = New ColumnHeader
-        Dim nombre1 As ColumnHeader = New ColumnHeader
-        Dim nombre2 As ColumnHeader = New ColumnHeader
-        Dim nombre3 As ColumnHeader = New ColumnHeader
-        nombre.Text = "Codigo"
-        nombre.Width = 110
-        nombre1.Text = "Descripcion"
-        nombre1.Width = 400
-        nombre2.Text = "Medida"
-        nombre2.Width = 80
-        nombre3.Text = "Cantidad"
-        nombre3.Width = 100
+        Dim col1 As ColumnHeader = New ColumnHeader
+        Dim col2 As ColumnHeader = New ColumnHeader
+        Dim col3 As ColumnHeader = New ColumnHeader
+        Dim col4 As ColumnHeader = New ColumnHeader
+        col1.Text = "Codigo"
+        col1.Width = 110
+        col2.Text = "Descripcion"
+        col2.Width = 400
+        col3.Text = "Medida"
+        col3.Width = 80
+        col4.Text = "Cantidad"
+        col4.Width = 100
         embarques.ListView1.Columns.Clear()
-        embarques.ListView1.Columns.Add(nombre)
-        embarques.ListView1.Columns.Add(nombre1)
-        embarques.ListView1.Columns.Add(nombre2)
-        embarques.ListView1.Columns.Add(nombre3)
+        embarques.ListView1.Columns.Add(col1)
+        embarques.ListView1.Columns.Add(col2)
+        embarques.ListView1.Columns.Add(col3)
+        embarques.ListView1.Columns.Add(col4)
         embarques.ListView1.View = View.Details
         Dim mostrar As DataRow
         For Each mostrar In datemb.Rows
@@ -220,10 +220,10 @@ Module MODembarques
     Public Sub embarqueclose()
         ' Closing needs a client and at least one line. Then it marks the header closed, deducts
         ' stock, archives the lines and resets the form.
-        Dim eidclose, ecliecli As String
+        Dim eidclose, cliente As String
         eidclose = embarques.TextBox4.Text
-        ecliecli = embarques.TextBox5.Text
-        If ecliecli = "" Then
+        cliente = embarques.TextBox5.Text
+        If cliente = "" Then
             MsgBox("Favor de Seleccionar al Cliente", MsgBoxStyle.Information)
             Exit Sub
         End If
@@ -240,7 +240,7 @@ Module MODembarques
             ' Replacing Maquina with 'Cerrado' takes the shipment out of the per-workstation
             ' lookup in embarquelast, so the refresh below no longer finds it open.
             cmadx.CommandText = "UPDATE t_emb_detalle SET Cliente = ?, Verificado = '1', Maquina = 'Cerrado' where ID = ?"
-            cmadx.Parameters.AddWithValue("?", ecliecli)
+            cmadx.Parameters.AddWithValue("?", cliente)
             cmadx.Parameters.AddWithValue("?", eidclose)
             cmadx.ExecuteNonQuery()
         Else
@@ -248,7 +248,7 @@ Module MODembarques
             Dim cmadx As New SqlCommand
             cmadx.Connection = BDEXP
             cmadx.CommandText = "UPDATE t_emb_detalle SET Cliente = @Cliente, Verificado = '1', Maquina = 'Cerrado' where ID = @ID"
-            cmadx.Parameters.AddWithValue("@Cliente", ecliecli)
+            cmadx.Parameters.AddWithValue("@Cliente", cliente)
             cmadx.Parameters.AddWithValue("@ID", eidclose)
             cmadx.ExecuteNonQuery()
         End If
@@ -379,14 +379,14 @@ Module MODembarques
     End Sub
     ''ADD ARTICLE
     Public Sub addlist()
-        Dim imemb As Integer
-        Dim coem, idemb As String
-        coem = embarques.TextBox1.Text
+        Dim canti As Integer
+        Dim codart, idemb As String
+        codart = embarques.TextBox1.Text
         idemb = embarques.TextBox4.Text
-        imemb = 1
+        canti = 1
         ' Single quotes become "-" before lookup, so codes are matched and stored in their
         ' replaced form.
-        coem = coem.Replace("'", "-")
+        codart = codart.Replace("'", "-")
         Dim datemb As New DataTable
         If TIPCON = 1 Then
             ''CONEXION DBA
@@ -396,7 +396,7 @@ Module MODembarques
             ' checked against t_productos and then inserted with quantity 1. Three scans of the
             ' same code leave a quantity of 3.
             cmadx.CommandText = "SELECT * from t_embarquesTEMP where Codigo= ? and ID = ?"
-            cmadx.Parameters.AddWithValue("?", coem)
+            cmadx.Parameters.AddWithValue("?", codart)
             cmadx.Parameters.AddWithValue("?", idemb)
             cmadx.Connection = DBACC
             adaptador = New OleDbDataAdapter(cmadx)
@@ -404,7 +404,7 @@ Module MODembarques
             If (datemb.Rows.Count = 0) Then
                 cmadx.Parameters.Clear()
                 cmadx.CommandText = "SELECT * from t_productos where Codigo= ?"
-                cmadx.Parameters.AddWithValue("?", coem)
+                cmadx.Parameters.AddWithValue("?", codart)
                 adaptador = New OleDbDataAdapter(cmadx)
                 adaptador.Fill(datemb)
                 If (datemb.Rows.Count = 0) Then
@@ -414,8 +414,8 @@ Module MODembarques
                     cmadx.Parameters.Clear()
                     cmadx.CommandText = " INSERT INTO t_embarquesTEMP ([ID],[Codigo], [Cantidad_Embarcada] ) Values (?,?,?)"
                     cmadx.Parameters.AddWithValue("?", idemb)
-                    cmadx.Parameters.AddWithValue("?", coem)
-                    cmadx.Parameters.AddWithValue("?", CStr(imemb))
+                    cmadx.Parameters.AddWithValue("?", codart)
+                    cmadx.Parameters.AddWithValue("?", CStr(canti))
                     cmadx.ExecuteNonQuery()
                 End If
             Else
@@ -427,7 +427,7 @@ Module MODembarques
                 cmadx.Parameters.Clear()
                 cmadx.CommandText = "UPDATE t_embarquesTEMP SET Cantidad_Embarcada = ? where Codigo = ? and ID = ?"
                 cmadx.Parameters.AddWithValue("?", CStr(cantup))
-                cmadx.Parameters.AddWithValue("?", coem)
+                cmadx.Parameters.AddWithValue("?", codart)
                 cmadx.Parameters.AddWithValue("?", idemb)
                 cmadx.ExecuteNonQuery()
             End If
@@ -436,7 +436,7 @@ Module MODembarques
             Dim cmadx As New SqlCommand
             Dim adaptador As New SqlDataAdapter
             cmadx.CommandText = "SELECT * from t_embarquesTEMP where Codigo= @Codigo and ID = @ID"
-            cmadx.Parameters.AddWithValue("@Codigo", coem)
+            cmadx.Parameters.AddWithValue("@Codigo", codart)
             cmadx.Parameters.AddWithValue("@ID", idemb)
             cmadx.Connection = BDEXP
             adaptador = New SqlDataAdapter(cmadx)
@@ -444,7 +444,7 @@ Module MODembarques
             If (datemb.Rows.Count = 0) Then
                 cmadx.Parameters.Clear()
                 cmadx.CommandText = "SELECT * from t_productos where Codigo= @Codigo"
-                cmadx.Parameters.AddWithValue("@Codigo", coem)
+                cmadx.Parameters.AddWithValue("@Codigo", codart)
                 adaptador = New SqlDataAdapter(cmadx)
                 adaptador.Fill(datemb)
                 If (datemb.Rows.Count = 0) Then
@@ -454,8 +454,8 @@ Module MODembarques
                     cmadx.Parameters.Clear()
                     cmadx.CommandText = " INSERT INTO t_embarquesTEMP ([ID],[Codigo], [Cantidad_Embarcada] ) Values (@ID,@Codigo,@Cantidad_Embarcada)"
                     cmadx.Parameters.AddWithValue("@ID", idemb)
-                    cmadx.Parameters.AddWithValue("@Codigo", coem)
-                    cmadx.Parameters.AddWithValue("@Cantidad_Embarcada", CStr(imemb))
+                    cmadx.Parameters.AddWithValue("@Codigo", codart)
+                    cmadx.Parameters.AddWithValue("@Cantidad_Embarcada", CStr(canti))
                     cmadx.ExecuteNonQuery()
                 End If
             Else
@@ -465,7 +465,7 @@ Module MODembarques
                 cmadx.Parameters.Clear()
                 cmadx.CommandText = "UPDATE t_embarquesTEMP SET Cantidad_Embarcada = @Cantidad_Embarcada where Codigo = @Codigo and ID = @ID"
                 cmadx.Parameters.AddWithValue("@Cantidad_Embarcada", CStr(cantup))
-                cmadx.Parameters.AddWithValue("@Codigo", coem)
+                cmadx.Parameters.AddWithValue("@Codigo", codart)
                 cmadx.Parameters.AddWithValue("@ID", idemb)
                 cmadx.ExecuteNonQuery()
             End If
@@ -477,20 +477,20 @@ Module MODembarques
 
     ''DEL ITEM FOR EMBARQUE
     Public Sub delitememb()
-        Dim eid As String
-        Dim msgeid As Integer
+        Dim codigo As String
+        Dim msg As Integer
         Dim idemb As String
         Try
             ' With no row focused, FocusedItem is Nothing and the exception leads to the message
             ' below.
-            eid = embarques.ListView1.Items(embarques.ListView1.FocusedItem.Index).SubItems(0).Text
+            codigo = embarques.ListView1.Items(embarques.ListView1.FocusedItem.Index).SubItems(0).Text
         Catch ex As Exception
             MsgBox("Selecciona Un Registro Primero", MsgBoxStyle.Information)
             Exit Sub
         End Try
         ' MsgBox returns 1 for OK. Any other reply leaves the line in place.
-        msgeid = MsgBox("Estas Seguro de Eliminar este Articulo del Embarque?", MsgBoxStyle.OkCancel)
-        If msgeid = 1 Then
+        msg = MsgBox("Estas Seguro de Eliminar este Articulo del Embarque?", MsgBoxStyle.OkCancel)
+        If msg = 1 Then
             ''conseguir idemb textboxvalue
             idemb = embarques.TextBox4.Text
             If TIPCON = 1 Then
@@ -499,7 +499,7 @@ Module MODembarques
                 cmadx.Connection = DBACC
                 ' Removes the whole line for that code on this shipment, whatever its quantity.
                 cmadx.CommandText = "DELETE FROM t_embarquesTEMP where Codigo = ? and ID = ?"
-                cmadx.Parameters.AddWithValue("?", eid)
+                cmadx.Parameters.AddWithValue("?", codigo)
                 cmadx.Parameters.AddWithValue("?", idemb)
                 cmadx.ExecuteNonQuery()
 
@@ -508,7 +508,7 @@ Module MODembarques
                 Dim cmadx As New SqlCommand
                 cmadx.Connection = BDEXP
                 cmadx.CommandText = "DELETE FROM t_embarquesTEMP where Codigo = @Codigo and ID = @ID"
-                cmadx.Parameters.AddWithValue("@Codigo", eid)
+                cmadx.Parameters.AddWithValue("@Codigo", codigo)
                 cmadx.Parameters.AddWithValue("@ID", idemb)
                 cmadx.ExecuteNonQuery()
 
