@@ -7,7 +7,7 @@ Module MODrecepcion
     ''' <summary>
     ''' Last number issued by makeidrecepcion; recepcionnew inserts it as the new receipt ID.
     ''' </summary>
-    Dim embid As Integer
+    Dim recid As Integer
     ''' <summary>
     ''' Holds "0" while this machine has an open receipt and "1" or another value otherwise; it is
     ''' compared with the number 0 through implicit conversion. recepcionlast must run before
@@ -181,7 +181,7 @@ Module MODrecepcion
             Dim cmd As New OleDb.OleDbCommand
             cmd.Connection = DBACC
             cmd.CommandText = " INSERT INTO t_rec_detalle ([ID],[Recibio], [Proveedor], [Fecha], [Verificado], [Maquina]) Values (?,?,'',?,'0',?)"
-            cmd.Parameters.AddWithValue("@ID", CStr(embid))
+            cmd.Parameters.AddWithValue("@ID", CStr(recid))
             cmd.Parameters.AddWithValue("@Recibio", Usuario & "")
             cmd.Parameters.AddWithValue("@Fecha", formed)
             cmd.Parameters.AddWithValue("@Maquina", MAQUINA & "")
@@ -190,7 +190,7 @@ Module MODrecepcion
             Dim cmd As New SqlClient.SqlCommand
             cmd.Connection = BDEXP
             cmd.CommandText = " INSERT INTO t_rec_detalle ([ID],[Recibio], [Proveedor], [Fecha], [Verificado], [Maquina]) Values (@ID,@Recibio,'',@Fecha,'0',@Maquina)"
-            cmd.Parameters.AddWithValue("@ID", CStr(embid))
+            cmd.Parameters.AddWithValue("@ID", CStr(recid))
             cmd.Parameters.AddWithValue("@Recibio", Usuario & "")
             cmd.Parameters.AddWithValue("@Fecha", formed)
             cmd.Parameters.AddWithValue("@Maquina", MAQUINA & "")
@@ -218,11 +218,11 @@ Module MODrecepcion
             ' here.
             Dim ntran As Integer = temp.Rows(0)("Num").ToString
             ntran = ntran + 1
-            embid = ntran
+            recid = ntran
             ' TextBox1 is filled before the header row is inserted, because later steps read the
             ' receipt ID from it.
-            recepcion.TextBox1.Text = embid
-            cma.CommandText = "UPDATE t_ids SET Num = '" & embid & "' where ID = '4'"
+            recepcion.TextBox1.Text = recid
+            cma.CommandText = "UPDATE t_ids SET Num = '" & recid & "' where ID = '4'"
             cma.ExecuteNonQuery()
         Else
             Dim cma As New SqlClient.SqlCommand
@@ -234,9 +234,9 @@ Module MODrecepcion
 
             Dim ntran As Integer = temp.Rows(0)("Num").ToString
             ntran = ntran + 1
-            embid = ntran
-            recepcion.TextBox1.Text = embid
-            cma.CommandText = "UPDATE t_ids SET Num = '" & embid & "' where ID = '4'"
+            recid = ntran
+            recepcion.TextBox1.Text = recid
+            cma.CommandText = "UPDATE t_ids SET Num = '" & recid & "' where ID = '4'"
             cma.ExecuteNonQuery()
         End If
     End Sub
@@ -247,8 +247,8 @@ Module MODrecepcion
     ''' </summary>
     Sub recepcionclose()
         Dim codrecep As String = recepcion.TextBox1.Text
-        Dim codprovee As String = recepcion.TextBox2.Text
-        If codprovee = "" Then
+        Dim proveedor As String = recepcion.TextBox2.Text
+        If proveedor = "" Then
             MsgBox("Favor de Seleccionar al Proveedor", MsgBoxStyle.Information)
             Exit Sub
         End If
@@ -261,14 +261,14 @@ Module MODrecepcion
             Dim cmd As New OleDb.OleDbCommand
             cmd.Connection = DBACC
             cmd.CommandText = "UPDATE t_rec_detalle SET Proveedor = ?, Verificado = '1', Maquina = 'Cerrado' where ID = ?"
-            cmd.Parameters.AddWithValue("@Proveedor", codprovee)
+            cmd.Parameters.AddWithValue("@Proveedor", proveedor)
             cmd.Parameters.AddWithValue("@ID", codrecep)
             cmd.ExecuteNonQuery()
         Else
             Dim cmd As New SqlClient.SqlCommand
             cmd.Connection = BDEXP
             cmd.CommandText = "UPDATE t_rec_detalle SET Proveedor = @Proveedor, Verificado = '1', Maquina = 'Cerrado' where ID = @ID"
-            cmd.Parameters.AddWithValue("@Proveedor", codprovee)
+            cmd.Parameters.AddWithValue("@Proveedor", proveedor)
             cmd.Parameters.AddWithValue("@ID", codrecep)
             cmd.ExecuteNonQuery()
         End If
@@ -302,24 +302,24 @@ Module MODrecepcion
             daa.Fill(tempo)
 
 
-            Dim comp As String
+            Dim codigo As String
             Dim tot As Integer
             Dim exist As Integer
-            Dim templ As Integer
+            Dim cantrec As Integer
             For Each row As DataRow In tempo.Rows
-                comp = row("Codigo").ToString
+                codigo = row("Codigo").ToString
                 ' A null cell becomes an empty string, and the Integer conversion then throws.
-                templ = row("Cantidad_Recibida").ToString
+                cantrec = row("Cantidad_Recibida").ToString
                 exist = row("Cantidad").ToString
                 ' New stock is current stock plus received, e.g. Cantidad 12 and Cantidad_Recibida
                 ' 5 write 17. It is sent as text.
-                tot = exist + templ
+                tot = exist + cantrec
                 ' The same command is reused for every statement, so parameters are cleared each
                 ' time, or the positional "?" values would pile up.
                 cmd.Parameters.Clear()
                 cmd.CommandText = "UPDATE t_productos SET Cantidad = ? where Codigo = ?"
                 cmd.Parameters.AddWithValue("@Cantidad", CStr(tot))
-                cmd.Parameters.AddWithValue("@Codigo", comp)
+                cmd.Parameters.AddWithValue("@Codigo", codigo)
                 cmd.ExecuteNonQuery()
             Next
 
@@ -344,21 +344,21 @@ Module MODrecepcion
             daa.Fill(tempo)
 
 
-            Dim comp As String
+            Dim codigo As String
             Dim tot As Integer
             Dim exist As Integer
-            Dim templ As Integer
+            Dim cantrec As Integer
             For Each row As DataRow In tempo.Rows
-                comp = row("Codigo").ToString
+                codigo = row("Codigo").ToString
                 ' A null cell becomes an empty string, and the Integer conversion then throws.
-                templ = row("Cantidad_Recibida").ToString
+                cantrec = row("Cantidad_Recibida").ToString
                 exist = row("Cantidad").ToString
                 ' New stock is current stock plus received, e.g. 12 + 5 = 17.
-                tot = exist + templ
+                tot = exist + cantrec
                 cmd.Parameters.Clear()
                 cmd.CommandText = "UPDATE t_productos SET Cantidad = @Cantidad where Codigo = @Codigo"
                 cmd.Parameters.AddWithValue("@Cantidad", CStr(tot))
-                cmd.Parameters.AddWithValue("@Codigo", comp)
+                cmd.Parameters.AddWithValue("@Codigo", codigo)
                 cmd.ExecuteNonQuery()
             Next
 
@@ -532,20 +532,20 @@ Module MODrecepcion
             MsgBox("Selecciona Un Registro Primero", MsgBoxStyle.Information)
             Exit Sub
         End Try
-        Dim datemp As String = InputBox("Escribe la cantidad...")
+        Dim valcant As String = InputBox("Escribe la cantidad...")
         ' InputBox also returns "" on Cancel, so cancelling leaves the line unchanged.
-        If datemp = "" Then
+        If valcant = "" Then
             Exit Sub
         End If
         ' Only a whole quantity of zero or more is taken, as stock is kept in whole units.
         Dim canti As Integer
-        If Integer.TryParse(datemp, canti) AndAlso canti >= 0 Then
+        If Integer.TryParse(valcant, canti) AndAlso canti >= 0 Then
             Dim codrecep As String = recepcion.TextBox1.Text
             If TIPCON = 1 Then
                 Dim cmd As New OleDb.OleDbCommand
                 cmd.Connection = DBACC
                 cmd.CommandText = "UPDATE t_recepcionesTEMP SET Cantidad_Recibida = ? where Codigo = ? and ID = ?"
-                cmd.Parameters.AddWithValue("@Cantidad_Recibida", datemp)
+                cmd.Parameters.AddWithValue("@Cantidad_Recibida", valcant)
                 cmd.Parameters.AddWithValue("@Codigo", codigof)
                 cmd.Parameters.AddWithValue("@ID", codrecep)
                 cmd.ExecuteNonQuery()
@@ -553,7 +553,7 @@ Module MODrecepcion
                 Dim cmd As New SqlClient.SqlCommand
                 cmd.Connection = BDEXP
                 cmd.CommandText = "UPDATE t_recepcionesTEMP SET Cantidad_Recibida = @Cantidad_Recibida where Codigo = @Codigo and ID = @ID"
-                cmd.Parameters.AddWithValue("@Cantidad_Recibida", datemp)
+                cmd.Parameters.AddWithValue("@Cantidad_Recibida", valcant)
                 cmd.Parameters.AddWithValue("@Codigo", codigof)
                 cmd.Parameters.AddWithValue("@ID", codrecep)
                 cmd.ExecuteNonQuery()
@@ -673,20 +673,20 @@ Module MODrecepcion
     ''' </summary>
     Sub setprovrec()
         Dim codrecepc As String = recepcion.TextBox1.Text
-        Dim provani As String = recepcion.ListView2.Items(recepcion.ListView2.FocusedItem.Index).SubItems(1).Text
-        recepcion.TextBox2.Text = provani
+        Dim proveedor As String = recepcion.ListView2.Items(recepcion.ListView2.FocusedItem.Index).SubItems(1).Text
+        recepcion.TextBox2.Text = proveedor
         If TIPCON = 1 Then
             Dim cmd As New OleDb.OleDbCommand
             cmd.Connection = DBACC
             cmd.CommandText = "UPDATE t_rec_detalle SET Proveedor = ? where ID = ?"
-            cmd.Parameters.AddWithValue("@Proveedor", provani)
+            cmd.Parameters.AddWithValue("@Proveedor", proveedor)
             cmd.Parameters.AddWithValue("@ID", codrecepc)
             cmd.ExecuteNonQuery()
         Else
             Dim cmd As New SqlClient.SqlCommand
             cmd.Connection = BDEXP
             cmd.CommandText = "UPDATE t_rec_detalle SET Proveedor = @Proveedor where ID = @ID"
-            cmd.Parameters.AddWithValue("@Proveedor", provani)
+            cmd.Parameters.AddWithValue("@Proveedor", proveedor)
             cmd.Parameters.AddWithValue("@ID", codrecepc)
             cmd.ExecuteNonQuery()
         End If
@@ -805,14 +805,14 @@ Module MODrecepcion
     ''' values.
     ''' </summary>
     Sub detallerecsel()
-        Dim idrec, provee, valprov, valfecha As String
+        Dim idrec, recibio, valprov, valfecha As String
         Try
             idrec = Registros.ListView2.Items(Registros.ListView2.FocusedItem.Index).SubItems(0).Text
-            provee = Registros.ListView2.Items(Registros.ListView2.FocusedItem.Index).SubItems(1).Text
+            recibio = Registros.ListView2.Items(Registros.ListView2.FocusedItem.Index).SubItems(1).Text
             valprov = Registros.ListView2.Items(Registros.ListView2.FocusedItem.Index).SubItems(2).Text
             valfecha = Registros.ListView2.Items(Registros.ListView2.FocusedItem.Index).SubItems(3).Text
             Registros.TextBox8.Text = idrec
-            Registros.TextBox7.Text = provee
+            Registros.TextBox7.Text = recibio
             Registros.TextBox6.Text = valprov
             Registros.TextBox5.Text = valfecha
         Catch ex As Exception
