@@ -490,7 +490,7 @@ Module MODembarques
         End Try
         ' MsgBox returns 1 for OK. Any other reply leaves the line in place.
         msg = MsgBox("Estas Seguro de Eliminar este Articulo del Embarque?", MsgBoxStyle.OkCancel)
-        If msg = 1 Then
+        If msg = MsgBoxResult.Ok Then
             ''conseguir idemb textboxvalue
             idemb = embarques.TextBox4.Text
             If TIPCON = 1 Then
@@ -579,7 +579,7 @@ Module MODembarques
         End If
         eid = embarques.TextBox4.Text
         msgeid = MsgBox("Estas Seguro de Cancelar este Embarque?", MsgBoxStyle.OkCancel)
-        If msgeid = 1 Then
+        If msgeid = MsgBoxResult.Ok Then
             If TIPCON = 1 Then
                 ''codigo para eliminar el embarque
                 Dim cmadx As New OleDbCommand

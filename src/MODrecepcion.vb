@@ -492,7 +492,7 @@ Module MODrecepcion
         End Try
         Dim msg As Integer = MsgBox("Estas Seguro de Eliminar este Articulo de la Recepcion?", MsgBoxStyle.OkCancel)
         ' 1 is the OK result of an OkCancel box; Cancel leaves the line in place.
-        If msg = 1 Then
+        If msg = MsgBoxResult.Ok Then
             Dim codrecep As String = recepcion.TextBox1.Text
             If TIPCON = 1 Then
                 Dim cmd As New OleDb.OleDbCommand
@@ -707,7 +707,7 @@ Module MODrecepcion
         ' The answer is asked once before the branch, and only OK (1) deletes.
         Dim msg As Integer = MsgBox("Estas Seguro de cancelar esta recepcion de mercancia?", MsgBoxStyle.OkCancel)
         If TIPCON = 1 Then
-            If msg = 1 Then
+            If msg = MsgBoxResult.Ok Then
                 Dim cmd As New OleDb.OleDbCommand
                 cmd.Connection = DBACC
                 ' The header and the temp lines are removed. Stock is untouched, because it
@@ -724,7 +724,7 @@ Module MODrecepcion
                 recepcionlist()
             End If
         Else
-            If msg = 1 Then
+            If msg = MsgBoxResult.Ok Then
                 Dim cmd As New SqlClient.SqlCommand
                 cmd.Connection = BDEXP
                 cmd.CommandText = "DELETE FROM t_rec_detalle where ID = @ID"
