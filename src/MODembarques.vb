@@ -821,7 +821,7 @@ Module MODembarques
             Exit Sub
         End If
 
-        registros.GroupBox3.Text = "Embarque Nº " & idemb & ""
+        registros.GroupBox3.Text = "Embarque Nº " & idemb
         registros.GroupBox3.Visible = True
         Dim embdetai As New DataTable
         If TIPCON = 1 Then
@@ -897,15 +897,13 @@ Module MODembarques
             Exit Sub
         Else
             Dim user As String
-            Dim listq As Integer
-            listq = 0
             registros.ComboBox1.Items.Clear()
             registros.ComboBox2.Items.Clear()
             Dim mostrar As DataRow
             For Each mostrar In userd.Rows
                 user = mostrar("Usuario").ToString
-                registros.ComboBox1.Items.Add("" & user & "")
-                registros.ComboBox2.Items.Add("" & user & "")
+                registros.ComboBox1.Items.Add(user)
+                registros.ComboBox2.Items.Add(user)
             Next mostrar
         End If
 

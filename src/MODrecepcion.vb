@@ -831,7 +831,7 @@ Module MODrecepcion
             Exit Sub
         End If
 
-        Registros.GroupBox4.Text = "Recepcion Nº " & codrecep & ""
+        Registros.GroupBox4.Text = "Recepcion Nº " & codrecep
         Registros.GroupBox4.Visible = True
         Dim dttt As New DataTable
         If TIPCON = 1 Then
