@@ -7,8 +7,8 @@ Module MODreportes
         ' TIPCON = 1 selects the OleDb path on DBACC; any other value selects SqlClient on BDEXP.
         ' The two branches must keep the same filters so that both back ends fill the list alike.
         If TIPCON = 1 Then
-            Dim caccdbcmdfillemb As New System.Data.OleDb.OleDbCommand
-            Dim caccdbadaprfillemp As New System.Data.OleDb.OleDbDataAdapter
+            Dim cmd As New System.Data.OleDb.OleDbCommand
+            Dim da As New System.Data.OleDb.OleDbDataAdapter
             ' With the box checked, a user is required and the filter is user plus date range.
             ' Without it, only the date range applies.
             If registros.CheckBox3.Checked = True Then
@@ -19,25 +19,25 @@ Module MODreportes
                     ' OleDb binds "?" placeholders by position and ignores the parameter names, so
                     ' the AddWithValue calls must stay in the same order as the placeholders:
                     ' user, then start date, then end date.
-                    caccdbcmdfillemb.CommandText = "SELECT * from t_emb_detalle where Embarco = ? AND Fecha > ? AND Fecha < ?"
-                    caccdbcmdfillemb.Parameters.AddWithValue("@Embarco", STRUSUAR)
-                    caccdbcmdfillemb.Parameters.AddWithValue("@Fecha1", STRFEC1)
-                    caccdbcmdfillemb.Parameters.AddWithValue("@Fecha2", STRFEC2)
+                    cmd.CommandText = "SELECT * from t_emb_detalle where Embarco = ? AND Fecha > ? AND Fecha < ?"
+                    cmd.Parameters.AddWithValue("@Embarco", STRUSUAR)
+                    cmd.Parameters.AddWithValue("@Fecha1", STRFEC1)
+                    cmd.Parameters.AddWithValue("@Fecha2", STRFEC2)
                 End If
             Else
                 ' Both bounds are strict, so rows dated exactly on the start or end value are left
                 ' out. The dates are sent as the raw text of the boxes, so how they compare
                 ' depends on how the database converts that text.
-                caccdbcmdfillemb.CommandText = "SELECT * from t_emb_detalle where Fecha > ? AND Fecha < ?"
-                caccdbcmdfillemb.Parameters.AddWithValue("@Fecha1", STRFEC1)
-                caccdbcmdfillemb.Parameters.AddWithValue("@Fecha2", STRFEC2)
+                cmd.CommandText = "SELECT * from t_emb_detalle where Fecha > ? AND Fecha < ?"
+                cmd.Parameters.AddWithValue("@Fecha1", STRFEC1)
+                cmd.Parameters.AddWithValue("@Fecha2", STRFEC2)
             End If
-            caccdbcmdfillemb.Connection = DBACC
-            caccdbadaprfillemp = New System.Data.OleDb.OleDbDataAdapter(caccdbcmdfillemb)
-            caccdbadaprfillemp.Fill(localtable)
+            cmd.Connection = DBACC
+            da = New System.Data.OleDb.OleDbDataAdapter(cmd)
+            da.Fill(localtable)
         Else
-            Dim caccdbcmdfillemb As New SqlClient.SqlCommand
-            Dim caccdbadaprfillemp As New SqlClient.SqlDataAdapter
+            Dim cmd As New SqlClient.SqlCommand
+            Dim da As New SqlClient.SqlDataAdapter
             If registros.CheckBox3.Checked = True Then
                 If STRUSUAR = "" Then
                     MsgBox("Favor de seleccionar el usuario", MsgBoxStyle.Information)
@@ -45,43 +45,43 @@ Module MODreportes
                 Else
                     ' SqlClient binds by name, so here the parameter names must match the @
                     ' markers in the text. Order does not matter on this side.
-                    caccdbcmdfillemb.CommandText = "SELECT * from t_emb_detalle where Embarco = @Embarco AND Fecha > @Fecha1 AND Fecha < @Fecha2"
-                    caccdbcmdfillemb.Parameters.AddWithValue("@Embarco", STRUSUAR)
-                    caccdbcmdfillemb.Parameters.AddWithValue("@Fecha1", STRFEC1)
-                    caccdbcmdfillemb.Parameters.AddWithValue("@Fecha2", STRFEC2)
+                    cmd.CommandText = "SELECT * from t_emb_detalle where Embarco = @Embarco AND Fecha > @Fecha1 AND Fecha < @Fecha2"
+                    cmd.Parameters.AddWithValue("@Embarco", STRUSUAR)
+                    cmd.Parameters.AddWithValue("@Fecha1", STRFEC1)
+                    cmd.Parameters.AddWithValue("@Fecha2", STRFEC2)
                 End If
             Else
-                caccdbcmdfillemb.CommandText = "SELECT * from t_emb_detalle where Fecha > @Fecha1 AND Fecha < @Fecha2"
-                caccdbcmdfillemb.Parameters.AddWithValue("@Fecha1", STRFEC1)
-                caccdbcmdfillemb.Parameters.AddWithValue("@Fecha2", STRFEC2)
+                cmd.CommandText = "SELECT * from t_emb_detalle where Fecha > @Fecha1 AND Fecha < @Fecha2"
+                cmd.Parameters.AddWithValue("@Fecha1", STRFEC1)
+                cmd.Parameters.AddWithValue("@Fecha2", STRFEC2)
             End If
-            caccdbcmdfillemb.Connection = BDEXP
-            caccdbadaprfillemp = New SqlClient.SqlDataAdapter(caccdbcmdfillemb)
-            caccdbadaprfillemp.Fill(localtable)
+            cmd.Connection = BDEXP
+            da = New SqlClient.SqlDataAdapter(cmd)
+            da.Fill(localtable)
         End If
         ' Clear removes both items and columns. The four columns are rebuilt in a fixed order
         ' because reporteemb reads the subitems by position: 0 ID, 1 Embarco, 2 Cliente, 3 Fecha.
         registros.ListView1.Clear()
-        Dim crECHADR As System.Windows.Forms.ColumnHeader = New System.Windows.Forms.ColumnHeader
-        Dim crECHADR2 As System.Windows.Forms.ColumnHeader = New System.Windows.Forms.ColumnHeader
-        Dim crECHADR3 As System.Windows.Forms.ColumnHeader = New System.Windows.Forms.ColumnHeader
-        Dim crECHADR4 As System.Windows.Forms.ColumnHeader = New System.Windows.Forms.ColumnHeader
-        crECHADR.Text = "ID"
-        crECHADR.Width = 110
-        crECHADR2.Text = "Embarco"
-        crECHADR2.Width = 110
-        crECHADR3.Text = "Cliente"
-        crECHADR3.Width = 300
-        crECHADR4.Text = "Fecha"
-        crECHADR4.Width = 200
+        Dim header1 As System.Windows.Forms.ColumnHeader = New System.Windows.Forms.ColumnHeader
+        Dim header2 As System.Windows.Forms.ColumnHeader = New System.Windows.Forms.ColumnHeader
+        Dim header3 As System.Windows.Forms.ColumnHeader = New System.Windows.Forms.ColumnHeader
+        Dim header4 As System.Windows.Forms.ColumnHeader = New System.Windows.Forms.ColumnHeader
+        header1.Text = "ID"
+        header1.Width = 110
+        header2.Text = "Embarco"
+        header2.Width = 110
+        header3.Text = "Cliente"
+        header3.Width = 300
+        header4.Text = "Fecha"
+        header4.Width = 200
         registros.ListView1.Columns.Clear()
-        registros.ListView1.Columns.Add(crECHADR)
-        registros.ListView1.Columns.Add(crECHADR2)
-        registros.ListView1.Columns.Add(crECHADR3)
-        registros.ListView1.Columns.Add(crECHADR4)
+        registros.ListView1.Columns.Add(header1)
+        registros.ListView1.Columns.Add(header2)
+        registros.ListView1.Columns.Add(header3)
+        registros.ListView1.Columns.Add(header4)
         registros.ListView1.View = View.Details
-        For Each drArC As DataRow In localtable.Rows
-            registros.ListView1.Items.Add(New ListViewItem(New String() {drArC.Item("ID").ToString, drArC.Item("Embarco").ToString, drArC.Item("Cliente").ToString, drArC.Item("Fecha").ToString}))
+        For Each row As DataRow In localtable.Rows
+            registros.ListView1.Items.Add(New ListViewItem(New String() {row.Item("ID").ToString, row.Item("Embarco").ToString, row.Item("Cliente").ToString, row.Item("Fecha").ToString}))
         Next
     End Sub
     Sub embarquerepuser()
@@ -90,54 +90,54 @@ Module MODreportes
         Dim STRFEC1 As String = registros.TextBox9.Text
         Dim STRFEC2 As String = registros.TextBox10.Text
         If TIPCON = 1 Then
-            Dim caccdbcmdfillemb As New System.Data.OleDb.OleDbCommand
-            Dim caccdbadaprfillemp As New System.Data.OleDb.OleDbDataAdapter
+            Dim cmd As New System.Data.OleDb.OleDbCommand
+            Dim da As New System.Data.OleDb.OleDbDataAdapter
             ' This is the inverse of embarquerep: with CheckBox3 checked, nothing is loaded and
             ' the list keeps its previous contents. Otherwise the filter is the user alone, with
             ' no date range.
             If registros.CheckBox3.Checked = True Then
                 Exit Sub
             Else
-                caccdbcmdfillemb.CommandText = "SELECT * from t_emb_detalle where Embarco = ?"
-                caccdbcmdfillemb.Parameters.AddWithValue("@Embarco", STRUSUAR)
+                cmd.CommandText = "SELECT * from t_emb_detalle where Embarco = ?"
+                cmd.Parameters.AddWithValue("@Embarco", STRUSUAR)
             End If
-            caccdbcmdfillemb.Connection = DBACC
-            caccdbadaprfillemp = New System.Data.OleDb.OleDbDataAdapter(caccdbcmdfillemb)
-            caccdbadaprfillemp.Fill(localtable)
+            cmd.Connection = DBACC
+            da = New System.Data.OleDb.OleDbDataAdapter(cmd)
+            da.Fill(localtable)
         Else
-            Dim caccdbcmdfillemb As New SqlClient.SqlCommand
-            Dim caccdbadaprfillemp As New SqlClient.SqlDataAdapter
+            Dim cmd As New SqlClient.SqlCommand
+            Dim da As New SqlClient.SqlDataAdapter
             If registros.CheckBox3.Checked = True Then
                 Exit Sub
             Else
-                caccdbcmdfillemb.CommandText = "SELECT * from t_emb_detalle where Embarco = @Embarco"
-                caccdbcmdfillemb.Parameters.AddWithValue("@Embarco", STRUSUAR)
+                cmd.CommandText = "SELECT * from t_emb_detalle where Embarco = @Embarco"
+                cmd.Parameters.AddWithValue("@Embarco", STRUSUAR)
             End If
-            caccdbcmdfillemb.Connection = BDEXP
-            caccdbadaprfillemp = New SqlClient.SqlDataAdapter(caccdbcmdfillemb)
-            caccdbadaprfillemp.Fill(localtable)
+            cmd.Connection = BDEXP
+            da = New SqlClient.SqlDataAdapter(cmd)
+            da.Fill(localtable)
         End If
         registros.ListView1.Clear()
-        Dim crECHADR As System.Windows.Forms.ColumnHeader = New System.Windows.Forms.ColumnHeader
-        Dim crECHADR2 As System.Windows.Forms.ColumnHeader = New System.Windows.Forms.ColumnHeader
-        Dim crECHADR3 As System.Windows.Forms.ColumnHeader = New System.Windows.Forms.ColumnHeader
-        Dim crECHADR4 As System.Windows.Forms.ColumnHeader = New System.Windows.Forms.ColumnHeader
-        crECHADR.Text = "ID"
-        crECHADR.Width = 110
-        crECHADR2.Text = "Embarco"
-        crECHADR2.Width = 110
-        crECHADR3.Text = "Cliente"
-        crECHADR3.Width = 300
-        crECHADR4.Text = "Fecha"
-        crECHADR4.Width = 200
+        Dim header1 As System.Windows.Forms.ColumnHeader = New System.Windows.Forms.ColumnHeader
+        Dim header2 As System.Windows.Forms.ColumnHeader = New System.Windows.Forms.ColumnHeader
+        Dim header3 As System.Windows.Forms.ColumnHeader = New System.Windows.Forms.ColumnHeader
+        Dim header4 As System.Windows.Forms.ColumnHeader = New System.Windows.Forms.ColumnHeader
+        header1.Text = "ID"
+        header1.Width = 110
+        header2.Text = "Embarco"
+        header2.Width = 110
+        header3.Text = "Cliente"
+        header3.Width = 300
+        header4.Text = "Fecha"
+        header4.Width = 200
         registros.ListView1.Columns.Clear()
-        registros.ListView1.Columns.Add(crECHADR)
-        registros.ListView1.Columns.Add(crECHADR2)
-        registros.ListView1.Columns.Add(crECHADR3)
-        registros.ListView1.Columns.Add(crECHADR4)
+        registros.ListView1.Columns.Add(header1)
+        registros.ListView1.Columns.Add(header2)
+        registros.ListView1.Columns.Add(header3)
+        registros.ListView1.Columns.Add(header4)
         registros.ListView1.View = View.Details
-        For Each drArC As DataRow In localtable.Rows
-            registros.ListView1.Items.Add(New ListViewItem(New String() {drArC.Item("ID").ToString, drArC.Item("Embarco").ToString, drArC.Item("Cliente").ToString, drArC.Item("Fecha").ToString}))
+        For Each row As DataRow In localtable.Rows
+            registros.ListView1.Items.Add(New ListViewItem(New String() {row.Item("ID").ToString, row.Item("Embarco").ToString, row.Item("Cliente").ToString, row.Item("Fecha").ToString}))
         Next
     End Sub
     Sub reporteemb()
@@ -262,71 +262,71 @@ Module MODreportes
         ' The CheckBox4 state decides whether the user is required and filtered, just as in
         ' embarquerep.
         If TIPCON = 1 Then
-            Dim caccdbcmdfillemb As New System.Data.OleDb.OleDbCommand
-            Dim caccdbadaprfillemp As New System.Data.OleDb.OleDbDataAdapter
+            Dim cmd As New System.Data.OleDb.OleDbCommand
+            Dim da As New System.Data.OleDb.OleDbDataAdapter
             If registros.CheckBox4.Checked = True Then
                 If STRUSUAR = "" Then
                     MsgBox("Favor de seleccionar el Usuario", MsgBoxStyle.Information)
                     Exit Sub
                 Else
-                    caccdbcmdfillemb.CommandText = "SELECT * from t_rec_detalle where Recibio = ? AND Fecha > ? AND Fecha < ?"
-                    caccdbcmdfillemb.Parameters.AddWithValue("@Recibio", STRUSUAR)
-                    caccdbcmdfillemb.Parameters.AddWithValue("@Fecha1", STRFEC1)
-                    caccdbcmdfillemb.Parameters.AddWithValue("@Fecha2", STRFEC2)
+                    cmd.CommandText = "SELECT * from t_rec_detalle where Recibio = ? AND Fecha > ? AND Fecha < ?"
+                    cmd.Parameters.AddWithValue("@Recibio", STRUSUAR)
+                    cmd.Parameters.AddWithValue("@Fecha1", STRFEC1)
+                    cmd.Parameters.AddWithValue("@Fecha2", STRFEC2)
                 End If
             Else
-                caccdbcmdfillemb.CommandText = "SELECT * from t_rec_detalle where Fecha > ? AND Fecha < ?"
-                caccdbcmdfillemb.Parameters.AddWithValue("@Fecha1", STRFEC1)
-                caccdbcmdfillemb.Parameters.AddWithValue("@Fecha2", STRFEC2)
+                cmd.CommandText = "SELECT * from t_rec_detalle where Fecha > ? AND Fecha < ?"
+                cmd.Parameters.AddWithValue("@Fecha1", STRFEC1)
+                cmd.Parameters.AddWithValue("@Fecha2", STRFEC2)
             End If
-            caccdbcmdfillemb.Connection = DBACC
-            caccdbadaprfillemp = New System.Data.OleDb.OleDbDataAdapter(caccdbcmdfillemb)
-            caccdbadaprfillemp.Fill(localtable)
+            cmd.Connection = DBACC
+            da = New System.Data.OleDb.OleDbDataAdapter(cmd)
+            da.Fill(localtable)
         Else
-            Dim caccdbcmdfillemb As New SqlClient.SqlCommand
-            Dim caccdbadaprfillemp As New SqlClient.SqlDataAdapter
+            Dim cmd As New SqlClient.SqlCommand
+            Dim da As New SqlClient.SqlDataAdapter
             If registros.CheckBox4.Checked = True Then
                 If STRUSUAR = "" Then
                     MsgBox("Favor de seleccionar el Usuario", MsgBoxStyle.Information)
                     Exit Sub
                 Else
-                    caccdbcmdfillemb.CommandText = "SELECT * from t_rec_detalle where Recibio = @Recibio AND Fecha > @Fecha1 AND Fecha < @Fecha2"
-                    caccdbcmdfillemb.Parameters.AddWithValue("@Recibio", STRUSUAR)
-                    caccdbcmdfillemb.Parameters.AddWithValue("@Fecha1", STRFEC1)
-                    caccdbcmdfillemb.Parameters.AddWithValue("@Fecha2", STRFEC2)
+                    cmd.CommandText = "SELECT * from t_rec_detalle where Recibio = @Recibio AND Fecha > @Fecha1 AND Fecha < @Fecha2"
+                    cmd.Parameters.AddWithValue("@Recibio", STRUSUAR)
+                    cmd.Parameters.AddWithValue("@Fecha1", STRFEC1)
+                    cmd.Parameters.AddWithValue("@Fecha2", STRFEC2)
                 End If
             Else
-                caccdbcmdfillemb.CommandText = "SELECT * from t_rec_detalle where Fecha > @Fecha1 AND Fecha < @Fecha2"
-                caccdbcmdfillemb.Parameters.AddWithValue("@Fecha1", STRFEC1)
-                caccdbcmdfillemb.Parameters.AddWithValue("@Fecha2", STRFEC2)
+                cmd.CommandText = "SELECT * from t_rec_detalle where Fecha > @Fecha1 AND Fecha < @Fecha2"
+                cmd.Parameters.AddWithValue("@Fecha1", STRFEC1)
+                cmd.Parameters.AddWithValue("@Fecha2", STRFEC2)
             End If
-            caccdbcmdfillemb.Connection = BDEXP
-            caccdbadaprfillemp = New SqlClient.SqlDataAdapter(caccdbcmdfillemb)
-            caccdbadaprfillemp.Fill(localtable)
+            cmd.Connection = BDEXP
+            da = New SqlClient.SqlDataAdapter(cmd)
+            da.Fill(localtable)
         End If
         ' reporterec reads these columns by position: 0 ID, 1 Recibio, 2 Proveedor, 3 Fecha.
         ' Changing the order here changes what lands in each report field.
         registros.ListView2.Clear()
-        Dim crECHADR As System.Windows.Forms.ColumnHeader = New System.Windows.Forms.ColumnHeader
-        Dim crECHADR2 As System.Windows.Forms.ColumnHeader = New System.Windows.Forms.ColumnHeader
-        Dim crECHADR3 As System.Windows.Forms.ColumnHeader = New System.Windows.Forms.ColumnHeader
-        Dim crECHADR4 As System.Windows.Forms.ColumnHeader = New System.Windows.Forms.ColumnHeader
-        crECHADR.Text = "ID"
-        crECHADR.Width = 110
-        crECHADR2.Text = "Recibio"
-        crECHADR2.Width = 110
-        crECHADR3.Text = "Proveedor"
-        crECHADR3.Width = 300
-        crECHADR4.Text = "Fecha"
-        crECHADR4.Width = 200
+        Dim header1 As System.Windows.Forms.ColumnHeader = New System.Windows.Forms.ColumnHeader
+        Dim header2 As System.Windows.Forms.ColumnHeader = New System.Windows.Forms.ColumnHeader
+        Dim header3 As System.Windows.Forms.ColumnHeader = New System.Windows.Forms.ColumnHeader
+        Dim header4 As System.Windows.Forms.ColumnHeader = New System.Windows.Forms.ColumnHeader
+        header1.Text = "ID"
+        header1.Width = 110
+        header2.Text = "Recibio"
+        header2.Width = 110
+        header3.Text = "Proveedor"
+        header3.Width = 300
+        header4.Text = "Fecha"
+        header4.Width = 200
         registros.ListView2.Columns.Clear()
-        registros.ListView2.Columns.Add(crECHADR)
-        registros.ListView2.Columns.Add(crECHADR2)
-        registros.ListView2.Columns.Add(crECHADR3)
-        registros.ListView2.Columns.Add(crECHADR4)
+        registros.ListView2.Columns.Add(header1)
+        registros.ListView2.Columns.Add(header2)
+        registros.ListView2.Columns.Add(header3)
+        registros.ListView2.Columns.Add(header4)
         registros.ListView2.View = View.Details
-        For Each drArC As DataRow In localtable.Rows
-            registros.ListView2.Items.Add(New ListViewItem(New String() {drArC.Item("ID").ToString, drArC.Item("Recibio").ToString, drArC.Item("Proveedor").ToString, drArC.Item("Fecha").ToString}))
+        For Each row As DataRow In localtable.Rows
+            registros.ListView2.Items.Add(New ListViewItem(New String() {row.Item("ID").ToString, row.Item("Recibio").ToString, row.Item("Proveedor").ToString, row.Item("Fecha").ToString}))
         Next
     End Sub
     Sub recepcionrepuser()
@@ -335,8 +335,8 @@ Module MODreportes
         Dim STRFEC1 As String = registros.TextBox11.Text
         Dim STRFEC2 As String = registros.TextBox12.Text
         If TIPCON = 1 Then
-            Dim caccdbcmdfillemb As New System.Data.OleDb.OleDbCommand
-            Dim caccdbadaprfillemp As New System.Data.OleDb.OleDbDataAdapter
+            Dim cmd As New System.Data.OleDb.OleDbCommand
+            Dim da As New System.Data.OleDb.OleDbDataAdapter
             ' CheckBox4 gates this list. When it is checked, nothing is loaded and ListView2 keeps
             ' its previous rows.
             If registros.CheckBox4.Checked = True Then
@@ -344,53 +344,53 @@ Module MODreportes
             Else
                 ' ORDER BY ID DESC lists the highest ID first. embarquerepuser has no ORDER BY, so
                 ' its row order is whatever the database returns.
-                caccdbcmdfillemb.CommandText = "SELECT * from t_rec_detalle where Recibio = ? ORDER BY ID DESC"
-                caccdbcmdfillemb.Parameters.AddWithValue("@Recibio", STRUSUAR)
+                cmd.CommandText = "SELECT * from t_rec_detalle where Recibio = ? ORDER BY ID DESC"
+                cmd.Parameters.AddWithValue("@Recibio", STRUSUAR)
             End If
-            caccdbcmdfillemb.Connection = DBACC
-            caccdbadaprfillemp = New System.Data.OleDb.OleDbDataAdapter(caccdbcmdfillemb)
-            caccdbadaprfillemp.Fill(localtable)
+            cmd.Connection = DBACC
+            da = New System.Data.OleDb.OleDbDataAdapter(cmd)
+            da.Fill(localtable)
         Else
-            Dim caccdbcmdfillemb As New SqlClient.SqlCommand
-            Dim caccdbadaprfillemp As New SqlClient.SqlDataAdapter
+            Dim cmd As New SqlClient.SqlCommand
+            Dim da As New SqlClient.SqlDataAdapter
             If registros.CheckBox4.Checked = True Then
                 Exit Sub
             Else
-                caccdbcmdfillemb.CommandText = "SELECT * from t_rec_detalle where Recibio = @Recibio ORDER BY ID DESC"
-                caccdbcmdfillemb.Parameters.AddWithValue("@Recibio", STRUSUAR)
+                cmd.CommandText = "SELECT * from t_rec_detalle where Recibio = @Recibio ORDER BY ID DESC"
+                cmd.Parameters.AddWithValue("@Recibio", STRUSUAR)
                 ' Only the SqlClient path catches the failure. The user then sees the message and
                 ' the list below is still rebuilt, but empty. On the OleDb path, a failure
                 ' propagates to the caller.
                 Try
-                    caccdbcmdfillemb.Connection = BDEXP
-                    caccdbadaprfillemp = New SqlClient.SqlDataAdapter(caccdbcmdfillemb)
-                    caccdbadaprfillemp.Fill(localtable)
+                    cmd.Connection = BDEXP
+                    da = New SqlClient.SqlDataAdapter(cmd)
+                    da.Fill(localtable)
                 Catch ex As Exception
                     MsgBox(ex.Message)
                 End Try
             End If
         End If
         registros.ListView2.Clear()
-        Dim crECHADR As System.Windows.Forms.ColumnHeader = New System.Windows.Forms.ColumnHeader
-        Dim crECHADR2 As System.Windows.Forms.ColumnHeader = New System.Windows.Forms.ColumnHeader
-        Dim crECHADR3 As System.Windows.Forms.ColumnHeader = New System.Windows.Forms.ColumnHeader
-        Dim crECHADR4 As System.Windows.Forms.ColumnHeader = New System.Windows.Forms.ColumnHeader
-        crECHADR.Text = "ID"
-        crECHADR.Width = 110
-        crECHADR2.Text = "Recibio"
-        crECHADR2.Width = 110
-        crECHADR3.Text = "Proveedor"
-        crECHADR3.Width = 300
-        crECHADR4.Text = "Fecha"
-        crECHADR4.Width = 200
+        Dim header1 As System.Windows.Forms.ColumnHeader = New System.Windows.Forms.ColumnHeader
+        Dim header2 As System.Windows.Forms.ColumnHeader = New System.Windows.Forms.ColumnHeader
+        Dim header3 As System.Windows.Forms.ColumnHeader = New System.Windows.Forms.ColumnHeader
+        Dim header4 As System.Windows.Forms.ColumnHeader = New System.Windows.Forms.ColumnHeader
+        header1.Text = "ID"
+        header1.Width = 110
+        header2.Text = "Recibio"
+        header2.Width = 110
+        header3.Text = "Proveedor"
+        header3.Width = 300
+        header4.Text = "Fecha"
+        header4.Width = 200
         registros.ListView2.Columns.Clear()
-        registros.ListView2.Columns.Add(crECHADR)
-        registros.ListView2.Columns.Add(crECHADR2)
-        registros.ListView2.Columns.Add(crECHADR3)
-        registros.ListView2.Columns.Add(crECHADR4)
+        registros.ListView2.Columns.Add(header1)
+        registros.ListView2.Columns.Add(header2)
+        registros.ListView2.Columns.Add(header3)
+        registros.ListView2.Columns.Add(header4)
         registros.ListView2.View = View.Details
-        For Each drArC As DataRow In localtable.Rows
-            registros.ListView2.Items.Add(New ListViewItem(New String() {drArC.Item("ID").ToString, drArC.Item("Recibio").ToString, drArC.Item("Proveedor").ToString, drArC.Item("Fecha").ToString}))
+        For Each row As DataRow In localtable.Rows
+            registros.ListView2.Items.Add(New ListViewItem(New String() {row.Item("ID").ToString, row.Item("Recibio").ToString, row.Item("Proveedor").ToString, row.Item("Fecha").ToString}))
         Next
     End Sub
     Sub reporterec()
