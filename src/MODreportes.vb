@@ -141,12 +141,11 @@ Module MODreportes
         Next
     End Sub
     Sub reporteemb()
-        Dim strconnection As String
-        Dim aux As String
+        Dim fecha As String
+        Dim cliente As String
         Dim dsPrincipal As DataSet
-        Dim strconnection2 As String
-        Dim Index As Integer
-        Dim strconnection3 As String
+        Dim id As String
+        Dim embarco As String
         Dim STRUSUAR As String = registros.ComboBox1.Text
         Dim STRFEC1 As String = registros.TextBox9.Text
         Dim STRFEC2 As String = registros.TextBox10.Text
@@ -162,7 +161,6 @@ Module MODreportes
         If STRFEC2 = "" Then
             STRFEC2 = "Sin fecha"
         End If
-        Index = 0
         ' Every report loads the same schema file into a DataSet named "DataSource1". That name is
         ' what RegData registers, so the templates must refer to it.
         dsPrincipal = New DataSet("DataSource1")
@@ -186,15 +184,15 @@ Module MODreportes
         ' Each list row becomes one detail row. An empty list still opens the report, with the
         ' header only.
         For Each lvitm As ListViewItem In registros.ListView1.Items
-            strconnection2 = lvitm.SubItems(0).Text
-            strconnection3 = lvitm.SubItems(1).Text
-            aux = lvitm.SubItems(2).Text
-            strconnection = lvitm.SubItems(3).Text
+            id = lvitm.SubItems(0).Text
+            embarco = lvitm.SubItems(1).Text
+            cliente = lvitm.SubItems(2).Text
+            fecha = lvitm.SubItems(3).Text
             Dim drnew2 As DataRow = dsPrincipal.Tables("t_repemb").NewRow
-            drnew2.Item("Id") = strconnection2
-            drnew2.Item("Embarco") = strconnection3
-            drnew2.Item("Cliente") = aux
-            drnew2.Item("Fecha") = strconnection
+            drnew2.Item("Id") = id
+            drnew2.Item("Embarco") = embarco
+            drnew2.Item("Cliente") = cliente
+            drnew2.Item("Fecha") = fecha
             dsPrincipal.Tables("t_repemb").Rows.Add(drnew2)
         Next
         ' StiReport2 is shared by every report here. Load replaces the template first, so the data
@@ -208,10 +206,9 @@ Module MODreportes
     Sub artiembrep()
         Dim Cantidad As String
         Dim Producto As String
-        Dim aux As String
+        Dim Descripcion As String
         Dim dsPrincipal As DataSet
         Dim Fecha As String
-        Dim Index As Integer
         Dim ID As String
         Dim Cliente As String
         Dim Usuario As String
@@ -219,7 +216,6 @@ Module MODreportes
         Usuario = registros.TextBox2.Text
         Cliente = registros.TextBox3.Text
         Fecha = registros.TextBox4.Text
-        Index = 0
         dsPrincipal = New DataSet("DataSource1")
         Try
             dsPrincipal.ReadXmlSchema(Application.StartupPath + "\DATAREPORTS.xsd")
@@ -238,14 +234,14 @@ Module MODreportes
         End Try
         ' Subitem 0 is skipped. Each row must have at least four subitems or SubItems throws, and
         ' since this loop has no Try, the report is not shown.
-        For Each lvitm2 As ListViewItem In registros.ListView3.Items
-            Producto = lvitm2.SubItems(1).Text
-            Cantidad = lvitm2.SubItems(2).Text
-            aux = lvitm2.SubItems(3).Text
+        For Each lvitm As ListViewItem In registros.ListView3.Items
+            Producto = lvitm.SubItems(1).Text
+            Cantidad = lvitm.SubItems(2).Text
+            Descripcion = lvitm.SubItems(3).Text
             Dim drnew2 As DataRow = dsPrincipal.Tables("T_EmbarqueDATA").NewRow
             drnew2.Item("Codigo") = Producto
             drnew2.Item("Cantidad") = Cantidad
-            drnew2.Item("Descripcion") = aux
+            drnew2.Item("Descripcion") = Descripcion
             dsPrincipal.Tables("T_EmbarqueDATA").Rows.Add(drnew2)
         Next
         Mainmenu.StiReport2.Load(Application.StartupPath + "\Reportes\REPMOD\REPEMBARQUE.mrt")
@@ -394,12 +390,11 @@ Module MODreportes
         Next
     End Sub
     Sub reporterec()
-        Dim strconnection As String
-        Dim aux As String
+        Dim fecha As String
+        Dim proveedor As String
         Dim dsPrincipal As DataSet
-        Dim strconnection2 As String
-        Dim Index As Integer
-        Dim strconnection3 As String
+        Dim id As String
+        Dim recibio As String
         Dim STRUSUAR As String = registros.ComboBox2.Text
         Dim STRFEC1 As String = registros.TextBox11.Text
         Dim STRFEC2 As String = registros.TextBox12.Text
@@ -412,7 +407,6 @@ Module MODreportes
         If STRFEC2 = "" Then
             STRFEC2 = "Sin fecha"
         End If
-        Index = 0
         dsPrincipal = New DataSet("DataSource1")
         Try
             dsPrincipal.ReadXmlSchema(Application.StartupPath + "\DATAREPORTS.xsd")
@@ -428,18 +422,17 @@ Module MODreportes
             dsPrincipal.Tables("t_reprecDetalle").Rows.Add(drNew)
         Catch objException As Exception
         End Try
-        ' The strconnection variables hold subitem texts, not connections: 0 is Id, 1 is Recibio,
-        ' 3 is Fecha, and aux (2) is Proveedor.
+        ' Subitems 0 to 3 are read as Id, Recibio, Proveedor and Fecha.
         For Each lvitm As ListViewItem In registros.ListView2.Items
-            strconnection2 = lvitm.SubItems(0).Text
-            strconnection3 = lvitm.SubItems(1).Text
-            aux = lvitm.SubItems(2).Text
-            strconnection = lvitm.SubItems(3).Text
+            id = lvitm.SubItems(0).Text
+            recibio = lvitm.SubItems(1).Text
+            proveedor = lvitm.SubItems(2).Text
+            fecha = lvitm.SubItems(3).Text
             Dim drnew2 As DataRow = dsPrincipal.Tables("t_reprec").NewRow
-            drnew2.Item("Id") = strconnection2
-            drnew2.Item("Recibio") = strconnection3
-            drnew2.Item("Proveedor") = aux
-            drnew2.Item("Fecha") = strconnection
+            drnew2.Item("Id") = id
+            drnew2.Item("Recibio") = recibio
+            drnew2.Item("Proveedor") = proveedor
+            drnew2.Item("Fecha") = fecha
             dsPrincipal.Tables("t_reprec").Rows.Add(drnew2)
         Next
         Mainmenu.StiReport2.Load(Application.StartupPath + "\Reportes\REPMOD\REPREC.mrt")
@@ -451,20 +444,18 @@ Module MODreportes
     Sub artirecrep()
         Dim Cantidad As String
         Dim Producto As String
-        Dim aux As String
+        Dim Descripcion As String
         Dim dsPrincipal As DataSet
         Dim Fecha As String
-        Dim Index As Integer
         Dim ID As String
-        Dim Cliente As String
+        Dim Proveedor As String
         Dim Usuario As String
         ' The receipt header comes from TextBox8 down to TextBox5, the reverse box order from
-        ' artiembrep. Cliente is written to the Proveedor column.
+        ' artiembrep. TextBox6 holds the supplier, written to the Proveedor column.
         ID = registros.TextBox8.Text
         Usuario = registros.TextBox7.Text
-        Cliente = registros.TextBox6.Text
+        Proveedor = registros.TextBox6.Text
         Fecha = registros.TextBox5.Text
-        Index = 0
         dsPrincipal = New DataSet("DataSource1")
         Try
             dsPrincipal.ReadXmlSchema(Application.StartupPath + "\DATAREPORTS.xsd")
@@ -477,18 +468,18 @@ Module MODreportes
             drNew.Item("ID") = ID
             drNew.Item("Usuario") = Usuario
             drNew.Item("Fecha") = Fecha
-            drNew.Item("Proveedor") = Cliente
+            drNew.Item("Proveedor") = Proveedor
             dsPrincipal.Tables("T_RecepcionDetalle").Rows.Add(drNew)
         Catch objException As Exception
         End Try
-        For Each lvitm2 As ListViewItem In registros.ListView4.Items
-            Producto = lvitm2.SubItems(1).Text
-            Cantidad = lvitm2.SubItems(2).Text
-            aux = lvitm2.SubItems(3).Text
+        For Each lvitm As ListViewItem In registros.ListView4.Items
+            Producto = lvitm.SubItems(1).Text
+            Cantidad = lvitm.SubItems(2).Text
+            Descripcion = lvitm.SubItems(3).Text
             Dim drnew2 As DataRow = dsPrincipal.Tables("T_RecepcionDATA").NewRow
             drnew2.Item("Codigo") = Producto
             drnew2.Item("Cantidad") = Cantidad
-            drnew2.Item("Descripcion") = aux
+            drnew2.Item("Descripcion") = Descripcion
             dsPrincipal.Tables("T_RecepcionDATA").Rows.Add(drnew2)
         Next
         Mainmenu.StiReport2.Load(Application.StartupPath + "\Reportes\REPMOD\REPRECEPCION.mrt")
@@ -498,15 +489,14 @@ Module MODreportes
         Mainmenu.StiReport2.Show()
     End Sub
     Sub repinvpasDAT()
-        Dim str6 As String
-        Dim ddifer7 As String
-        Dim aux7 As String
-        Dim aux As String
+        Dim stock As String
+        Dim descuento As String
+        Dim diferencia As String
+        Dim codigo As String
         Dim dsPrincipal As DataSet
-        Dim Index As Integer
-        Dim no As String
-        Dim str4 As String
-        Dim batcch As String = inventarioold.ComboBox1.Text
+        Dim status As String
+        Dim conteo As String
+        Dim batch As String = inventarioold.ComboBox1.Text
         Dim usuar As String = inventarioold.TextBox1.Text
         Dim fech As String = inventarioold.TextBox2.Text
         ' Without a user, nothing is built and only the message is shown. Empty batch or date are
@@ -514,13 +504,12 @@ Module MODreportes
         If usuar = "" Then
             MsgBox("Selecciona un Inventario para generar el reporte", MsgBoxStyle.Information)
         Else
-            If batcch = "" Then
-                batcch = "Nothing"
+            If batch = "" Then
+                batch = "Nothing"
             End If
             If fech = "" Then
                 fech = "Nothing"
             End If
-            Index = 0
             dsPrincipal = New DataSet("DataSource1")
             Try
                 dsPrincipal.ReadXmlSchema(Application.StartupPath + "\DATAREPORTS.xsd")
@@ -529,44 +518,44 @@ Module MODreportes
                 Exit Sub
             End Try
             Try
-                Dim drnew12 As DataRow
-                drnew12 = dsPrincipal.Tables("t_RepInvDetalle").NewRow
-                drnew12.Item("NoInv") = batcch
-                drnew12.Item("Usuario") = usuar
-                drnew12.Item("Fecha") = fech
-                dsPrincipal.Tables("t_RepInvDetalle").Rows.Add(drnew12)
+                Dim drNew As DataRow
+                drNew = dsPrincipal.Tables("t_RepInvDetalle").NewRow
+                drNew.Item("NoInv") = batch
+                drNew.Item("Usuario") = usuar
+                drNew.Item("Fecha") = fech
+                dsPrincipal.Tables("t_RepInvDetalle").Rows.Add(drNew)
             Catch objException As Exception
             End Try
             ' Subitems 1 to 4 are read as Codigo, Descuento, Conteo and Stock. Only Conteo and
             ' Stock take part in the difference.
-            For Each lvitm3 As ListViewItem In inventarioold.ListView1.Items
-                aux = lvitm3.SubItems(1).Text
-                ddifer7 = lvitm3.SubItems(2).Text
-                str4 = lvitm3.SubItems(3).Text
-                str6 = lvitm3.SubItems(4).Text
+            For Each lvitm As ListViewItem In inventarioold.ListView1.Items
+                codigo = lvitm.SubItems(1).Text
+                descuento = lvitm.SubItems(2).Text
+                conteo = lvitm.SubItems(3).Text
+                stock = lvitm.SubItems(4).Text
                 ' The difference is the count minus the stock. For example, Conteo 10 and Stock 12
                 ' give -2, which becomes "ALERTA (-)"; Conteo 15 and Stock 12 give 3, which
                 ' becomes "VERIFICAR (+)"; equal values leave Status empty. CDbl parses by the
                 ' current culture and throws on empty or non-numeric text, which ends the report
                 ' with no rows filled.
-                aux7 = CStr(CDbl(str4) - CDbl(str6))
-                no = ""
-                ' aux7 was turned back into text, so each comparison parses it again. The three
+                diferencia = CStr(CDbl(conteo) - CDbl(stock))
+                status = ""
+                ' diferencia was turned back into text, so each comparison parses it again. The three
                 ' branches cover every number, so Status is never left unset.
-                If CDbl(aux7) = 0 Then
-                    no = ""
-                ElseIf CDbl(aux7) > 0 Then
-                    no = "VERIFICAR (+)"
-                ElseIf CDbl(aux7) < 0 Then
-                    no = "ALERTA (-)"
+                If CDbl(diferencia) = 0 Then
+                    status = ""
+                ElseIf CDbl(diferencia) > 0 Then
+                    status = "VERIFICAR (+)"
+                ElseIf CDbl(diferencia) < 0 Then
+                    status = "ALERTA (-)"
                 End If
                 Dim drnew2 As DataRow = dsPrincipal.Tables("t_RepInv").NewRow
-                drnew2.Item("Codigo") = aux
-                drnew2.Item("Descuento") = ddifer7
-                drnew2.Item("Conteo") = str4
-                drnew2.Item("Stock") = str6
-                drnew2.Item("Diferencia") = aux7
-                drnew2.Item("Status") = no
+                drnew2.Item("Codigo") = codigo
+                drnew2.Item("Descuento") = descuento
+                drnew2.Item("Conteo") = conteo
+                drnew2.Item("Stock") = stock
+                drnew2.Item("Diferencia") = diferencia
+                drnew2.Item("Status") = status
                 dsPrincipal.Tables("t_RepInv").Rows.Add(drnew2)
             Next
             Mainmenu.StiReport2.Load(Application.StartupPath + "\Reportes\REPMOD\REPINV.mrt")
