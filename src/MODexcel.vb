@@ -84,11 +84,11 @@ Module MODexcel
     End Sub
     Sub exarticulos()
         Dim filas As Integer
-        Dim oThread As Object
+        Dim cultura As Object
         Dim Exapp As New Microsoft.Office.Interop.Excel.Application
-        oThread = System.Threading.Thread.CurrentThread.CurrentCulture
+        cultura = System.Threading.Thread.CurrentThread.CurrentCulture
         ' Excel calls run under en-US for the whole export. The previous culture is kept in
-        ' oThread.
+        ' cultura.
         System.Threading.Thread.CurrentThread.CurrentCulture = New System.Globalization.CultureInfo("en-US")
         filas = productos.ListView1.Items.Count
         If filas = 0 Then
@@ -158,7 +158,7 @@ Module MODexcel
             Exapp = Nothing
         End If
         ' Restored on both the empty-list and the export path.
-        System.Threading.Thread.CurrentThread.CurrentCulture = oThread
+        System.Threading.Thread.CurrentThread.CurrentCulture = cultura
     End Sub
     Sub exstock()
         Dim filas As Integer = stock.ListView1.Items.Count
@@ -354,8 +354,8 @@ Module MODexcel
         End Try
     End Sub
     Sub altaprodex()
-        Dim code As String
-        Dim deps As String
+        Dim descripcion As String
+        Dim codigo As String
         Dim Rows As Integer
         Dim i As Integer
 
@@ -363,92 +363,92 @@ Module MODexcel
         ' AllowUserToAddRows on, that row is the empty new-row placeholder. Zero or one row gives
         ' a negative bound, so the loop does not run.
         Rows = importarexcel.DataGridView1.Rows.Count - 2
-        Dim dtserial As New System.Data.DataTable
-        Dim error_ventas As Integer
-        error_ventas = 0
+        Dim dt As New System.Data.DataTable
+        Dim descartados As Integer
+        descartados = 0
         ' TIPCON = 1 selects OleDb with load.DBACC. Any other value uses SqlClient with
         ' load.BDEXP, so both branches must be kept in step.
         If load.TIPCON = 1 Then
-            Dim command1 As New OleDb.OleDbCommand
-            Dim sqladapterr As New OleDb.OleDbDataAdapter
+            Dim cmd As New OleDb.OleDbCommand
+            Dim da As New OleDb.OleDbDataAdapter
 
-            command1.Connection = load.DBACC
+            cmd.Connection = load.DBACC
 
             For i = 0 To Rows
                 ' Cell 0 must hold a value, because a cell whose Value is Nothing throws here.
                 ' Blank codes are skipped.
-                deps = importarexcel.DataGridView1.Rows.Item(i).Cells(0).Value.ToString()
+                codigo = importarexcel.DataGridView1.Rows.Item(i).Cells(0).Value.ToString()
 
-                If deps = "" Then
+                If codigo = "" Then
                 Else
-                    ' dtserial is shared across rows. Clearing it makes the count below reflect
+                    ' dt is shared across rows. Clearing it makes the count below reflect
                     ' only the current code.
-                    dtserial.Rows.Clear()
-                    command1.CommandText = "SELECT * from t_productos where Codigo = ?"
-                    command1.Parameters.Clear()
-                    command1.Parameters.AddWithValue("@Codigo", deps)
-                    sqladapterr = New OleDb.OleDbDataAdapter(command1)
-                    sqladapterr.Fill(dtserial)
+                    dt.Rows.Clear()
+                    cmd.CommandText = "SELECT * from t_productos where Codigo = ?"
+                    cmd.Parameters.Clear()
+                    cmd.Parameters.AddWithValue("@Codigo", codigo)
+                    da = New OleDb.OleDbDataAdapter(cmd)
+                    da.Fill(dt)
                     ' An existing code is counted as discarded, not updated. This includes a code
                     ' inserted earlier in this same loop from a repeated sheet row.
-                    If dtserial.Rows.Count = 0 Then
+                    If dt.Rows.Count = 0 Then
                         ' An empty description cell (Nothing from Excel's loader) gives "".
-                        code = Convert.ToString(importarexcel.DataGridView1.Rows.Item(i).Cells(1).Value)
+                        descripcion = Convert.ToString(importarexcel.DataGridView1.Rows.Item(i).Cells(1).Value)
                         ' OleDb binds ? placeholders by position and ignores the names, so
                         ' parameters must be added in Codigo, Descripcion order. The other columns
                         ' get fixed defaults: category, supplier and unit '1', cost and price
                         ' '0.00', minimum and quantity '0'.
-                        command1.CommandText = " INSERT INTO t_productos ([Codigo],[Categoria], [Descripcion], [Proveedor], [Medida], [Costo], [Precio_Venta], [Inventario_Minimo], [Cantidad] ) Values (?,'1',?,'1','1','0.00','0.00','0','0')"
-                        command1.Parameters.Clear()
-                        command1.Parameters.AddWithValue("@Codigo", deps)
-                        command1.Parameters.AddWithValue("@Descripcion", code)
+                        cmd.CommandText = " INSERT INTO t_productos ([Codigo],[Categoria], [Descripcion], [Proveedor], [Medida], [Costo], [Precio_Venta], [Inventario_Minimo], [Cantidad] ) Values (?,'1',?,'1','1','0.00','0.00','0','0')"
+                        cmd.Parameters.Clear()
+                        cmd.Parameters.AddWithValue("@Codigo", codigo)
+                        cmd.Parameters.AddWithValue("@Descripcion", descripcion)
                         ' ExecuteNonQuery does not open the connection, so load.DBACC must already
                         ' be open.
-                        command1.ExecuteNonQuery()
+                        cmd.ExecuteNonQuery()
 
                     Else
-                        error_ventas = error_ventas + 1
+                        descartados = descartados + 1
                     End If
                 End If
             Next
         Else
-            Dim command2 As New SqlClient.SqlCommand
-            Dim sqladapter2 As New SqlClient.SqlDataAdapter
+            Dim cmd As New SqlClient.SqlCommand
+            Dim da As New SqlClient.SqlDataAdapter
 
-            command2.Connection = load.BDEXP
+            cmd.Connection = load.BDEXP
 
             For i = 0 To Rows
-                deps = importarexcel.DataGridView1.Rows.Item(i).Cells(0).Value.ToString()
+                codigo = importarexcel.DataGridView1.Rows.Item(i).Cells(0).Value.ToString()
 
-                If deps = "" Then
+                If codigo = "" Then
                 Else
 
-                    dtserial.Rows.Clear()
-                    command2.CommandText = "SELECT * from t_productos where Codigo = @Codigo"
-                    command2.Parameters.Clear()
-                    command2.Parameters.AddWithValue("@Codigo", deps)
-                    sqladapter2 = New SqlClient.SqlDataAdapter(command2)
-                    sqladapter2.Fill(dtserial)
-                    If dtserial.Rows.Count = 0 Then
-                        code = Convert.ToString(importarexcel.DataGridView1.Rows.Item(i).Cells(1).Value)
+                    dt.Rows.Clear()
+                    cmd.CommandText = "SELECT * from t_productos where Codigo = @Codigo"
+                    cmd.Parameters.Clear()
+                    cmd.Parameters.AddWithValue("@Codigo", codigo)
+                    da = New SqlClient.SqlDataAdapter(cmd)
+                    da.Fill(dt)
+                    If dt.Rows.Count = 0 Then
+                        descripcion = Convert.ToString(importarexcel.DataGridView1.Rows.Item(i).Cells(1).Value)
                         ' SqlClient binds by name, so @Codigo and @Descripcion must match the
                         ' parameters added below.
-                        command2.CommandText = " INSERT INTO t_productos ([Codigo],[Categoria], [Descripcion], [Proveedor], [Medida], [Costo], [Precio_Venta], [Inventario_Minimo], [Cantidad] ) Values (@Codigo,'1',@Descripcion,'1','1','0.00','0.00','0','0')"
-                        command2.Parameters.Clear()
-                        command2.Parameters.AddWithValue("@Codigo", deps)
-                        command2.Parameters.AddWithValue("@Descripcion", code)
+                        cmd.CommandText = " INSERT INTO t_productos ([Codigo],[Categoria], [Descripcion], [Proveedor], [Medida], [Costo], [Precio_Venta], [Inventario_Minimo], [Cantidad] ) Values (@Codigo,'1',@Descripcion,'1','1','0.00','0.00','0','0')"
+                        cmd.Parameters.Clear()
+                        cmd.Parameters.AddWithValue("@Codigo", codigo)
+                        cmd.Parameters.AddWithValue("@Descripcion", descripcion)
                         ' load.BDEXP must already be open for ExecuteNonQuery.
-                        command2.ExecuteNonQuery()
+                        cmd.ExecuteNonQuery()
                     Else
-                        error_ventas = error_ventas + 1
+                        descartados = descartados + 1
                     End If
                 End If
             Next
         End If
 
         MsgBox("Proceso Finalizado....", MsgBoxStyle.Information)
-        If error_ventas > 0 Then
-            MsgBox("" & error_ventas & " Articulos fueron descartados porque su codigo ya existia en la Base de Datos...", MsgBoxStyle.Information)
+        If descartados > 0 Then
+            MsgBox("" & descartados & " Articulos fueron descartados porque su codigo ya existia en la Base de Datos...", MsgBoxStyle.Information)
         End If
 
         productolist()
@@ -457,8 +457,8 @@ Module MODexcel
         Exit Sub
     End Sub
     Sub importararti()
-        Dim newThread As Object
-        newThread = System.Threading.Thread.CurrentThread.CurrentCulture
+        Dim cultura As Object
+        cultura = System.Threading.Thread.CurrentThread.CurrentCulture
         ' Numbers read from cells become strings under en-US, so decimals use a point. The prior
         ' culture is restored on each of the three normal exits below.
         System.Threading.Thread.CurrentThread.CurrentCulture = New System.Globalization.CultureInfo("en-US")
@@ -475,7 +475,7 @@ Module MODexcel
         End If
         If file_selected = "" Then
             importarexcel.DataGridView1.Enabled = True
-            System.Threading.Thread.CurrentThread.CurrentCulture = newThread
+            System.Threading.Thread.CurrentThread.CurrentCulture = cultura
             Exit Sub
         Else
             Dim libro As Workbook
@@ -494,29 +494,29 @@ Module MODexcel
                 libro.Close()
                 aplicacion.Quit()
                 importarexcel.DataGridView1.Enabled = True
-                System.Threading.Thread.CurrentThread.CurrentCulture = newThread
+                System.Threading.Thread.CurrentThread.CurrentCulture = cultura
                 Exit Sub
             End Try
             error_excel = ""
             Dim i As Integer = 1
-            Dim deps As String
-            Dim code As String
+            Dim codigo As String
+            Dim descripcion As String
             ' Unlike the Jet path, row 1 is read as data. Reading stops at the first row whose
             ' column A is empty, so rows below a gap are not loaded.
             Do While error_excel = ""
                 ' Leemos la referencia y el nombre
                 rangoDesde = "A" & i.ToString()
                 rangoHasta = "B" & i.ToString()
-                deps = hoja_xls.Range(rangoDesde).Value
+                codigo = hoja_xls.Range(rangoDesde).Value
                 ' An empty B cell gives Nothing, which is added to the grid as an empty
                 ' description.
-                code = hoja_xls.Range(rangoHasta).Value
+                descripcion = hoja_xls.Range(rangoHasta).Value
                 ' In VB a String compares equal to Nothing when it is empty, so both an empty cell
                 ' and an empty string end the loop.
-                If deps = Nothing Then
+                If codigo = Nothing Then
                     error_excel = "salir"
                 Else
-                    importarexcel.DataGridView1.Rows.Add(deps, code)
+                    importarexcel.DataGridView1.Rows.Add(codigo, descripcion)
                 End If
                 i += 1
             Loop
@@ -528,7 +528,7 @@ Module MODexcel
             Catch ex As Exception
             End Try
             importarexcel.DataGridView1.Enabled = True
-            System.Threading.Thread.CurrentThread.CurrentCulture = newThread
+            System.Threading.Thread.CurrentThread.CurrentCulture = cultura
         End If
     End Sub
 End Module
