@@ -63,7 +63,7 @@ Module MODexcel
             ' VB array upper bounds are inclusive, and Excel writes only the top-left part of an
             ' array larger than the target range. With 3 items, matriz is 4 x 8 and A2:G4 takes 3
             ' rows x 7 columns, so the spare row and array column 7 are never written.
-            xlHoja.Range("A2", "G" & row & "").Value = matriz
+            xlHoja.Range("A2", "G" & row).Value = matriz
 
             rango1 = xlHoja.Range("A1", "G1")
             ' AutoFit on the entire columns sizes each column to both the title and the data below
@@ -142,7 +142,7 @@ Module MODexcel
             row = row + 1
             ' Same sizing for the nine columns A:I. Array column 9 and the spare last row are left
             ' out.
-            xlHoja.Range("A2", "I" & row & "").Value = matriz
+            xlHoja.Range("A2", "I" & row).Value = matriz
 
             rango1 = xlHoja.Range("A1", "I1")
             rango1.EntireColumn.AutoFit()
@@ -210,7 +210,7 @@ Module MODexcel
                 row = row + 1
             Next
             row = row + 1
-            xlHoja.Range("A2", "G" & row & "").Value = matriz
+            xlHoja.Range("A2", "G" & row).Value = matriz
 
             rango1 = xlHoja.Range("A1", "G1")
             rango1.EntireColumn.AutoFit()
@@ -276,7 +276,7 @@ Module MODexcel
                 row = row + 1
             Next
             row = row + 1
-            xlHoja.Range("A2", "G" & row & "").Value = matriz
+            xlHoja.Range("A2", "G" & row).Value = matriz
 
             rango1 = xlHoja.Range("A1", "G1")
             rango1.EntireColumn.AutoFit()
@@ -301,7 +301,7 @@ Module MODexcel
         Dim archivo As String = ""
         Dim cRango As String
         If direccion.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            archivo = direccion.FileName.ToString()
+            archivo = direccion.FileName
         End If
         ' A cancelled dialog leaves archivo empty.
         If archivo = "" Then
@@ -448,7 +448,7 @@ Module MODexcel
 
         MsgBox("Proceso Finalizado....", MsgBoxStyle.Information)
         If descartados > 0 Then
-            MsgBox("" & descartados & " Articulos fueron descartados porque su codigo ya existia en la Base de Datos...", MsgBoxStyle.Information)
+            MsgBox(descartados & " Articulos fueron descartados porque su codigo ya existia en la Base de Datos...", MsgBoxStyle.Information)
         End If
 
         productolist()
@@ -471,7 +471,7 @@ Module MODexcel
         direccion.Filter = "Libros de Excel (*.xls)|*.xls"
         direccion.FilterIndex = 1
         If direccion.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            file_selected = direccion.FileName.ToString()
+            file_selected = direccion.FileName
         End If
         If file_selected = "" Then
             importarexcel.DataGridView1.Enabled = True
