@@ -392,10 +392,10 @@ Module MODclientes
         Dim nombre As String = clientes.nombre.Text
 
         Dim BtnVal As Integer
-        BtnVal = MsgBox("Estas seguro de eliminar este cliente?", MsgBoxStyle.OkCancel, "Cliente: " & nombre & "")
+        BtnVal = MsgBox("Estas seguro de eliminar este cliente?", MsgBoxStyle.OkCancel, "Cliente: " & nombre)
         ' MsgBox returns 1 (OK) for the OK button. Cancel or closing the box exits without
         ' deleting.
-        If BtnVal = 1 Then
+        If BtnVal = MsgBoxResult.Ok Then
         Else
             Exit Sub
         End If
