@@ -53,43 +53,43 @@ Module MODproductos
         ' ListView.Clear removes the columns as well as the items, so the headers are rebuilt on
         ' every refresh.
         productos.ListView1.Clear()
-        Dim objeto1 As New ColumnHeader
-        Dim objeto2 As New ColumnHeader
-        Dim objeto3 As New ColumnHeader
-        Dim objeto4 As New ColumnHeader
-        Dim objeto5 As New ColumnHeader
-        Dim objeto6 As New ColumnHeader
-        Dim objeto7 As New ColumnHeader
-        Dim objeto8 As New ColumnHeader
-        Dim objeto9 As New ColumnHeader
-        objeto1.Text = "Codigo"
-        objeto1.Width = 50
-        objeto2.Text = "Categoria"
-        objeto2.Width = 70
-        objeto3.Text = "Descripcion"
-        objeto3.Width = 190
-        objeto4.Text = "Proveedor"
-        objeto4.Width = 100
-        objeto5.Text = "Medida"
-        objeto5.Width = 70
-        objeto6.Text = "Costo"
-        objeto6.Width = 70
-        objeto7.Text = "Precio Venta"
-        objeto7.Width = 100
-        objeto8.Text = "Punto de Reorden"
-        objeto8.Width = 100
-        objeto9.Text = "Stock"
-        objeto9.Width = 80
+        Dim header1 As New ColumnHeader
+        Dim header2 As New ColumnHeader
+        Dim header3 As New ColumnHeader
+        Dim header4 As New ColumnHeader
+        Dim header5 As New ColumnHeader
+        Dim header6 As New ColumnHeader
+        Dim header7 As New ColumnHeader
+        Dim header8 As New ColumnHeader
+        Dim header9 As New ColumnHeader
+        header1.Text = "Codigo"
+        header1.Width = 50
+        header2.Text = "Categoria"
+        header2.Width = 70
+        header3.Text = "Descripcion"
+        header3.Width = 190
+        header4.Text = "Proveedor"
+        header4.Width = 100
+        header5.Text = "Medida"
+        header5.Width = 70
+        header6.Text = "Costo"
+        header6.Width = 70
+        header7.Text = "Precio Venta"
+        header7.Width = 100
+        header8.Text = "Punto de Reorden"
+        header8.Width = 100
+        header9.Text = "Stock"
+        header9.Width = 80
         productos.ListView1.Columns.Clear()
-        productos.ListView1.Columns.Add(objeto1)
-        productos.ListView1.Columns.Add(objeto2)
-        productos.ListView1.Columns.Add(objeto3)
-        productos.ListView1.Columns.Add(objeto4)
-        productos.ListView1.Columns.Add(objeto5)
-        productos.ListView1.Columns.Add(objeto6)
-        productos.ListView1.Columns.Add(objeto7)
-        productos.ListView1.Columns.Add(objeto8)
-        productos.ListView1.Columns.Add(objeto9)
+        productos.ListView1.Columns.Add(header1)
+        productos.ListView1.Columns.Add(header2)
+        productos.ListView1.Columns.Add(header3)
+        productos.ListView1.Columns.Add(header4)
+        productos.ListView1.Columns.Add(header5)
+        productos.ListView1.Columns.Add(header6)
+        productos.ListView1.Columns.Add(header7)
+        productos.ListView1.Columns.Add(header8)
+        productos.ListView1.Columns.Add(header9)
         productos.ListView1.View = View.Details
         ' The values must stay in the same order as the headers, because prodsele reads them back
         ' by these positions. The Proveedor column is filled from the Nombre field.
@@ -746,31 +746,31 @@ Module MODproductos
             da.Fill(bddata)
         End If
         popstock.ListView1.Clear()
-        Dim objeto1 As New ColumnHeader
-        Dim objeto2 As New ColumnHeader
-        Dim objeto3 As New ColumnHeader
-        Dim objeto4 As New ColumnHeader
-        Dim objeto5 As New ColumnHeader
-        Dim objeto6 As New ColumnHeader
-        objeto1.Text = "Codigo"
-        objeto1.Width = 95
-        objeto2.Text = "Categoria"
-        objeto2.Width = 120
-        objeto3.Text = "Descripcion"
-        objeto3.Width = 220
-        objeto4.Text = "Medida"
-        objeto4.Width = 100
-        objeto5.Text = "Punto de Reorden"
-        objeto5.Width = 100
-        objeto6.Text = "Stock"
-        objeto6.Width = 100
+        Dim header1 As New ColumnHeader
+        Dim header2 As New ColumnHeader
+        Dim header3 As New ColumnHeader
+        Dim header4 As New ColumnHeader
+        Dim header5 As New ColumnHeader
+        Dim header6 As New ColumnHeader
+        header1.Text = "Codigo"
+        header1.Width = 95
+        header2.Text = "Categoria"
+        header2.Width = 120
+        header3.Text = "Descripcion"
+        header3.Width = 220
+        header4.Text = "Medida"
+        header4.Width = 100
+        header5.Text = "Punto de Reorden"
+        header5.Width = 100
+        header6.Text = "Stock"
+        header6.Width = 100
         popstock.ListView1.Columns.Clear()
-        popstock.ListView1.Columns.Add(objeto1)
-        popstock.ListView1.Columns.Add(objeto2)
-        popstock.ListView1.Columns.Add(objeto3)
-        popstock.ListView1.Columns.Add(objeto4)
-        popstock.ListView1.Columns.Add(objeto5)
-        popstock.ListView1.Columns.Add(objeto6)
+        popstock.ListView1.Columns.Add(header1)
+        popstock.ListView1.Columns.Add(header2)
+        popstock.ListView1.Columns.Add(header3)
+        popstock.ListView1.Columns.Add(header4)
+        popstock.ListView1.Columns.Add(header5)
+        popstock.ListView1.Columns.Add(header6)
         popstock.ListView1.View = View.Details
         Dim key3 As Integer
         Dim key4 As Integer
@@ -814,37 +814,35 @@ Module MODproductos
             da.Fill(bddata)
         End If
         stock.ListView1.Clear()
-        Dim objeto1 As New ColumnHeader
-        Dim objeto2 As New ColumnHeader
-        Dim objeto3 As New ColumnHeader
-        Dim objeto4 As New ColumnHeader
-        Dim objeto5 As New ColumnHeader
-        Dim objeto6 As New ColumnHeader
-        Dim objeto7 As New ColumnHeader
-        Dim objeto8 As New ColumnHeader
-        Dim objeto9 As New ColumnHeader
-        objeto1.Text = "Codigo"
-        objeto1.Width = 75
-        objeto2.Text = "Categoria"
-        objeto2.Width = 100
-        objeto3.Text = "Descripcion"
-        objeto3.Width = 210
-        objeto4.Text = "Proveedor"
-        objeto4.Width = 110
-        objeto5.Text = "Medida"
-        objeto5.Width = 70
-        objeto7.Text = "Punto de Reorden"
-        objeto7.Width = 100
-        objeto8.Text = "Stock"
-        objeto8.Width = 80
+        Dim header1 As New ColumnHeader
+        Dim header2 As New ColumnHeader
+        Dim header3 As New ColumnHeader
+        Dim header4 As New ColumnHeader
+        Dim header5 As New ColumnHeader
+        Dim header6 As New ColumnHeader
+        Dim header7 As New ColumnHeader
+        header1.Text = "Codigo"
+        header1.Width = 75
+        header2.Text = "Categoria"
+        header2.Width = 100
+        header3.Text = "Descripcion"
+        header3.Width = 210
+        header4.Text = "Proveedor"
+        header4.Width = 110
+        header5.Text = "Medida"
+        header5.Width = 70
+        header6.Text = "Punto de Reorden"
+        header6.Width = 100
+        header7.Text = "Stock"
+        header7.Width = 80
         stock.ListView1.Columns.Clear()
-        stock.ListView1.Columns.Add(objeto1)
-        stock.ListView1.Columns.Add(objeto2)
-        stock.ListView1.Columns.Add(objeto3)
-        stock.ListView1.Columns.Add(objeto4)
-        stock.ListView1.Columns.Add(objeto5)
-        stock.ListView1.Columns.Add(objeto7)
-        stock.ListView1.Columns.Add(objeto8)
+        stock.ListView1.Columns.Add(header1)
+        stock.ListView1.Columns.Add(header2)
+        stock.ListView1.Columns.Add(header3)
+        stock.ListView1.Columns.Add(header4)
+        stock.ListView1.Columns.Add(header5)
+        stock.ListView1.Columns.Add(header6)
+        stock.ListView1.Columns.Add(header7)
         stock.ListView1.View = View.Details
         For Each row As DataRow In bddata.Rows
             stock.ListView1.Items.Add(New ListViewItem(New String() {row("Codigo").ToString, row("Categoria").ToString, row("Descripcion").ToString, row("Nombre").ToString, row("Medida").ToString, row("Inventario_Minimo").ToString, row("Cantidad").ToString}))
@@ -966,37 +964,35 @@ Module MODproductos
         End If
 
         stock.ListView1.Clear()
-        Dim objeto1 As New ColumnHeader
-        Dim objeto2 As New ColumnHeader
-        Dim objeto3 As New ColumnHeader
-        Dim objeto4 As New ColumnHeader
-        Dim objeto5 As New ColumnHeader
-        Dim objeto6 As New ColumnHeader
-        Dim objeto7 As New ColumnHeader
-        Dim objeto8 As New ColumnHeader
-        Dim objeto9 As New ColumnHeader
-        objeto1.Text = "Codigo"
-        objeto1.Width = 75
-        objeto2.Text = "Categoria"
-        objeto2.Width = 100
-        objeto3.Text = "Descripcion"
-        objeto3.Width = 210
-        objeto4.Text = "Proveedor"
-        objeto4.Width = 110
-        objeto5.Text = "Medida"
-        objeto5.Width = 70
-        objeto7.Text = "Punto de Reorden"
-        objeto7.Width = 100
-        objeto8.Text = "Stock"
-        objeto8.Width = 80
+        Dim header1 As New ColumnHeader
+        Dim header2 As New ColumnHeader
+        Dim header3 As New ColumnHeader
+        Dim header4 As New ColumnHeader
+        Dim header5 As New ColumnHeader
+        Dim header6 As New ColumnHeader
+        Dim header7 As New ColumnHeader
+        header1.Text = "Codigo"
+        header1.Width = 75
+        header2.Text = "Categoria"
+        header2.Width = 100
+        header3.Text = "Descripcion"
+        header3.Width = 210
+        header4.Text = "Proveedor"
+        header4.Width = 110
+        header5.Text = "Medida"
+        header5.Width = 70
+        header6.Text = "Punto de Reorden"
+        header6.Width = 100
+        header7.Text = "Stock"
+        header7.Width = 80
         stock.ListView1.Columns.Clear()
-        stock.ListView1.Columns.Add(objeto1)
-        stock.ListView1.Columns.Add(objeto2)
-        stock.ListView1.Columns.Add(objeto3)
-        stock.ListView1.Columns.Add(objeto4)
-        stock.ListView1.Columns.Add(objeto5)
-        stock.ListView1.Columns.Add(objeto7)
-        stock.ListView1.Columns.Add(objeto8)
+        stock.ListView1.Columns.Add(header1)
+        stock.ListView1.Columns.Add(header2)
+        stock.ListView1.Columns.Add(header3)
+        stock.ListView1.Columns.Add(header4)
+        stock.ListView1.Columns.Add(header5)
+        stock.ListView1.Columns.Add(header6)
+        stock.ListView1.Columns.Add(header7)
         stock.ListView1.View = View.Details
         For Each row As DataRow In bddata.Rows
             stock.ListView1.Items.Add(New ListViewItem(New String() {row("Codigo").ToString, row("Categoria").ToString, row("Descripcion").ToString, row("Nombre").ToString, row("Medida").ToString, row("Inventario_Minimo").ToString, row("Cantidad").ToString}))
@@ -1035,37 +1031,35 @@ Module MODproductos
         End If
 
         stock.ListView1.Clear()
-        Dim objeto1 As New ColumnHeader
-        Dim objeto2 As New ColumnHeader
-        Dim objeto3 As New ColumnHeader
-        Dim objeto4 As New ColumnHeader
-        Dim objeto5 As New ColumnHeader
-        Dim objeto6 As New ColumnHeader
-        Dim objeto7 As New ColumnHeader
-        Dim objeto8 As New ColumnHeader
-        Dim objeto9 As New ColumnHeader
-        objeto1.Text = "Codigo"
-        objeto1.Width = 75
-        objeto2.Text = "Categoria"
-        objeto2.Width = 100
-        objeto3.Text = "Descripcion"
-        objeto3.Width = 210
-        objeto4.Text = "Proveedor"
-        objeto4.Width = 110
-        objeto5.Text = "Medida"
-        objeto5.Width = 70
-        objeto7.Text = "Punto de Reorden"
-        objeto7.Width = 100
-        objeto8.Text = "Stock"
-        objeto8.Width = 80
+        Dim header1 As New ColumnHeader
+        Dim header2 As New ColumnHeader
+        Dim header3 As New ColumnHeader
+        Dim header4 As New ColumnHeader
+        Dim header5 As New ColumnHeader
+        Dim header6 As New ColumnHeader
+        Dim header7 As New ColumnHeader
+        header1.Text = "Codigo"
+        header1.Width = 75
+        header2.Text = "Categoria"
+        header2.Width = 100
+        header3.Text = "Descripcion"
+        header3.Width = 210
+        header4.Text = "Proveedor"
+        header4.Width = 110
+        header5.Text = "Medida"
+        header5.Width = 70
+        header6.Text = "Punto de Reorden"
+        header6.Width = 100
+        header7.Text = "Stock"
+        header7.Width = 80
         stock.ListView1.Columns.Clear()
-        stock.ListView1.Columns.Add(objeto1)
-        stock.ListView1.Columns.Add(objeto2)
-        stock.ListView1.Columns.Add(objeto3)
-        stock.ListView1.Columns.Add(objeto4)
-        stock.ListView1.Columns.Add(objeto5)
-        stock.ListView1.Columns.Add(objeto7)
-        stock.ListView1.Columns.Add(objeto8)
+        stock.ListView1.Columns.Add(header1)
+        stock.ListView1.Columns.Add(header2)
+        stock.ListView1.Columns.Add(header3)
+        stock.ListView1.Columns.Add(header4)
+        stock.ListView1.Columns.Add(header5)
+        stock.ListView1.Columns.Add(header6)
+        stock.ListView1.Columns.Add(header7)
         stock.ListView1.View = View.Details
         For Each row As DataRow In bddata.Rows
             stock.ListView1.Items.Add(New ListViewItem(New String() {row("Codigo").ToString, row("Categoria").ToString, row("Descripcion").ToString, row("Nombre").ToString, row("Medida").ToString, row("Inventario_Minimo").ToString, row("Cantidad").ToString}))
@@ -1103,37 +1097,35 @@ Module MODproductos
         End If
 
         stock.ListView1.Clear()
-        Dim objeto1 As New ColumnHeader
-        Dim objeto2 As New ColumnHeader
-        Dim objeto3 As New ColumnHeader
-        Dim objeto4 As New ColumnHeader
-        Dim objeto5 As New ColumnHeader
-        Dim objeto6 As New ColumnHeader
-        Dim objeto7 As New ColumnHeader
-        Dim objeto8 As New ColumnHeader
-        Dim objeto9 As New ColumnHeader
-        objeto1.Text = "Codigo"
-        objeto1.Width = 75
-        objeto2.Text = "Categoria"
-        objeto2.Width = 100
-        objeto3.Text = "Descripcion"
-        objeto3.Width = 210
-        objeto4.Text = "Proveedor"
-        objeto4.Width = 110
-        objeto5.Text = "Medida"
-        objeto5.Width = 70
-        objeto7.Text = "Punto de Reorden"
-        objeto7.Width = 100
-        objeto8.Text = "Stock"
-        objeto8.Width = 80
+        Dim header1 As New ColumnHeader
+        Dim header2 As New ColumnHeader
+        Dim header3 As New ColumnHeader
+        Dim header4 As New ColumnHeader
+        Dim header5 As New ColumnHeader
+        Dim header6 As New ColumnHeader
+        Dim header7 As New ColumnHeader
+        header1.Text = "Codigo"
+        header1.Width = 75
+        header2.Text = "Categoria"
+        header2.Width = 100
+        header3.Text = "Descripcion"
+        header3.Width = 210
+        header4.Text = "Proveedor"
+        header4.Width = 110
+        header5.Text = "Medida"
+        header5.Width = 70
+        header6.Text = "Punto de Reorden"
+        header6.Width = 100
+        header7.Text = "Stock"
+        header7.Width = 80
         stock.ListView1.Columns.Clear()
-        stock.ListView1.Columns.Add(objeto1)
-        stock.ListView1.Columns.Add(objeto2)
-        stock.ListView1.Columns.Add(objeto3)
-        stock.ListView1.Columns.Add(objeto4)
-        stock.ListView1.Columns.Add(objeto5)
-        stock.ListView1.Columns.Add(objeto7)
-        stock.ListView1.Columns.Add(objeto8)
+        stock.ListView1.Columns.Add(header1)
+        stock.ListView1.Columns.Add(header2)
+        stock.ListView1.Columns.Add(header3)
+        stock.ListView1.Columns.Add(header4)
+        stock.ListView1.Columns.Add(header5)
+        stock.ListView1.Columns.Add(header6)
+        stock.ListView1.Columns.Add(header7)
         stock.ListView1.View = View.Details
         For Each row As DataRow In bddata.Rows
             stock.ListView1.Items.Add(New ListViewItem(New String() {row("Codigo").ToString, row("Categoria").ToString, row("Descripcion").ToString, row("Nombre").ToString, row("Medida").ToString, row("Inventario_Minimo").ToString, row("Cantidad").ToString}))
@@ -1172,43 +1164,43 @@ Module MODproductos
             da.Fill(bddata)
         End If
         productos.ListView1.Clear()
-        Dim objeto1 As New ColumnHeader
-        Dim objeto2 As New ColumnHeader
-        Dim objeto3 As New ColumnHeader
-        Dim objeto4 As New ColumnHeader
-        Dim objeto5 As New ColumnHeader
-        Dim objeto6 As New ColumnHeader
-        Dim objeto7 As New ColumnHeader
-        Dim objeto8 As New ColumnHeader
-        Dim objeto9 As New ColumnHeader
-        objeto1.Text = "Codigo"
-        objeto1.Width = 50
-        objeto2.Text = "Categoria"
-        objeto2.Width = 70
-        objeto3.Text = "Descripcion"
-        objeto3.Width = 190
-        objeto4.Text = "Proveedor"
-        objeto4.Width = 100
-        objeto5.Text = "Medida"
-        objeto5.Width = 70
-        objeto6.Text = "Costo"
-        objeto6.Width = 70
-        objeto7.Text = "Precio Venta"
-        objeto7.Width = 100
-        objeto8.Text = "Punto de Reorden"
-        objeto8.Width = 100
-        objeto9.Text = "Stock"
-        objeto9.Width = 80
+        Dim header1 As New ColumnHeader
+        Dim header2 As New ColumnHeader
+        Dim header3 As New ColumnHeader
+        Dim header4 As New ColumnHeader
+        Dim header5 As New ColumnHeader
+        Dim header6 As New ColumnHeader
+        Dim header7 As New ColumnHeader
+        Dim header8 As New ColumnHeader
+        Dim header9 As New ColumnHeader
+        header1.Text = "Codigo"
+        header1.Width = 50
+        header2.Text = "Categoria"
+        header2.Width = 70
+        header3.Text = "Descripcion"
+        header3.Width = 190
+        header4.Text = "Proveedor"
+        header4.Width = 100
+        header5.Text = "Medida"
+        header5.Width = 70
+        header6.Text = "Costo"
+        header6.Width = 70
+        header7.Text = "Precio Venta"
+        header7.Width = 100
+        header8.Text = "Punto de Reorden"
+        header8.Width = 100
+        header9.Text = "Stock"
+        header9.Width = 80
         productos.ListView1.Columns.Clear()
-        productos.ListView1.Columns.Add(objeto1)
-        productos.ListView1.Columns.Add(objeto2)
-        productos.ListView1.Columns.Add(objeto3)
-        productos.ListView1.Columns.Add(objeto4)
-        productos.ListView1.Columns.Add(objeto5)
-        productos.ListView1.Columns.Add(objeto6)
-        productos.ListView1.Columns.Add(objeto7)
-        productos.ListView1.Columns.Add(objeto8)
-        productos.ListView1.Columns.Add(objeto9)
+        productos.ListView1.Columns.Add(header1)
+        productos.ListView1.Columns.Add(header2)
+        productos.ListView1.Columns.Add(header3)
+        productos.ListView1.Columns.Add(header4)
+        productos.ListView1.Columns.Add(header5)
+        productos.ListView1.Columns.Add(header6)
+        productos.ListView1.Columns.Add(header7)
+        productos.ListView1.Columns.Add(header8)
+        productos.ListView1.Columns.Add(header9)
         productos.ListView1.View = View.Details
         For Each row As DataRow In bddata.Rows
             productos.ListView1.Items.Add(New ListViewItem(New String() {row("Codigo").ToString, row("Categoria").ToString, row("Descripcion").ToString, row("Nombre").ToString, row("Medida").ToString, row("Costo").ToString, row("Precio_Venta").ToString, row("Inventario_Minimo").ToString, row("Cantidad").ToString}))
@@ -1247,43 +1239,43 @@ Module MODproductos
             da.Fill(bddata)
         End If
         productos.ListView1.Clear()
-        Dim objeto1 As New ColumnHeader
-        Dim objeto2 As New ColumnHeader
-        Dim objeto3 As New ColumnHeader
-        Dim objeto4 As New ColumnHeader
-        Dim objeto5 As New ColumnHeader
-        Dim objeto6 As New ColumnHeader
-        Dim objeto7 As New ColumnHeader
-        Dim objeto8 As New ColumnHeader
-        Dim objeto9 As New ColumnHeader
-        objeto1.Text = "Codigo"
-        objeto1.Width = 50
-        objeto2.Text = "Categoria"
-        objeto2.Width = 70
-        objeto3.Text = "Descripcion"
-        objeto3.Width = 190
-        objeto4.Text = "Proveedor"
-        objeto4.Width = 100
-        objeto5.Text = "Medida"
-        objeto5.Width = 70
-        objeto6.Text = "Costo"
-        objeto6.Width = 70
-        objeto7.Text = "Precio Venta"
-        objeto7.Width = 100
-        objeto8.Text = "Punto de Reorden"
-        objeto8.Width = 100
-        objeto9.Text = "Stock"
-        objeto9.Width = 80
+        Dim header1 As New ColumnHeader
+        Dim header2 As New ColumnHeader
+        Dim header3 As New ColumnHeader
+        Dim header4 As New ColumnHeader
+        Dim header5 As New ColumnHeader
+        Dim header6 As New ColumnHeader
+        Dim header7 As New ColumnHeader
+        Dim header8 As New ColumnHeader
+        Dim header9 As New ColumnHeader
+        header1.Text = "Codigo"
+        header1.Width = 50
+        header2.Text = "Categoria"
+        header2.Width = 70
+        header3.Text = "Descripcion"
+        header3.Width = 190
+        header4.Text = "Proveedor"
+        header4.Width = 100
+        header5.Text = "Medida"
+        header5.Width = 70
+        header6.Text = "Costo"
+        header6.Width = 70
+        header7.Text = "Precio Venta"
+        header7.Width = 100
+        header8.Text = "Punto de Reorden"
+        header8.Width = 100
+        header9.Text = "Stock"
+        header9.Width = 80
         productos.ListView1.Columns.Clear()
-        productos.ListView1.Columns.Add(objeto1)
-        productos.ListView1.Columns.Add(objeto2)
-        productos.ListView1.Columns.Add(objeto3)
-        productos.ListView1.Columns.Add(objeto4)
-        productos.ListView1.Columns.Add(objeto5)
-        productos.ListView1.Columns.Add(objeto6)
-        productos.ListView1.Columns.Add(objeto7)
-        productos.ListView1.Columns.Add(objeto8)
-        productos.ListView1.Columns.Add(objeto9)
+        productos.ListView1.Columns.Add(header1)
+        productos.ListView1.Columns.Add(header2)
+        productos.ListView1.Columns.Add(header3)
+        productos.ListView1.Columns.Add(header4)
+        productos.ListView1.Columns.Add(header5)
+        productos.ListView1.Columns.Add(header6)
+        productos.ListView1.Columns.Add(header7)
+        productos.ListView1.Columns.Add(header8)
+        productos.ListView1.Columns.Add(header9)
         productos.ListView1.View = View.Details
         For Each row As DataRow In bddata.Rows
             productos.ListView1.Items.Add(New ListViewItem(New String() {row("Codigo").ToString, row("Categoria").ToString, row("Descripcion").ToString, row("Nombre").ToString, row("Medida").ToString, row("Costo").ToString, row("Precio_Venta").ToString, row("Inventario_Minimo").ToString, row("Cantidad").ToString}))
