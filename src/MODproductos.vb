@@ -497,10 +497,10 @@ Module MODproductos
         If id = "" Then
             MsgBox("Selecciona Un Registro a Eliminar Primero", MsgBoxStyle.Information)
         Else
-            Dim Z As Integer
+            Dim resp As Integer
             ' MsgBox returns 1 for OK and 2 for Cancel, so only OK deletes.
-            Z = MsgBox("Estas Seguro de Borrar Este Registro?", MsgBoxStyle.OkCancel, "Atencion!!! Se borrara Registro")
-            If Z = 1 Then
+            resp = MsgBox("Estas Seguro de Borrar Este Registro?", MsgBoxStyle.OkCancel, "Atencion!!! Se borrara Registro")
+            If resp = 1 Then
                 If TIPCON = 1 Then
                     Dim cmd As OleDb.OleDbCommand
                     cmd = New OleDb.OleDbCommand
@@ -623,10 +623,10 @@ Module MODproductos
     ''' Translates the category name chosen in ComboBox1 into the ID kept in Label10.
     ''' </summary>
     Public Sub selcat()
-        Dim vidcat As String
+        Dim vcategoria As String
         Dim datoscat As New DataTable
-        vidcat = productosalta.ComboBox1.Text
-        If vidcat = "" Then
+        vcategoria = productosalta.ComboBox1.Text
+        If vcategoria = "" Then
             Exit Sub
         End If
         If TIPCON = 1 Then
@@ -635,7 +635,7 @@ Module MODproductos
             cmd = New OleDb.OleDbCommand
             da = New OleDb.OleDbDataAdapter
             cmd.CommandText = "SELECT * from t_categorias where Categoria = ?"
-            cmd.Parameters.AddWithValue("@categoria", vidcat)
+            cmd.Parameters.AddWithValue("@categoria", vcategoria)
             cmd.Connection = DBACC
             da = New OleDb.OleDbDataAdapter(cmd)
             da.Fill(datoscat)
@@ -645,7 +645,7 @@ Module MODproductos
             cmd = New SqlClient.SqlCommand
             da = New SqlClient.SqlDataAdapter
             cmd.CommandText = "SELECT * from t_categorias where Categoria = @categoria"
-            cmd.Parameters.AddWithValue("@categoria", vidcat)
+            cmd.Parameters.AddWithValue("@categoria", vcategoria)
             cmd.Connection = BDEXP
             da = New SqlClient.SqlDataAdapter(cmd)
             da.Fill(datoscat)
@@ -657,10 +657,10 @@ Module MODproductos
     End Sub
 
     Public Sub provcat()
-        Dim vcpcli As String
-        Dim datoscp As New DataTable
-        vcpcli = productosalta.ComboBox2.Text
-        If vcpcli = "" Then
+        Dim vproveedor As String
+        Dim datosprov As New DataTable
+        vproveedor = productosalta.ComboBox2.Text
+        If vproveedor = "" Then
             Exit Sub
         End If
         If TIPCON = 1 Then
@@ -669,24 +669,24 @@ Module MODproductos
             cmd = New OleDb.OleDbCommand
             da = New OleDb.OleDbDataAdapter
             cmd.CommandText = "SELECT * from t_proveedores where Nombre = ?"
-            cmd.Parameters.AddWithValue("@nombre", vcpcli)
+            cmd.Parameters.AddWithValue("@nombre", vproveedor)
             cmd.Connection = DBACC
             da = New OleDb.OleDbDataAdapter(cmd)
-            da.Fill(datoscp)
+            da.Fill(datosprov)
         Else
             Dim cmd As SqlClient.SqlCommand
             Dim da As SqlClient.SqlDataAdapter
             cmd = New SqlClient.SqlCommand
             da = New SqlClient.SqlDataAdapter
             cmd.CommandText = "SELECT * from t_proveedores where Nombre = @nombre"
-            cmd.Parameters.AddWithValue("@nombre", vcpcli)
+            cmd.Parameters.AddWithValue("@nombre", vproveedor)
             cmd.Connection = BDEXP
             da = New SqlClient.SqlDataAdapter(cmd)
-            da.Fill(datoscp)
+            da.Fill(datosprov)
         End If
         ' Label11 receives N_Proveedor, not the supplier name, and prodalta and produpdate save
         ' that value as Proveedor. Rows(0) throws when no supplier has this name.
-        productosalta.Label11.Text = datoscp.Rows(0).Item("N_Proveedor").ToString
+        productosalta.Label11.Text = datosprov.Rows(0).Item("N_Proveedor").ToString
     End Sub
     Public Sub medcat()
         Dim vmed As String
@@ -772,17 +772,17 @@ Module MODproductos
         popstock.ListView1.Columns.Add(header5)
         popstock.ListView1.Columns.Add(header6)
         popstock.ListView1.View = View.Details
-        Dim key3 As Integer
-        Dim key4 As Integer
+        Dim minimo As Integer
+        Dim cantidad As Integer
         For Each row As DataRow In bddata.Rows
             ' Both values are converted to Integer through their text. A null field gives an empty
             ' string, and that conversion throws. The filtering is done here over every row of
             ' q_productos, not in the query.
-            key3 = row("Inventario_Minimo").ToString
-            key4 = row("Cantidad").ToString
+            minimo = row("Inventario_Minimo").ToString
+            cantidad = row("Cantidad").ToString
             ' A product is listed when its stock is at or below its reorder point. A reorder point
             ' of 5 with a stock of 5 or 3 is shown; a stock of 6 is not.
-            If key3 >= key4 Then
+            If minimo >= cantidad Then
                 popstock.ListView1.Items.Add(New ListViewItem(New String() {row("Codigo").ToString, row("Categoria").ToString, row("Descripcion").ToString, row("Medida").ToString, row("Inventario_Minimo").ToString, row("Cantidad").ToString}))
             End If
         Next row
