@@ -557,7 +557,7 @@ Module MODproductos
         productosalta.ComboBox1.Items.Clear()
         For Each row As DataRow In datos.Rows
             vcampo = datos.Rows(contdats).Item("Categoria").ToString
-            productosalta.ComboBox1.Items.Add("" & vcampo & "")
+            productosalta.ComboBox1.Items.Add(vcampo)
             contdats = contdats + 1
         Next row
         ' DataTable.Clear drops the rows but keeps the previous table's columns. Fill then adds
@@ -587,7 +587,7 @@ Module MODproductos
         productosalta.ComboBox2.Items.Clear()
         For Each row As DataRow In datos.Rows
             vcampo = datos.Rows(contdats).Item("Nombre").ToString
-            productosalta.ComboBox2.Items.Add("" & vcampo & "")
+            productosalta.ComboBox2.Items.Add(vcampo)
             contdats = contdats + 1
         Next row
         datos.Clear()
@@ -614,7 +614,7 @@ Module MODproductos
         productosalta.ComboBox3.Items.Clear()
         For Each row As DataRow In datos.Rows
             vcampo = datos.Rows(contdats).Item("Medida").ToString
-            productosalta.ComboBox3.Items.Add("" & vcampo & "")
+            productosalta.ComboBox3.Items.Add(vcampo)
             contdats = contdats + 1
         Next row
     End Sub
@@ -883,8 +883,8 @@ Module MODproductos
         productos.ComboBox1.Items.Clear()
         For Each row As DataRow In datos.Rows
             vcampo = datos.Rows(contdats).Item("Categoria").ToString
-            stock.ComboBox1.Items.Add("" & vcampo & "")
-            productos.ComboBox1.Items.Add("" & vcampo & "")
+            stock.ComboBox1.Items.Add(vcampo)
+            productos.ComboBox1.Items.Add(vcampo)
             contdats = contdats + 1
         Next row
 
@@ -915,8 +915,8 @@ Module MODproductos
         productos.ComboBox2.Items.Clear()
         For Each row As DataRow In datos.Rows
             vcampo = datos.Rows(contdats).Item("Nombre").ToString
-            stock.ComboBox2.Items.Add("" & vcampo & "")
-            productos.ComboBox2.Items.Add("" & vcampo & "")
+            stock.ComboBox2.Items.Add(vcampo)
+            productos.ComboBox2.Items.Add(vcampo)
             contdats = contdats + 1
         Next row
     End Sub
