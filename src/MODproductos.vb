@@ -500,7 +500,7 @@ Module MODproductos
             Dim resp As Integer
             ' MsgBox returns 1 for OK and 2 for Cancel, so only OK deletes.
             resp = MsgBox("Estas Seguro de Borrar Este Registro?", MsgBoxStyle.OkCancel, "Atencion!!! Se borrara Registro")
-            If resp = 1 Then
+            If resp = MsgBoxResult.Ok Then
                 If TIPCON = 1 Then
                     Dim cmd As OleDb.OleDbCommand
                     cmd = New OleDb.OleDbCommand
