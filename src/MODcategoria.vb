@@ -26,15 +26,15 @@ Module MODcategoria
         ' the list always matches the fresh query.
         categorias.ListView1.Clear()
 
-        Dim columnheader7 As System.Windows.Forms.ColumnHeader = New System.Windows.Forms.ColumnHeader
-        Dim columnheader8 As System.Windows.Forms.ColumnHeader = New System.Windows.Forms.ColumnHeader
-        columnheader7.Text = "ID"
-        columnheader7.Width = 80
-        columnheader8.Text = "Categoria"
-        columnheader8.Width = 150
+        Dim header1 As System.Windows.Forms.ColumnHeader = New System.Windows.Forms.ColumnHeader
+        Dim header2 As System.Windows.Forms.ColumnHeader = New System.Windows.Forms.ColumnHeader
+        header1.Text = "ID"
+        header1.Width = 80
+        header2.Text = "Categoria"
+        header2.Width = 150
         categorias.ListView1.Columns.Clear()
-        categorias.ListView1.Columns.Add(columnheader7)
-        categorias.ListView1.Columns.Add(columnheader8)
+        categorias.ListView1.Columns.Add(header1)
+        categorias.ListView1.Columns.Add(header2)
         categorias.ListView1.View = View.Details
 
         For Each row As DataRow In ctable.Rows
@@ -63,15 +63,15 @@ Module MODcategoria
 
         categorias.ListView2.Clear()
 
-        Dim columnheader7 As System.Windows.Forms.ColumnHeader = New System.Windows.Forms.ColumnHeader
-        Dim columnheader8 As System.Windows.Forms.ColumnHeader = New System.Windows.Forms.ColumnHeader
-        columnheader7.Text = "ID"
-        columnheader7.Width = 80
-        columnheader8.Text = "Medida"
-        columnheader8.Width = 150
+        Dim header1 As System.Windows.Forms.ColumnHeader = New System.Windows.Forms.ColumnHeader
+        Dim header2 As System.Windows.Forms.ColumnHeader = New System.Windows.Forms.ColumnHeader
+        header1.Text = "ID"
+        header1.Width = 80
+        header2.Text = "Medida"
+        header2.Width = 150
         categorias.ListView2.Columns.Clear()
-        categorias.ListView2.Columns.Add(columnheader7)
-        categorias.ListView2.Columns.Add(columnheader8)
+        categorias.ListView2.Columns.Add(header1)
+        categorias.ListView2.Columns.Add(header2)
         categorias.ListView2.View = View.Details
         For Each row As DataRow In ctable.Rows
             categorias.ListView2.Items.Add(New System.Windows.Forms.ListViewItem(New String() {row("ID").ToString, row("Medida").ToString}))
