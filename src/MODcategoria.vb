@@ -238,7 +238,7 @@ Module MODcategoria
         mensaje = MsgBox("Estas Seguro de Borrar Esta Categoria?", MsgBoxStyle.OkCancel)
         ' MsgBox returns 1 for OK. Cancel skips the delete but still falls through to the refresh
         ' below.
-        If mensaje = 1 Then
+        If mensaje = MsgBoxResult.Ok Then
             Dim seleccion As String = ""
             Try
                 ' FocusedItem is Nothing when no row has focus, which throws here. SubItems(0) is
@@ -343,7 +343,7 @@ Module MODcategoria
     Public Sub delmed()
         Dim mensaje As Integer
         mensaje = MsgBox("Estas Seguro de Borrar Esta Medida?", MsgBoxStyle.OkCancel)
-        If mensaje = 1 Then
+        If mensaje = MsgBoxResult.Ok Then
             Dim seleccion As String = ""
             Try
                 seleccion = categorias.ListView2.Items(categorias.ListView2.FocusedItem.Index).SubItems(0).Text
