@@ -561,8 +561,7 @@ Module MODcategoria
                         p2.Value = Buff3
                         conn3.Parameters.Add(p2)
 
-                        Dim resultado3 As Integer
-                        resultado3 = conn3.ExecuteNonQuery
+                        conn3.ExecuteNonQuery()
                     Catch ex As Exception
                         MsgBox(ex.Message)
                     End Try
