@@ -161,15 +161,15 @@ Module ModTerminal
         SDA.Fill(dt)
 
         Dim i As Integer = 0
-        Dim u As String
+        Dim id As String
         terminal.ComboBox1.Items.Clear()
 
         For Each row As DataRow In dt.Rows
 
 
-            u = dt.Rows(i).Item("ID").ToString
+            id = dt.Rows(i).Item("ID").ToString
 
-            terminal.ComboBox1.Items.Add(u)
+            terminal.ComboBox1.Items.Add(id)
 
             i = i + 1
 
@@ -456,21 +456,21 @@ Module ModTerminal
     ''' gives idrec "42". The counter advances even if the following insert fails.
     ''' </summary>
     Sub actrecmakeid()
-        Dim cmacc2 As New OleDbCommand
-        Dim SDAcc2 As New OleDbDataAdapter
-        Dim dtacc2 As New DataTable
+        Dim cmacc As New OleDbCommand
+        Dim SDAcc As New OleDbDataAdapter
+        Dim dtacc As New DataTable
 
-        cmacc2.CommandText = "SELECT * FROM t_ids Where ID='4'"
-        cmacc2.Connection = DBACC
-        SDAcc2 = New OleDbDataAdapter(cmacc2)
-        SDAcc2.Fill(dtacc2)
+        cmacc.CommandText = "SELECT * FROM t_ids Where ID='4'"
+        cmacc.Connection = DBACC
+        SDAcc = New OleDbDataAdapter(cmacc)
+        SDAcc.Fill(dtacc)
 
-        Dim idven As Integer = dtacc2.Rows(0).Item("Num").ToString
-        idven = idven + 1
-        idrec = idven
+        Dim num As Integer = dtacc.Rows(0).Item("Num").ToString
+        num = num + 1
+        idrec = num
 
-        cmacc2.CommandText = "UPDATE t_ids SET Num = '" & idrec & "' where ID = '4'"
-        cmacc2.ExecuteNonQuery()
+        cmacc.CommandText = "UPDATE t_ids SET Num = '" & idrec & "' where ID = '4'"
+        cmacc.ExecuteNonQuery()
 
     End Sub
 
@@ -479,7 +479,7 @@ Module ModTerminal
     ''' </summary>
     Sub imprecp()
 
-        Dim cacantidad As String
+        Dim cantidad As String
         Dim cod As String
         Dim cmce As New SqlCeCommand
         Dim SDAce As SqlCeDataAdapter
@@ -495,14 +495,14 @@ Module ModTerminal
 
         For Each row As DataRow In dtce.Rows
             cod = row("Codigo").ToString
-            cacantidad = row("Cantidad").ToString
+            cantidad = row("Cantidad").ToString
 
             cmacc.CommandText = "INSERT INTO t_recepcionesTEMP" & _
                                     "([ID],[Codigo], [Cantidad_Recibida]) " & _
                                     "Values ('" & idrec & "',?,?)"
             cmacc.Parameters.Clear()
             cmacc.Parameters.AddWithValue("@codigo", cod)
-            cmacc.Parameters.AddWithValue("@cantidad", cacantidad)
+            cmacc.Parameters.AddWithValue("@cantidad", cantidad)
             cmacc.ExecuteNonQuery()
 
         Next
@@ -527,15 +527,15 @@ Module ModTerminal
         SDAcc.Fill(dtacc)
 
         Dim codi As String
-        Dim aux1, aux2, aux3 As Integer
+        Dim aux1, recibida, existencia As Integer
         For Each row As DataRow In dtacc.Rows
 
             codi = row("Codigo").ToString
-            aux2 = row("Cantidad_Recibida").ToString
-            aux3 = row("Cantidad").ToString
+            recibida = row("Cantidad_Recibida").ToString
+            existencia = row("Cantidad").ToString
 
             ' For example, 10 in stock and 5 received stores 15.
-            Dim ctotal As Integer = aux3 + aux2
+            Dim ctotal As Integer = existencia + recibida
 
             cmacc.CommandText = "UPDATE t_productos SET Cantidad = '" & ctotal & "' where Codigo = ?"
             cmacc.Parameters.Clear()
@@ -618,14 +618,14 @@ Module ModTerminal
             idter = row("ID").ToString
             Dim user As String = row("Embarco").ToString
             Dim fecha As String = row("Fecha").ToString
-            Dim prov As String = row("Cliente").ToString
+            Dim cliente As String = row("Cliente").ToString
 
             cmacc.CommandText = "INSERT INTO t_emb_detalle " & _
             "([ID],[Embarco], [Cliente], [Fecha], [Verificado], [Maquina]) " & _
             "Values ('" & idemb & "',?,?,?,'1','TERMINAL')"
             cmacc.Parameters.Clear()
             cmacc.Parameters.AddWithValue("@embarco", user)
-            cmacc.Parameters.AddWithValue("@cliente", prov)
+            cmacc.Parameters.AddWithValue("@cliente", cliente)
             cmacc.Parameters.AddWithValue("@fecha", fecha)
             cmacc.ExecuteNonQuery()
 
@@ -643,26 +643,26 @@ Module ModTerminal
     ''' Row ID '3' of t_ids holds the last shipment number and is advanced like the receipt counter.
     ''' </summary>
     Sub actembmakeid()
-        Dim cmacc2 As New OleDbCommand
-        Dim SDAcc2 As New OleDbDataAdapter
-        Dim dtacc2 As New DataTable
+        Dim cmacc As New OleDbCommand
+        Dim SDAcc As New OleDbDataAdapter
+        Dim dtacc As New DataTable
 
-        cmacc2.CommandText = "SELECT * FROM t_ids Where ID='3'"
-        cmacc2.Connection = DBACC
-        SDAcc2 = New OleDbDataAdapter(cmacc2)
-        SDAcc2.Fill(dtacc2)
+        cmacc.CommandText = "SELECT * FROM t_ids Where ID='3'"
+        cmacc.Connection = DBACC
+        SDAcc = New OleDbDataAdapter(cmacc)
+        SDAcc.Fill(dtacc)
 
-        Dim idven As Integer = dtacc2.Rows(0).Item("Num").ToString
-        idven = idven + 1
-        idemb = idven
+        Dim num As Integer = dtacc.Rows(0).Item("Num").ToString
+        num = num + 1
+        idemb = num
 
-        cmacc2.CommandText = "UPDATE t_ids SET Num = '" & idemb & "' where ID = '3'"
-        cmacc2.ExecuteNonQuery()
+        cmacc.CommandText = "UPDATE t_ids SET Num = '" & idemb & "' where ID = '3'"
+        cmacc.ExecuteNonQuery()
     End Sub
 
     Sub impembp()
 
-        Dim cacantidad As String
+        Dim cantidad As String
         Dim cod As String
         Dim cmce As New SqlCeCommand
         Dim SDAce As SqlCeDataAdapter
@@ -678,14 +678,14 @@ Module ModTerminal
 
         For Each row As DataRow In dtce.Rows
             cod = row("Codigo").ToString
-            cacantidad = row("Cantidad").ToString
+            cantidad = row("Cantidad").ToString
 
             cmacc.CommandText = "INSERT INTO t_embarquesTEMP" & _
                                     "([ID],[Codigo], [Cantidad_Embarcada]) " & _
                                     "Values ('" & idemb & "',?,?)"
             cmacc.Parameters.Clear()
             cmacc.Parameters.AddWithValue("@codigo", cod)
-            cmacc.Parameters.AddWithValue("@cantidad", cacantidad)
+            cmacc.Parameters.AddWithValue("@cantidad", cantidad)
             cmacc.ExecuteNonQuery()
         Next
         actembter()
@@ -708,16 +708,16 @@ Module ModTerminal
         SDAcc.Fill(dtacc)
 
         Dim codi As String
-        Dim aux1, aux2, aux3 As Integer
+        Dim aux1, embarcada, existencia As Integer
         For Each row As DataRow In dtacc.Rows
 
             codi = row("Codigo").ToString
-            aux2 = row("Cantidad_Embarcada").ToString
-            aux3 = row("Cantidad").ToString
+            embarcada = row("Cantidad_Embarcada").ToString
+            existencia = row("Cantidad").ToString
 
             ' No lower bound applies. For example, 10 in stock and 3 shipped gives 7, but 2 in
             ' stock and 5 shipped stores -3.
-            Dim ctotal As Integer = aux3 - aux2
+            Dim ctotal As Integer = existencia - embarcada
 
             cmacc.CommandText = "UPDATE t_productos SET Cantidad = '" & ctotal & "' where Codigo = ?"
             cmacc.Parameters.Clear()
@@ -899,17 +899,17 @@ Module ModTerminal
 
     Sub userterdel()
 
-        Dim userr As String = ""
+        Dim id As String = ""
 
-        ' FocusedItem is Nothing when no row has focus. The empty Catch then leaves userr blank,
+        ' FocusedItem is Nothing when no row has focus. The empty Catch then leaves id blank,
         ' which triggers the prompt below.
         Try
-            userr = confiter.ListView1.Items(confiter.ListView1.FocusedItem.Index).SubItems(0).Text
+            id = confiter.ListView1.Items(confiter.ListView1.FocusedItem.Index).SubItems(0).Text
         Catch ex As Exception
 
         End Try
 
-        If userr = "" Then
+        If id = "" Then
             MsgBox("Selecciona un Usuario....", MsgBoxStyle.Information)
             Exit Sub
         End If
@@ -917,7 +917,7 @@ Module ModTerminal
         Dim cm As New OleDbCommand
         ' The value is the ID from the first column, not the user name.
         cm.CommandText = "Delete * from t_userter where ID = ?"
-        cm.Parameters.AddWithValue("@id", userr)
+        cm.Parameters.AddWithValue("@id", id)
         cm.Connection = DBACC
         cm.ExecuteNonQuery()
 
@@ -1098,7 +1098,7 @@ Module ModTerminal
     Sub actuserter()
 
         Dim usr As String
-        Dim nomm As String
+        Dim pass As String
 
         Dim cm As New OleDbCommand
         Dim SDA As New OleDbDataAdapter
@@ -1117,13 +1117,13 @@ Module ModTerminal
             For Each row As DataRow In dt.Rows
 
                 usr = row("Usuario").ToString
-                nomm = row("Pass").ToString
+                pass = row("Pass").ToString
                 cmBA.CommandText = "INSERT INTO t_user " & _
                     "([Nombre],[Pass],[Clase]) " & _
                     "Values (@nombre,@pass,'Administrador')"
                 cmBA.Parameters.Clear()
                 cmBA.Parameters.AddWithValue("@nombre", usr)
-                cmBA.Parameters.AddWithValue("@pass", nomm)
+                cmBA.Parameters.AddWithValue("@pass", pass)
                 cmBA.ExecuteNonQuery()
 
             Next
@@ -1138,8 +1138,8 @@ Module ModTerminal
     ''' </summary>
     Sub actarticuloster()
 
-        Dim idrr As String
-        Dim nomm As String
+        Dim cod As String
+        Dim nom As String
 
         Dim cm As New OleDbCommand
         Dim SDA As New OleDbDataAdapter
@@ -1156,14 +1156,14 @@ Module ModTerminal
         Try
             For Each row As DataRow In dt.Rows
 
-                idrr = row("Codigo").ToString
-                nomm = row("Descripcion").ToString
+                cod = row("Codigo").ToString
+                nom = row("Descripcion").ToString
                 cmBB.CommandText = "INSERT INTO t_articulos " & _
                     "([Codigo],[Descripcion]) " & _
                     "Values (@codigo,@descripcion)"
                 cmBB.Parameters.Clear()
-                cmBB.Parameters.AddWithValue("@codigo", idrr)
-                cmBB.Parameters.AddWithValue("@descripcion", nomm)
+                cmBB.Parameters.AddWithValue("@codigo", cod)
+                cmBB.Parameters.AddWithValue("@descripcion", nom)
                 cmBB.ExecuteNonQuery()
 
             Next
