@@ -41,7 +41,7 @@ Module ModTerminal
         Dim bdd As String = ""
 
         If dlgbd.ShowDialog = Windows.Forms.DialogResult.OK Then
-            bdd = dlgbd.FileName.ToString
+            bdd = dlgbd.FileName
         End If
 
         If bdd = "" Then : MsgBox("Selecciona una Base de Datos Valida.", MsgBoxStyle.Information) : Exit Sub : End If
@@ -365,7 +365,7 @@ Module ModTerminal
         cm = New OleDbCommand
         cm.Connection = DBACC
 
-        Dim code, desc, cans, ussr, fecha As String
+        Dim code, cans, ussr, fecha As String
         Dim inum As String = nuevoidt
 
         Try
@@ -394,7 +394,7 @@ Module ModTerminal
             Next
 
         Catch ex As Exception
-            MsgBox("No se Completo Correctamente... " & ex.Message & "")
+            MsgBox("No se Completo Correctamente... " & ex.Message)
             Exit Sub
         End Try
 
@@ -527,7 +527,7 @@ Module ModTerminal
         SDAcc.Fill(dtacc)
 
         Dim codi As String
-        Dim aux1, recibida, existencia As Integer
+        Dim recibida, existencia As Integer
         For Each row As DataRow In dtacc.Rows
 
             codi = row("Codigo").ToString
@@ -708,7 +708,7 @@ Module ModTerminal
         SDAcc.Fill(dtacc)
 
         Dim codi As String
-        Dim aux1, embarcada, existencia As Integer
+        Dim embarcada, existencia As Integer
         For Each row As DataRow In dtacc.Rows
 
             codi = row("Codigo").ToString
@@ -787,7 +787,7 @@ Module ModTerminal
         Dim bdd As String = ""
 
         If dlgbd.ShowDialog = Windows.Forms.DialogResult.OK Then
-            bdd = dlgbd.FileName.ToString
+            bdd = dlgbd.FileName
         End If
 
         If bdd = "" Then : MsgBox("Selecciona una Base de Datos Valida.", MsgBoxStyle.Information) : Exit Sub : End If
