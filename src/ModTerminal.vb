@@ -838,7 +838,7 @@ Module ModTerminal
     ''' Adds a terminal user on the PC with ID equal to the highest ID plus one, or 1 for the first
     ''' user. Both fields are required.
     ''' </summary>
-    Sub altacliter()
+    Sub altauserter()
 
         Dim userr As String = confiter.TextBox2.Text
         Dim passr As String = confiter.TextBox3.Text
@@ -978,7 +978,7 @@ Module ModTerminal
     ''' Same as clearter, except it leaves the inventory, receipt and shipment tables on the
     ''' terminal untouched.
     ''' </summary>
-    Sub clearter2()
+    Sub clearcatalogoster()
 
         Dim cmBA As New SqlCeCommand
         cmBA.Connection = conCEact

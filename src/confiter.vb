@@ -10,7 +10,7 @@ Public Class confiter
     End Sub
 
     ''' <summary>
-    ''' Opens the entry for a new terminal user; altacliter locks it again after saving.
+    ''' Opens the entry for a new terminal user; altauserter locks it again after saving.
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         TextBox2.Enabled = True
@@ -33,11 +33,11 @@ Public Class confiter
     End Sub
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
-        clearter2()
+        clearcatalogoster()
     End Sub
 
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
-        altacliter()
+        altauserter()
     End Sub
 
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
