@@ -307,10 +307,10 @@ Module MODproveedores
             Return
         End If
         Dim msg As Integer
-        msg = MsgBox("Estas seguro de eliminar este proveedor?", MsgBoxStyle.OkCancel, "Proveedor: " & name & "")
+        msg = MsgBox("Estas seguro de eliminar este proveedor?", MsgBoxStyle.OkCancel, "Proveedor: " & name)
         ' MsgBox returns 1 for OK, so any other answer, including closing the box, leaves without
         ' deleting.
-        If msg = 1 Then
+        If msg = MsgBoxResult.Ok Then
         Else : Return
         End If
         ' The text id is converted to a number for this test, so "1" and "01" both match; supplier
