@@ -212,8 +212,8 @@ Module MODusuarios
             Return
         End If
         Dim msg As Integer
-        msg = MsgBox("Estas seguro de eliminar este usuario?", MsgBoxStyle.OkCancel, "Usuario: " & usu & "")
-        If msg = 1 Then
+        msg = MsgBox("Estas seguro de eliminar este usuario?", MsgBoxStyle.OkCancel, "Usuario: " & usu)
+        If msg = MsgBoxResult.Ok Then
         Else : Return
         End If
         ' The signed-in user stays, so there is always a user to sign in with.
