@@ -55,7 +55,7 @@ Module load
                 End If
             Next
             If wp = "" Then
-                wp = "" + Application.StartupPath + "\Inventario.mdb"
+                wp = Application.StartupPath + "\Inventario.mdb"
                 DBfecha = Date.Today
                 mdcmd.CommandText = "UPDATE t_path SET Direccion = ?, Fecha = ? where ID = '1'"
                 mdcmd.Parameters.AddWithValue("@Direccion", wp)
@@ -89,7 +89,7 @@ Module load
                     DBfecha = row("Fecha").ToString()
                 End If
             Next
-            conectstring = "Data Source=" & ipadd & "," & port & ";Initial Catalog=" & bd & ";Persist Security Info=True;User ID=" & us1 & "; Password=" & pass & ""
+            conectstring = "Data Source=" & ipadd & "," & port & ";Initial Catalog=" & bd & ";Persist Security Info=True;User ID=" & us1 & "; Password=" & pass
             Call LOADSQL()
         End If
 
@@ -101,7 +101,7 @@ Module load
             DBACC = New OleDbConnection(acces)
             DBACC.Open()
         Catch ex As Exception
-            MessageBox.Show("" + ex.Message, " Error de Conexion")
+            MessageBox.Show(ex.Message, " Error de Conexion")
             getaccesspath()
             RED.Show()
             RED.Button3.Visible = True
@@ -115,7 +115,7 @@ Module load
             BDEXP.ConnectionString = conectstring
             BDEXP.Open()
         Catch ex As Exception
-            MessageBox.Show("" + ex.Message, " Error de Conexion")
+            MessageBox.Show(ex.Message, " Error de Conexion")
             getaccesspath()
             RED.Show()
             RED.Button3.Visible = True
@@ -184,7 +184,7 @@ Module load
                 inicio.ComboBox1.Items.Clear()
                 For Each row As DataRow In dt.Rows
                     User = row("Usuario").ToString()
-                    inicio.ComboBox1.Items.Add("" & User & "")
+                    inicio.ComboBox1.Items.Add(User)
 
                 Next
                 inicio.ComboBox1.Text = dt.Rows(indice)("Usuario").ToString
@@ -203,7 +203,7 @@ Module load
                 inicio.ComboBox1.Items.Clear()
                 For Each row As DataRow In dt.Rows
                     User = row("Usuario").ToString()
-                    inicio.ComboBox1.Items.Add("" & User & "")
+                    inicio.ComboBox1.Items.Add(User)
                 Next
                 inicio.ComboBox1.Text = dt.Rows(sqlInc)("Usuario").ToString
             End If
