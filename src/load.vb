@@ -168,7 +168,6 @@ Module load
         Application.Exit()
     End Sub
     Sub loadlogin()
-        Dim sqlInc As Integer
 
         If TIPCON = 1 Then
             Dim mdcmd As New OleDbCommand, mddp As New OleDbDataAdapter, dt As New DataTable
@@ -180,14 +179,13 @@ Module load
             If dt.Rows.Count = 0 Then
             Else
                 Dim User As String
-                Dim indice As Integer = 0
                 inicio.ComboBox1.Items.Clear()
                 For Each row As DataRow In dt.Rows
                     User = row("Usuario").ToString()
                     inicio.ComboBox1.Items.Add(User)
 
                 Next
-                inicio.ComboBox1.Text = dt.Rows(indice)("Usuario").ToString
+                inicio.ComboBox1.Text = dt.Rows(0)("Usuario").ToString
             End If
         Else
             Dim mdcmd As New SqlCommand, mddp As New SqlDataAdapter, dt As New DataTable
@@ -199,13 +197,12 @@ Module load
             If dt.Rows.Count = 0 Then
             Else
                 Dim User As String
-                sqlInc = 0
                 inicio.ComboBox1.Items.Clear()
                 For Each row As DataRow In dt.Rows
                     User = row("Usuario").ToString()
                     inicio.ComboBox1.Items.Add(User)
                 Next
-                inicio.ComboBox1.Text = dt.Rows(sqlInc)("Usuario").ToString
+                inicio.ComboBox1.Text = dt.Rows(0)("Usuario").ToString
             End If
         End If
     End Sub
