@@ -4,7 +4,7 @@ Public Class StatusMain
         Mainmenu.seccion("status")
         Label2.Text = Usuario
         Label4.Text = MAQUINA
-        Label6.Text = If(TIPCON = 1, wp, conectstring.Split(";"c)(0))
+        Label6.Text = If(TIPCON = 1, rutabd, conectstring.Split(";"c)(0))
         Label8.Text = About.Label2.Text
     End Sub
 

@@ -31,7 +31,7 @@ Public Class inventarioold
             MsgBox("Selecciona Un Inventario Primero", MsgBoxStyle.Information)
         ElseIf CheckBox1.Checked Then
             MsgBox("Este Inventario ya fue Actualizado", MsgBoxStyle.Information)
-        ElseIf MsgBox("Estas Seguro de Actualizar el Stock con este Inventario?", MsgBoxStyle.OkCancel) = 1 Then
+        ElseIf MsgBox("Estas Seguro de Actualizar el Stock con este Inventario?", MsgBoxStyle.OkCancel) = MsgBoxResult.Ok Then
             GroupBox3.Visible = True
         End If
     End Sub

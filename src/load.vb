@@ -10,7 +10,7 @@ Module load
     Public conectstring As String
     Public Usuario As String
     Public DBfecha As Date
-    Public wp As String
+    Public rutabd As String
     Public loginfail As String
     Public MAQUINA As String
 
@@ -46,7 +46,7 @@ Module load
         TIPCON = dt.Rows(0)("conexion").ToString
         If TIPCON = 1 Then
             For Each row As DataRow In dt.Rows
-                wp = row("Direccion").ToString()
+                rutabd = row("Direccion").ToString()
                 MAQUINA = row("Maquina").ToString()
                 Dim dtstr As String = row("Fecha").ToString()
                 If dtstr = "" Then
@@ -54,11 +54,11 @@ Module load
                     DBfecha = row("Fecha").ToString()
                 End If
             Next
-            If wp = "" Then
-                wp = Application.StartupPath + "\Inventario.mdb"
+            If rutabd = "" Then
+                rutabd = Application.StartupPath + "\Inventario.mdb"
                 DBfecha = Date.Today
                 mdcmd.CommandText = "UPDATE t_path SET Direccion = ?, Fecha = ? where ID = '1'"
-                mdcmd.Parameters.AddWithValue("@Direccion", wp)
+                mdcmd.Parameters.AddWithValue("@Direccion", rutabd)
                 mdcmd.Parameters.AddWithValue("@Fecha", CStr(DBfecha))
                 mdcmd.ExecuteNonQuery()
             End If
@@ -97,7 +97,7 @@ Module load
     End Sub
     Sub ConnAcc()
         Try
-            Dim acces As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & wp & ";Jet OLEDB:Database Password= <DB_PASSWORD>"
+            Dim acces As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & rutabd & ";Jet OLEDB:Database Password= <DB_PASSWORD>"
             DBACC = New OleDbConnection(acces)
             DBACC.Open()
         Catch ex As Exception

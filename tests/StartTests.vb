@@ -33,7 +33,7 @@ Public Class StartTests
                    Ui.StartToLogin()
                    Dim expected = Ui.Folder & "\Inventario.mdb"
                    Assert.Equal("1", TIPCON)
-                   Assert.Equal(expected, wp)
+                   Assert.Equal(expected, rutabd)
                    Assert.Equal(ConnectionState.Open, DBACC.State)
                    Assert.Equal(expected, Ui.Sql("SELECT Direccion FROM t_path", "DB").Rows(0)(0))
                    Assert.False(Forms.key.Visible)
