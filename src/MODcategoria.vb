@@ -556,12 +556,12 @@ Module MODcategoria
 
                         ' OleDb parameters are positional. The "@imagen" name is not used for
                         ' matching, so the order of Parameters must follow the "?" marks.
-                        Dim conn3 As Object = New OleDb.OleDbCommand("UPDATE t_empresa SET IMAGEN = (?) where ID = '1'", DBACC)
-                        Dim p2 As Object = New OleDb.OleDbParameter("@imagen", OleDb.OleDbType.VarBinary, Buff3.Length)
-                        p2.Value = Buff3
-                        conn3.Parameters.Add(p2)
+                        Dim cmdimagen As Object = New OleDb.OleDbCommand("UPDATE t_empresa SET IMAGEN = (?) where ID = '1'", DBACC)
+                        Dim param As Object = New OleDb.OleDbParameter("@imagen", OleDb.OleDbType.VarBinary, Buff3.Length)
+                        param.Value = Buff3
+                        cmdimagen.Parameters.Add(param)
 
-                        conn3.ExecuteNonQuery()
+                        cmdimagen.ExecuteNonQuery()
                     Catch ex As Exception
                         MsgBox(ex.Message)
                     End Try
@@ -588,9 +588,9 @@ Module MODcategoria
 
                         'Actualizamos la BD
 
-                        Dim conn3 As Object = New SqlClient.SqlCommand("UPDATE t_empresa SET IMAGEN = @IMAGEN where ID = '1'", BDEXP)
-                        conn3.Parameters.Add(New SqlClient.SqlParameter("@IMAGEN", SqlDbType.Image)).Value = arrImagebase
-                        conn3.ExecuteNonQuery()
+                        Dim cmdimagen As Object = New SqlClient.SqlCommand("UPDATE t_empresa SET IMAGEN = @IMAGEN where ID = '1'", BDEXP)
+                        cmdimagen.Parameters.Add(New SqlClient.SqlParameter("@IMAGEN", SqlDbType.Image)).Value = arrImagebase
+                        cmdimagen.ExecuteNonQuery()
                     Catch ex As Exception
                         MsgBox(ex.Message)
                     End Try

@@ -80,29 +80,29 @@ Module MODembarques
     Public Sub embarquelast()
         ' An open shipment for this workstation is reloaded into the form. Otherwise the form is
         ' reset to wait for a new one.
-        Dim dateuser As New DataTable
+        Dim dtemb As New DataTable
         If TIPCON = 1 Then
             ''CONEXION DBA
-            Dim userq As New OleDbCommand
+            Dim cmdemb As New OleDbCommand
             Dim adaptador As New OleDbDataAdapter
             ' Only the row with the highest ID for this workstation is used. Closed shipments no
             ' longer carry the workstation name.
-            userq.CommandText = "SELECT * from t_emb_detalle where Maquina=? ORDER BY ID DESC"
-            userq.Parameters.AddWithValue("?", MAQUINA & "")
-            userq.Connection = DBACC
-            adaptador = New OleDbDataAdapter(userq)
-            adaptador.Fill(dateuser)
+            cmdemb.CommandText = "SELECT * from t_emb_detalle where Maquina=? ORDER BY ID DESC"
+            cmdemb.Parameters.AddWithValue("?", MAQUINA & "")
+            cmdemb.Connection = DBACC
+            adaptador = New OleDbDataAdapter(cmdemb)
+            adaptador.Fill(dtemb)
         Else
             ''CONEXION SQL EXPRESS
-            Dim userq As New SqlCommand
+            Dim cmdemb As New SqlCommand
             Dim adaptador As New SqlDataAdapter
-            userq.CommandText = "SELECT * from t_emb_detalle where Maquina=@Maquina ORDER BY ID DESC"
-            userq.Parameters.AddWithValue("@Maquina", MAQUINA & "")
-            userq.Connection = BDEXP
-            adaptador = New SqlDataAdapter(userq)
-            adaptador.Fill(dateuser)
+            cmdemb.CommandText = "SELECT * from t_emb_detalle where Maquina=@Maquina ORDER BY ID DESC"
+            cmdemb.Parameters.AddWithValue("@Maquina", MAQUINA & "")
+            cmdemb.Connection = BDEXP
+            adaptador = New SqlDataAdapter(cmdemb)
+            adaptador.Fill(dtemb)
         End If
-        If (dateuser.Rows.Count = 0) Then
+        If (dtemb.Rows.Count = 0) Then
 
             veriopen = 1
             embarques.TextBox2.Text = Usuario
@@ -120,12 +120,12 @@ Module MODembarques
         Else
             ' Verificado is stored as text '0' or '1' and converted to Integer here. A 0 means the
             ' shipment is still open.
-            veriopen = dateuser.Rows(0).Item("Verificado").ToString
+            veriopen = dtemb.Rows(0).Item("Verificado").ToString
             If veriopen = 0 Then
-            embarques.TextBox4.Text = dateuser.Rows(0).Item("ID").ToString
-            embarques.TextBox5.Text = dateuser.Rows(0).Item("Cliente").ToString
-            embarques.TextBox2.Text = dateuser.Rows(0).Item("Embarco").ToString
-            embarques.TextBox3.Text = dateuser.Rows(0).Item("Fecha").ToString
+            embarques.TextBox4.Text = dtemb.Rows(0).Item("ID").ToString
+            embarques.TextBox5.Text = dtemb.Rows(0).Item("Cliente").ToString
+            embarques.TextBox2.Text = dtemb.Rows(0).Item("Embarco").ToString
+            embarques.TextBox3.Text = dtemb.Rows(0).Item("Fecha").ToString
                 embarques.TextBox5.Enabled = True
                 embarques.ListView1.Enabled = True
                 embarques.Button1.Visible = True

@@ -293,32 +293,32 @@ Module MODexcel
         End If
     End Sub
     Sub cargarexcel()
-        Dim clibro As String
-        Dim direccion As New OpenFileDialog()
-        direccion.InitialDirectory = System.Windows.Forms.Application.StartupPath
-        direccion.Filter = "Libros de Excel (*.xls)|*.xls"
-        direccion.FilterIndex = 1
+        Dim nombreHoja As String
+        Dim dialogo As New OpenFileDialog()
+        dialogo.InitialDirectory = System.Windows.Forms.Application.StartupPath
+        dialogo.Filter = "Libros de Excel (*.xls)|*.xls"
+        dialogo.FilterIndex = 1
         Dim archivo As String = ""
         Dim cRango As String
-        If direccion.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            archivo = direccion.FileName
+        If dialogo.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            archivo = dialogo.FileName
         End If
         ' A cancelled dialog leaves archivo empty.
         If archivo = "" Then
             MsgBox("Selecciona una Archivo Valido.", MsgBoxStyle.Information)
             Exit Sub
         Else
-            clibro = importarexcel.TextBox1.Text
+            nombreHoja = importarexcel.TextBox1.Text
             ' Fixed range, so only rows 1 to 1000 of columns A and B are read.
             cRango = "A1:B1000"
             'Cargar Datos Desde Excel
-            If clibro = "" Then
+            If nombreHoja = "" Then
                 MsgBox("Asignar el Nombre de Libro", MsgBoxStyle.Information)
                 Exit Sub
             Else
                 'Enviamos al método loadRange() el origen de los datos, el nombre de la hoja,
                 'y el rango a cargar en el datagrid
-                loadRange(archivo, clibro, cRango, importarexcel.DataGridView1)
+                loadRange(archivo, nombreHoja, cRango, importarexcel.DataGridView1)
 
             End If
         End If
@@ -356,13 +356,13 @@ Module MODexcel
     Sub altaprodex()
         Dim descripcion As String
         Dim codigo As String
-        Dim Rows As Integer
+        Dim ultimafila As Integer
         Dim i As Integer
 
         ' The last grid row is never read, because Count - 2 is the last index processed. With
         ' AllowUserToAddRows on, that row is the empty new-row placeholder. Zero or one row gives
         ' a negative bound, so the loop does not run.
-        Rows = importarexcel.DataGridView1.Rows.Count - 2
+        ultimafila = importarexcel.DataGridView1.Rows.Count - 2
         Dim dt As New System.Data.DataTable
         Dim descartados As Integer
         descartados = 0
@@ -374,7 +374,7 @@ Module MODexcel
 
             cmd.Connection = load.DBACC
 
-            For i = 0 To Rows
+            For i = 0 To ultimafila
                 ' Cell 0 must hold a value, because a cell whose Value is Nothing throws here.
                 ' Blank codes are skipped.
                 codigo = importarexcel.DataGridView1.Rows.Item(i).Cells(0).Value.ToString()
@@ -417,7 +417,7 @@ Module MODexcel
 
             cmd.Connection = load.BDEXP
 
-            For i = 0 To Rows
+            For i = 0 To ultimafila
                 codigo = importarexcel.DataGridView1.Rows.Item(i).Cells(0).Value.ToString()
 
                 If codigo = "" Then
@@ -463,15 +463,15 @@ Module MODexcel
         ' culture is restored on each of the three normal exits below.
         System.Threading.Thread.CurrentThread.CurrentCulture = New System.Globalization.CultureInfo("en-US")
         importarexcel.DataGridView1.Enabled = False
-        Dim rangoDesde As String
-        Dim rangoHasta As String
+        Dim celdacodigo As String
+        Dim celdadescripcion As String
         Dim file_selected As String = ""
-        Dim direccion As New OpenFileDialog
-        direccion.InitialDirectory = System.Windows.Forms.Application.StartupPath
-        direccion.Filter = "Libros de Excel (*.xls)|*.xls"
-        direccion.FilterIndex = 1
-        If direccion.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            file_selected = direccion.FileName
+        Dim dialogo As New OpenFileDialog
+        dialogo.InitialDirectory = System.Windows.Forms.Application.StartupPath
+        dialogo.Filter = "Libros de Excel (*.xls)|*.xls"
+        dialogo.FilterIndex = 1
+        If dialogo.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            file_selected = dialogo.FileName
         End If
         If file_selected = "" Then
             importarexcel.DataGridView1.Enabled = True
@@ -505,12 +505,12 @@ Module MODexcel
             ' column A is empty, so rows below a gap are not loaded.
             Do While error_excel = ""
                 ' Leemos la referencia y el nombre
-                rangoDesde = "A" & i.ToString()
-                rangoHasta = "B" & i.ToString()
-                codigo = hoja_xls.Range(rangoDesde).Value
+                celdacodigo = "A" & i.ToString()
+                celdadescripcion = "B" & i.ToString()
+                codigo = hoja_xls.Range(celdacodigo).Value
                 ' An empty B cell gives Nothing, which is added to the grid as an empty
                 ' description.
-                descripcion = hoja_xls.Range(rangoHasta).Value
+                descripcion = hoja_xls.Range(celdadescripcion).Value
                 ' In VB a String compares equal to Nothing when it is empty, so both an empty cell
                 ' and an empty string end the loop.
                 If codigo = Nothing Then
