@@ -236,8 +236,7 @@ Module MODcategoria
     Public Sub delcat()
         Dim mensaje As Integer
         mensaje = MsgBox("Estas Seguro de Borrar Esta Categoria?", MsgBoxStyle.OkCancel)
-        ' MsgBox returns 1 for OK. Cancel skips the delete but still falls through to the refresh
-        ' below.
+        ' Cancel skips the delete but still falls through to the refresh below.
         If mensaje = MsgBoxResult.Ok Then
             Dim seleccion As String = ""
             Try

@@ -393,8 +393,7 @@ Module MODclientes
 
         Dim BtnVal As Integer
         BtnVal = MsgBox("Estas seguro de eliminar este cliente?", MsgBoxStyle.OkCancel, "Cliente: " & nombre)
-        ' MsgBox returns 1 (OK) for the OK button. Cancel or closing the box exits without
-        ' deleting.
+        ' Cancel or closing the box exits without deleting.
         If BtnVal = MsgBoxResult.Ok Then
         Else
             Exit Sub

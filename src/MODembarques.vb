@@ -488,7 +488,7 @@ Module MODembarques
             MsgBox("Selecciona Un Registro Primero", MsgBoxStyle.Information)
             Exit Sub
         End Try
-        ' MsgBox returns 1 for OK. Any other reply leaves the line in place.
+        ' Any reply but OK leaves the line in place.
         msg = MsgBox("Estas Seguro de Eliminar este Articulo del Embarque?", MsgBoxStyle.OkCancel)
         If msg = MsgBoxResult.Ok Then
             ''conseguir idemb textboxvalue

@@ -498,7 +498,7 @@ Module MODproductos
             MsgBox("Selecciona Un Registro a Eliminar Primero", MsgBoxStyle.Information)
         Else
             Dim resp As Integer
-            ' MsgBox returns 1 for OK and 2 for Cancel, so only OK deletes.
+            ' Only OK deletes.
             resp = MsgBox("Estas Seguro de Borrar Este Registro?", MsgBoxStyle.OkCancel, "Atencion!!! Se borrara Registro")
             If resp = MsgBoxResult.Ok Then
                 If TIPCON = 1 Then

@@ -308,8 +308,7 @@ Module MODproveedores
         End If
         Dim msg As Integer
         msg = MsgBox("Estas seguro de eliminar este proveedor?", MsgBoxStyle.OkCancel, "Proveedor: " & name)
-        ' MsgBox returns 1 for OK, so any other answer, including closing the box, leaves without
-        ' deleting.
+        ' Any answer other than OK, including closing the box, leaves without deleting.
         If msg = MsgBoxResult.Ok Then
         Else : Return
         End If

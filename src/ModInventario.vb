@@ -661,7 +661,7 @@ Module ModInventario
     End Sub
 
     ''' <summary>
-    ''' Closes the open count after confirmation. MsgBox returns 1 for OK.
+    ''' Closes the open count after confirmation.
     ''' </summary>
     Public Sub endid()
 
