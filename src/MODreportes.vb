@@ -489,7 +489,7 @@ Module MODreportes
         Mainmenu.StiReport2.Show()
     End Sub
     Sub repinvpasDAT()
-        Dim stock As String
+        Dim existencia As String
         Dim descuento As String
         Dim diferencia As String
         Dim codigo As String
@@ -532,13 +532,13 @@ Module MODreportes
                 codigo = lvitm.SubItems(1).Text
                 descuento = lvitm.SubItems(2).Text
                 conteo = lvitm.SubItems(3).Text
-                stock = lvitm.SubItems(4).Text
+                existencia = lvitm.SubItems(4).Text
                 ' The difference is the count minus the stock. For example, Conteo 10 and Stock 12
                 ' give -2, which becomes "ALERTA (-)"; Conteo 15 and Stock 12 give 3, which
                 ' becomes "VERIFICAR (+)"; equal values leave Status empty. CDbl parses by the
                 ' current culture and throws on empty or non-numeric text, which ends the report
                 ' with no rows filled.
-                diferencia = CStr(CDbl(conteo) - CDbl(stock))
+                diferencia = CStr(CDbl(conteo) - CDbl(existencia))
                 status = ""
                 ' diferencia was turned back into text, so each comparison parses it again. The three
                 ' branches cover every number, so Status is never left unset.
@@ -553,7 +553,7 @@ Module MODreportes
                 drnew2.Item("Codigo") = codigo
                 drnew2.Item("Descuento") = descuento
                 drnew2.Item("Conteo") = conteo
-                drnew2.Item("Stock") = stock
+                drnew2.Item("Stock") = existencia
                 drnew2.Item("Diferencia") = diferencia
                 drnew2.Item("Status") = status
                 dsPrincipal.Tables("t_RepInv").Rows.Add(drnew2)
